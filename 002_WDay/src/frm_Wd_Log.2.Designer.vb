@@ -1,0 +1,61 @@
+Partial Class frm_Wd_Log
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pan_Time As System.Windows.Forms.Panel
+    Friend WithEvents btn_Ch As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cmb_Time As System.Windows.Forms.ComboBox
+    Friend WithEvents cmb_Ora As System.Windows.Forms.ComboBox
+    Friend WithEvents cmb_Date As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Prg As System.Windows.Forms.Label
+    Friend WithEvents lbl_Op As System.Windows.Forms.Label
+    Friend WithEvents lbl_Title As System.Windows.Forms.Label
+    Friend WithEvents lbl_F_Abb As System.Windows.Forms.Label
+    Friend WithEvents lbl_Coun_L As System.Windows.Forms.Label
+    Friend WithEvents lbl_Oper_L As System.Windows.Forms.Label
+    Friend WithEvents txt_Prog_R As System.Windows.Forms.TextBox
+    Friend WithEvents btn_Find As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txt_Pre_N As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txt_Unit As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btn_Uscit As System.Windows.Forms.Button
+    Friend WithEvents lbl_Log As System.Windows.Forms.Label
+    Friend WithEvents dgv_Log As System.Windows.Forms.DataGridView
+    Friend WithEvents tsm_Inf As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btn_Del As System.Windows.Forms.Button
+    Friend WithEvents btn_Inserim As System.Windows.Forms.Button
+    Friend WithEvents btn_Mod As System.Windows.Forms.Button
+    Friend WithEvents btn_Agg As System.Windows.Forms.Button
+    Friend WithEvents btn_Sav As System.Windows.Forms.Button
+    Friend WithEvents btn_Clear As System.Windows.Forms.Button
+    Friend WithEvents tst_Score As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tsm_M_Guid As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tst_Internet As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents pic_Static As System.Windows.Forms.PictureBox
+    Friend WithEvents tss_Ok As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sts_Time As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tst_New_Molt As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbl_Avvi As System.Windows.Forms.Label
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents pic_Coll As System.Windows.Forms.PictureBox
+    Friend WithEvents tim_Avv_2 As System.Windows.Forms.Timer
+    Friend WithEvents sts_Log As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tst_New_cou As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tim_Clok As System.Windows.Forms.Timer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents tsm_File As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Esci As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Log As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Log1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Log2 As System.Windows.Forms.ToolStripMenuItem
+
+End Class
