@@ -250,7 +250,7 @@ Partial Public Class _Db_Gen_dbDataSet
         
         Private columnDLOAD_AWC As Global.System.Data.DataColumn
         
-        Private columnSITO_ALFATANGO As Global.System.Data.DataColumn
+        Private columnSITO_JALVALIX As Global.System.Data.DataColumn
         
         Private columnSITO_ATHQ_IT As Global.System.Data.DataColumn
         
@@ -324,7 +324,7 @@ Partial Public Class _Db_Gen_dbDataSet
         
         Private columnDESC_DLOAD_AWC As Global.System.Data.DataColumn
         
-        Private columnDESC_SITO_ALFATANGO As Global.System.Data.DataColumn
+        Private columnDESC_SITO_JALVALIX As Global.System.Data.DataColumn
         
         Private columnDESC_SITO_ATHQ_IT As Global.System.Data.DataColumn
         
@@ -563,9 +563,9 @@ Partial Public Class _Db_Gen_dbDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SITO_ALFATANGOColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property SITO_JALVALIXColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnSITO_ALFATANGO
+                Return Me.columnSITO_JALVALIX
             End Get
         End Property
         

@@ -43,10 +43,10 @@ Partial Public Class _Db_Gen_dbDataSet
             MyBase.Columns.Add(Me.columnDLOAD_AWC)
             Me.columnSITO_JALVALIX = New Global.System.Data.DataColumn("SITO_JALVALIX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSITO_JALVALIX)
-            Me.columnSITO_MITERO_IT = New Global.System.Data.DataColumn("SITO_MITERO_IT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSITO_MITERO_IT)
-            Me.columnSITO_MITERO_ORG = New Global.System.Data.DataColumn("SITO_MITERO_ORG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSITO_MITERO_ORG)
+            Me.columnSITO_ATHQ_IT = New Global.System.Data.DataColumn("SITO_ATHQ_IT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSITO_ATHQ_IT)
+            Me.columnSITO_ATHQ_ORG = New Global.System.Data.DataColumn("SITO_ATHQ_ORG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSITO_ATHQ_ORG)
             Me.columnSITO_CM_NAZ = New Global.System.Data.DataColumn("SITO_CM_NAZ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSITO_CM_NAZ)
             Me.columnSITO_CM_ITA = New Global.System.Data.DataColumn("SITO_CM_ITA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -117,10 +117,10 @@ Partial Public Class _Db_Gen_dbDataSet
             MyBase.Columns.Add(Me.columnDESC_DLOAD_AWC)
             Me.columnDESC_SITO_JALVALIX = New Global.System.Data.DataColumn("DESC_SITO_JALVALIX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDESC_SITO_JALVALIX)
-            Me.columnDESC_SITO_MITERO_IT = New Global.System.Data.DataColumn("DESC_SITO_MITERO_IT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDESC_SITO_MITERO_IT)
-            Me.columnDESC_SITO_MITERO_ORG = New Global.System.Data.DataColumn("DESC_SITO_MITERO_ORG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDESC_SITO_MITERO_ORG)
+            Me.columnDESC_SITO_ATHQ_IT = New Global.System.Data.DataColumn("DESC_SITO_ATHQ_IT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDESC_SITO_ATHQ_IT)
+            Me.columnDESC_SITO_ATHQ_ORG = New Global.System.Data.DataColumn("DESC_SITO_ATHQ_ORG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDESC_SITO_ATHQ_ORG)
             Me.columnSITO_FACEBOOK = New Global.System.Data.DataColumn("SITO_FACEBOOK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSITO_FACEBOOK)
             Me.columnDESC_SITO_FACEBOOK = New Global.System.Data.DataColumn("DESC_SITO_FACEBOOK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -199,8 +199,8 @@ Partial Public Class _Db_Gen_dbDataSet
             Me.columnDLOAD_WD.MaxLength = 100
             Me.columnDLOAD_AWC.MaxLength = 100
             Me.columnSITO_JALVALIX.MaxLength = 100
-            Me.columnSITO_MITERO_IT.MaxLength = 100
-            Me.columnSITO_MITERO_ORG.MaxLength = 100
+            Me.columnSITO_ATHQ_IT.MaxLength = 100
+            Me.columnSITO_ATHQ_ORG.MaxLength = 100
             Me.columnSITO_CM_NAZ.MaxLength = 100
             Me.columnSITO_CM_ITA.MaxLength = 100
             Me.columnSITO_CM_WD.MaxLength = 100
@@ -236,8 +236,8 @@ Partial Public Class _Db_Gen_dbDataSet
             Me.columnDESC_DLOAD_WD.MaxLength = 100
             Me.columnDESC_DLOAD_AWC.MaxLength = 100
             Me.columnDESC_SITO_JALVALIX.MaxLength = 100
-            Me.columnDESC_SITO_MITERO_IT.MaxLength = 100
-            Me.columnDESC_SITO_MITERO_ORG.MaxLength = 100
+            Me.columnDESC_SITO_ATHQ_IT.MaxLength = 100
+            Me.columnDESC_SITO_ATHQ_ORG.MaxLength = 100
             Me.columnSITO_FACEBOOK.MaxLength = 100
             Me.columnDESC_SITO_FACEBOOK.MaxLength = 100
             Me.columnDESC_SITO_CM_NAZ.MaxLength = 100

@@ -309,31 +309,31 @@ Partial Public Class _Db_Gen_dbDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DESC_SITO_MITERO_IT() As String
+        Public Property DESC_SITO_ATHQ_IT() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableWEB_ADDRESS.DESC_SITO_MITERO_ITColumn),String)
+                    Return CType(Me(Me.tableWEB_ADDRESS.DESC_SITO_ATHQ_ITColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'DESC_SITO_MITERO_IT' nella tabella 'WEB_ADDRESS' è DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'DESC_SITO_ATHQ_IT' nella tabella 'WEB_ADDRESS' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableWEB_ADDRESS.DESC_SITO_MITERO_ITColumn) = value
+                Me(Me.tableWEB_ADDRESS.DESC_SITO_ATHQ_ITColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DESC_SITO_MITERO_ORG() As String
+        Public Property DESC_SITO_ATHQ_ORG() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableWEB_ADDRESS.DESC_SITO_MITERO_ORGColumn),String)
+                    Return CType(Me(Me.tableWEB_ADDRESS.DESC_SITO_ATHQ_ORGColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'DESC_SITO_MITERO_ORG' nella tabella 'WEB_ADDRESS' è DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'DESC_SITO_ATHQ_ORG' nella tabella 'WEB_ADDRESS' è DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableWEB_ADDRESS.DESC_SITO_MITERO_ORGColumn) = value
+                Me(Me.tableWEB_ADDRESS.DESC_SITO_ATHQ_ORGColumn) = value
             End Set
         End Property
         
