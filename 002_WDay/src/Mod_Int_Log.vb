@@ -126,13 +126,13 @@ Module mod_Int_Log
         X_Dat_Str(47) = "S.O. Ver. " & Str(Win_bit) & " Bit  "
         X_Dat_Str(48) = "Versione: " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.MinorRevision & " Build " & My.Application.Info.Version.Build
 
-        frm_Info.Legge_Aggior()
-        X_Dat_Str(49) = frm_Info.lbl_agg.Text
+        frm_Init.Legge_Aggior()
+        X_Dat_Str(49) = frm_Init.lbl_agg.Text
 
         ' Trim turns the length into text and the subtraction turns it back, so this is the label
         ' length minus 9. For example, a 20-character label gives 11. The label must hold at least
         ' 9 characters, or Substring throws.
-        Dim X_N As Integer = (Trim(Len(frm_Info.lbl_agg.Text)) - 9)
+        Dim X_N As Integer = (Trim(Len(frm_Init.lbl_agg.Text)) - 9)
         ' Keeps the last 9 characters of the label, trimmed.
         X_Dat_Str(49) = Trim(X_Dat_Str(49).Substring(X_N, 9))
 

@@ -22,7 +22,6 @@ Partial Public Class frm_Anag_Mod_Ins
             X_Old_S(i) = Replace(X_Old_S(i), " ' ", "'")
             X_Old_S(i) = Replace(X_Old_S(i), "' ", "'")
             X_Old_S(i) = Replace(X_Old_S(i), " '", "'")
-            X_Old_S(i) = Replace(X_Old_S(i), "'", "''")
             X_Old_S(i) = Replace(X_Old_S(i), "  ", " ")
         Next
         txt_Oper_I.Text = X_Old_S(0)
@@ -155,7 +154,6 @@ Partial Public Class frm_Anag_Mod_Ins
             X_Insert_S(i) = Replace(X_Insert_S(i), " ' ", "'")
             X_Insert_S(i) = Replace(X_Insert_S(i), "' ", "'")
             X_Insert_S(i) = Replace(X_Insert_S(i), " '", "'")
-            X_Insert_S(i) = Replace(X_Insert_S(i), "'", "''")
             X_Insert_S(i) = Replace(X_Insert_S(i), "  ", " ")
 
         Next
@@ -174,7 +172,6 @@ Partial Public Class frm_Anag_Mod_Ins
             X_Update_S(i) = Replace(X_Update_S(i), " ' ", "'")
             X_Update_S(i) = Replace(X_Update_S(i), "' ", "'")
             X_Update_S(i) = Replace(X_Update_S(i), " '", "'")
-            X_Update_S(i) = Replace(X_Update_S(i), "'", "''")
             X_Update_S(i) = Replace(X_Update_S(i), "  ", " ")
 
         Next
@@ -363,7 +360,7 @@ Partial Public Class frm_Anag_Mod_Ins
         End If
     End Sub
 
-    Private Sub btn_Delet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Delet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delet.Click
         Dim X_Err As String = Global.WDay.My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(385 + X_Lang_V))) + vbCr
         X_Err = X_Err + Global.WDay.My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(386 + X_Lang_V))) + vbCr
         X_Err += Global.WDay.My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(109 + X_Lang_V)))
@@ -372,15 +369,15 @@ Partial Public Class frm_Anag_Mod_Ins
         btn_Delet.Enabled = False
     End Sub
 
-    Private Sub tim_Ritar_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tim_Ritar_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tim_Ritar.Tick
         btn_Clear_I_Click(sender, e)
         tim_Ritar.Enabled = False
     End Sub
 
-    Private Sub lbl_Reg_Re_I_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Reg_Re_I_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Reg_Re_I.Click
     End Sub
 
-    Private Sub lbl_Reg_Re_I_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Reg_Re_I_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Reg_Re_I.MouseHover
         X_Prov_Cer = cmb_Pvre.Text
         If X_Prov_Cer = "" Then Exit Sub
 
@@ -400,10 +397,10 @@ Partial Public Class frm_Anag_Mod_Ins
         toolTip4.SetToolTip(lbl_Reg_Re_I, X_Nome_Reg)
     End Sub
 
-    Private Sub lbl_Reg_Rt_I_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Reg_Rt_I_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Reg_Rt_I.Click
     End Sub
 
-    Private Sub lbl_Reg_Rt_I_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Reg_Rt_I_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Reg_Rt_I.MouseHover
         X_Prov_Cer = cmb_Pvrt.Text
         If X_Prov_Cer = "" Then Exit Sub
 
@@ -423,6 +420,6 @@ Partial Public Class frm_Anag_Mod_Ins
         toolTip5.SetToolTip(lbl_Reg_Rt_I, X_Nome_Reg)
     End Sub
 
-    Private Sub lbl_As_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_As_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_As.Click
     End Sub
 End Class

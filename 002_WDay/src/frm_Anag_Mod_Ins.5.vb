@@ -4,7 +4,7 @@ Imports System.Drawing.Image
 Partial Public Class frm_Anag_Mod_Ins
     Inherits System.Windows.Forms.Form
 
-    Private Sub lbl_As_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_As_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_As.MouseHover
         ' ************************************************************************************************************************************************
         ' *** Messaggio Tooltips per Accesso all'Attività sportiva derivante dall'Appartenenza al Club *** S/N *******************
         ' ************************************************************************************************************************************************
@@ -22,11 +22,11 @@ Partial Public Class frm_Anag_Mod_Ins
         Me.toolTip0.SetToolTip(Me.lbl_As, A_Msg1)
     End Sub
 
-    Private Sub lbl_Awc_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Awc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Awc.Click
 
     End Sub
 
-    Private Sub lbl_Awc_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Awc_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Awc.MouseHover
         ' ************************************************************************************************************************************************
         ' *** Messaggio Tooltips per Associazione WDay Club *** S/N *******************
         ' ************************************************************************************************************************************************
@@ -45,11 +45,11 @@ Partial Public Class frm_Anag_Mod_Ins
         End If
     End Sub
 
-    Private Sub lbl_Wd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Wd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Wd.Click
 
     End Sub
 
-    Private Sub lbl_Wd_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Wd_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Wd.MouseHover
         ' ************************************************************************************************************************************************
         ' *** Messaggio Tooltips per Attività di Wind Surf S/N *******************
         ' ************************************************************************************************************************************************
@@ -64,11 +64,11 @@ Partial Public Class frm_Anag_Mod_Ins
         End If
     End Sub
 
-    Private Sub lbl_Ita_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Ita_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Ita.Click
 
     End Sub
 
-    Private Sub lbl_Ita_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Ita_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Ita.MouseHover
         ' ************************************************************************************************************************************************
         ' *** Messaggio Tooltips per Accesso all'Attività Agonistica Italiana S/N *******************
         ' ************************************************************************************************************************************************
@@ -83,7 +83,7 @@ Partial Public Class frm_Anag_Mod_Ins
         End If
     End Sub
 
-    Private Sub lbl_Naz_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Naz_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Naz.MouseHover
         ' ************************************************************************************************************************************************
         ' *** Messaggio Tooltips per Accesso all'Attività Agonistica Nazionale S/N *******************
         ' ************************************************************************************************************************************************
@@ -98,7 +98,7 @@ Partial Public Class frm_Anag_Mod_Ins
         End If
     End Sub
 
-    Private Sub btn_Abil_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_Abil_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Abil.MouseHover
         ' ************************************************************************************************************************************************
         ' *** Messaggio Tooltips per Pulsante associa Abilitazioni *****************
         ' ************************************************************************************************************************************************
@@ -107,7 +107,7 @@ Partial Public Class frm_Anag_Mod_Ins
         Me.toolTip6.SetToolTip(Me.btn_Abil, A_Msg1)
     End Sub
 
-    Private Sub btn_Delet_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_Delet_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Delet.MouseHover
         ' ************************************************************************************************************************************************
         ' *** Messaggio Tooltips per Pulsante rimozione del record corrente *****************
         ' ************************************************************************************************************************************************
@@ -120,14 +120,14 @@ Partial Public Class frm_Anag_Mod_Ins
     ''' <summary>
     ''' The country description is looked up from the prefix field, not from the clicked label.
     ''' </summary>
-    Private Sub lbl_Coun_Res_I_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lbl_Coun_Res_I_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Coun_Res_I.Click
 
         ' *** Attivazione popolamento Descrizione del Paese di Residenza
         Legge_Country(Me.txt_Pref_I.Text)
 
     End Sub
 
-    Private Sub cmb_Anni_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub cmb_Anni_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Anni.KeyPress
 
         ' *** Blocca la digitazione sulla combo numero di anni
         Dim A_Tast As Short
@@ -143,14 +143,14 @@ Partial Public Class frm_Anag_Mod_Ins
     ''' Seniority is X_Year_Utc minus the selected year. For example, a selection eight years before
     ''' X_Year_Utc shows "8".
     ''' </summary>
-    Private Sub cmb_Anni_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmb_Anni_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Anni.SelectedIndexChanged
 
         ' *** costruisce l'etichetta con l'anzianità associato agli anni di iscrizione
         Me.lbl_Anz.Text = Trim(Str(X_Year_Utc - CInt(Me.cmb_Anni.Text)))
 
     End Sub
 
-    Private Sub Chb_Abil_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Chb_Abil_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Chb_Abil.CheckedChanged
         ' *** Associazione a Abilitazione o meno Persona di Sistema
         If Me.Chb_Abil.Checked = True Then
 

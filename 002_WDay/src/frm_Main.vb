@@ -430,7 +430,9 @@ Public Class frm_Main
 
     Private Sub ElencoCountryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElencoCountryToolStripMenuItem.Click
         Me.Visible = False
-        frm_Elenco_Country.ShowDialog()
+        ' The country window edits the country whose prefix it finds in lbl_Prefix_M on load.
+        frm_Modif_Country.lbl_Prefix_M.Text = X_Pref_Use
+        frm_Modif_Country.ShowDialog()
         X_Form_Num = 0
         Me.Visible = True
     End Sub
@@ -481,7 +483,7 @@ Public Class frm_Main
 
     Private Sub InfoProgrammaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoProgrammaToolStripMenuItem.Click
         Me.Visible = False
-        frm_Info.ShowDialog()
+        frm_Init.ShowDialog()
         Me.Visible = True
         X_Form_Num = 0
     End Sub

@@ -106,6 +106,7 @@ Partial Public Class frm_Wd_Log
         Crea_sSQL(8)
 
         cmd = New SqlCeCommand(sSQL(8), con_W)
+        Carica_Parametri()
 
         If con_W.State = ConnectionState.Closed Then con_W.Open()
 
@@ -143,6 +144,7 @@ Partial Public Class frm_Wd_Log
 
         Crea_sSQL(5)
         cmd = New SqlCeCommand(sSQL(5), con_D)
+        Carica_Parametri()
 
 
         If con_D.State = ConnectionState.Closed Then con_D.Open()
@@ -166,6 +168,7 @@ Partial Public Class frm_Wd_Log
 
         Crea_sSQL(2)
         cmd = New SqlCeCommand(sSQL(2), con_W)
+        Carica_Parametri()
 
         If con_W.State = ConnectionState.Closed Then con_W.Open()
 
@@ -184,7 +187,7 @@ Partial Public Class frm_Wd_Log
     ''' Toggles the three summary windows. The flag decides whether they are shown or closed through
     ''' their own exit handlers.
     ''' </summary>
-    Public Sub Situazione(sender As System.Object, e As System.EventArgs)
+    Public Sub Situazione(sender As System.Object, e As System.EventArgs) Handles tsm_Gener.Click
         If X_Situa_open = False Then
             X_Situa_open = True
             frm_Situa_Point.Show()
@@ -202,6 +205,7 @@ Partial Public Class frm_Wd_Log
 
         Crea_sSQL(6)
         cmd = New SqlCeCommand(sSQL(6), con_W)
+        Carica_Parametri()
 
         If con_W.State = ConnectionState.Closed Then con_W.Open()
 
@@ -219,6 +223,7 @@ Partial Public Class frm_Wd_Log
 
         Crea_sSQL(4)
         cmd = New SqlCeCommand(sSQL(4), con_W)
+        Carica_Parametri()
 
         If con_W.State = ConnectionState.Closed Then con_W.Open()
 
@@ -236,6 +241,7 @@ Partial Public Class frm_Wd_Log
 
         Crea_sSQL(0)
         cmd = New SqlCeCommand(sSQL(0), con_W)
+        Carica_Parametri()
 
         If con_W.State = ConnectionState.Closed Then con_W.Open()
 
@@ -351,6 +357,7 @@ Partial Public Class frm_Wd_Log
 
         Crea_sSQL(13)
         cmd = New SqlCeCommand(sSQL(13), con_W)
+        Carica_Parametri()
 
         If con_W.State = ConnectionState.Closed Then con_W.Open()
         myReader = cmd.ExecuteReader

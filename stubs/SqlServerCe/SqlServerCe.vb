@@ -1,4 +1,18 @@
-' Stand-in for SQL Server Compact (System.Data.SqlServerCe) over SQLite: every class wraps Mono.Data.Sqlite.
+' Stand-in for SQL Server Compact (System.Data.SqlServerCe), which cannot be had here: the classes WDay
+' uses, wrapped over SQLite through Mono.Data.Sqlite. The .sdf files are plain SQLite databases.
+'
+' Connection strings are SQL Server Compact's ("Data Source=|DataDirectory|\Wd.db.sdf;Password=..."):
+' |DataDirectory| is AppDomain data "DataDirectory", else the application folder; "\" becomes the
+' platform separator; the password is accepted and ignored; a missing file is an error (FailIfMissing).
+'
+' SQL translations (statement text SQLite reads differently from SQL Server Compact):
+' - "DELETE <table> ..." without FROM becomes "DELETE FROM <table> ...": sent by frm_Main (X_Sql_Azz),
+'   frm_Gestio_Log, frm_Import_Log, frm_Log_Modif, frm_Anag_Mod_Ins.
+' Everything else the program sends ([brackets], @name parameters, COUNT/MAX/DISTINCT, LIKE) is read
+' alike by both.
+'
+' A reader holds its rows in memory and lets SQLite go at once, so, as with SQL Server Compact, a reader
+' left open or a connection closed under it does not lock the file for other connections.
 Namespace System.Data.SqlServerCe
 
     Public Class SqlCeConnection
@@ -19,9 +33,28 @@ Namespace System.Data.SqlServerCe
             End Get
             Set(value As String)
                 _cs = If(value, "")
-                Inner.ConnectionString = _cs
+                Inner.ConnectionString = ToSqlite(_cs)
             End Set
         End Property
+
+        ' SQL Server Compact's connection string as Mono.Data.Sqlite reads it.
+        Private Shared Function ToSqlite(ByVal cs As String) As String
+            If cs.Trim() = "" Then Return ""
+            Dim b As New DbConnectionStringBuilder()
+            b.ConnectionString = cs
+            Dim src As String = ""
+            If b.ContainsKey("Data Source") Then src = CStr(b("Data Source"))
+            Const DD As String = "|DataDirectory|"
+            If src.StartsWith(DD, StringComparison.OrdinalIgnoreCase) Then
+                Dim dir = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
+                If String.IsNullOrEmpty(dir) Then dir = AppDomain.CurrentDomain.BaseDirectory
+                src = dir.TrimEnd("\"c, "/"c) & "\" & src.Substring(DD.Length).TrimStart("\"c, "/"c)
+            End If
+            Dim t As New DbConnectionStringBuilder()
+            t("Data Source") = src.Replace("\"c, IO.Path.DirectorySeparatorChar)
+            t("FailIfMissing") = "True"
+            Return t.ConnectionString
+        End Function
 
         Public Overrides ReadOnly Property Database As String
             Get
@@ -59,20 +92,13 @@ Namespace System.Data.SqlServerCe
             Inner.Open()
         End Sub
 
-        Public Shadows Function BeginTransaction() As SqlCeTransaction
-            Return New SqlCeTransaction(Me, Inner.BeginTransaction())
-        End Function
-
         Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As DbTransaction
+            If isolationLevel = IsolationLevel.Unspecified Then Return New SqlCeTransaction(Me, Inner.BeginTransaction())
             Return New SqlCeTransaction(Me, Inner.BeginTransaction(isolationLevel))
         End Function
 
-        Public Shadows Function CreateCommand() As SqlCeCommand
-            Return New SqlCeCommand("", Me)
-        End Function
-
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
+            Return New SqlCeCommand("", Me)
         End Function
 
         Protected Overrides Sub Dispose(disposing As Boolean)
@@ -121,18 +147,9 @@ Namespace System.Data.SqlServerCe
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal commandText As String)
-            Me.CommandText = commandText
-        End Sub
-
         Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection)
             Me.CommandText = commandText
             _con = connection
-        End Sub
-
-        Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection, ByVal transaction As SqlCeTransaction)
-            Me.New(commandText, connection)
-            _tr = transaction
         End Sub
 
         Public Overrides Property CommandText As String = ""
@@ -199,13 +216,13 @@ Namespace System.Data.SqlServerCe
             Return New SqlCeParameter()
         End Function
 
-        Public Shadows Function CreateParameter() As SqlCeParameter
-            Return New SqlCeParameter()
-        End Function
+        Private Shared ReadOnly DeleteNoFrom As New Text.RegularExpressions.Regex("^\s*DELETE\s+(?!FROM\b)",
+            Text.RegularExpressions.RegexOptions.IgnoreCase)
 
         ' Builds the SQLite command that does the work.
         Private Function Make() As SqliteCommand
-            Dim c As New SqliteCommand(CommandText, _con.Inner)
+            If _con Is Nothing Then Throw New InvalidOperationException("Connection property has not been initialized.")
+            Dim c As New SqliteCommand(DeleteNoFrom.Replace(CommandText, "DELETE FROM ", 1), _con.Inner)
             If _tr IsNot Nothing Then c.Transaction = _tr.Inner
             For Each p As SqlCeParameter In _params
                 c.Parameters.Add(New SqliteParameter(p.ParameterName, If(p.Value, DBNull.Value)))
@@ -230,7 +247,12 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Public Shadows Function ExecuteReader(ByVal behavior As CommandBehavior) As SqlCeDataReader
-            Return New SqlCeDataReader(Make().ExecuteReader(behavior))
+            Dim rdr As SqlCeDataReader
+            Using c = Make()
+                rdr = New SqlCeDataReader(c.ExecuteReader(behavior And Not CommandBehavior.CloseConnection))
+            End Using
+            If (behavior And CommandBehavior.CloseConnection) <> 0 Then _con.Close()
+            Return rdr
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
@@ -240,10 +262,37 @@ Namespace System.Data.SqlServerCe
 
     Public Class SqlCeDataReader
         Inherits DbDataReader
-        Private _r As SqliteDataReader
+        Private _names() As String
+        Private _types() As Type
+        Private _typeNames() As String
+        Private _schema As DataTable
+        Private _rows As New Collections.Generic.List(Of Object())
+        Private _pos As Integer = -1
+        Private _affected As Integer
+        Private _closed As Boolean
 
+        ' Reads all rows of the SQLite reader, then closes it.
         Friend Sub New(ByVal r As SqliteDataReader)
-            _r = r
+            Dim n = r.FieldCount
+            ReDim _names(n - 1), _types(n - 1), _typeNames(n - 1)
+            If n > 0 Then _schema = r.GetSchemaTable()
+            While r.Read()
+                Dim v(n - 1) As Object
+                r.GetValues(v)
+                _rows.Add(v)
+                If _rows.Count = 1 Then ReadColumns(r)
+            End While
+            If _rows.Count = 0 Then ReadColumns(r)
+            r.Close()
+            _affected = r.RecordsAffected
+        End Sub
+
+        Private Sub ReadColumns(ByVal r As SqliteDataReader)
+            For i = 0 To r.FieldCount - 1
+                _names(i) = r.GetName(i)
+                _types(i) = r.GetFieldType(i)
+                _typeNames(i) = r.GetDataTypeName(i)
+            Next
         End Sub
 
         Default Public Overrides ReadOnly Property Item(ordinal As Integer) As Object
@@ -254,138 +303,161 @@ Namespace System.Data.SqlServerCe
 
         Default Public Overrides ReadOnly Property Item(name As String) As Object
             Get
-                Return GetValue(_r.GetOrdinal(name))
+                Return GetValue(GetOrdinal(name))
             End Get
         End Property
 
         Public Overrides ReadOnly Property Depth As Integer
             Get
-                Return _r.Depth
+                Return 0
             End Get
         End Property
 
         Public Overrides ReadOnly Property FieldCount As Integer
             Get
-                Return _r.FieldCount
+                Return _names.Length
             End Get
         End Property
 
         Public Overrides ReadOnly Property HasRows As Boolean
             Get
-                Return _r.HasRows
+                Return _rows.Count > 0
             End Get
         End Property
 
         Public Overrides ReadOnly Property IsClosed As Boolean
             Get
-                Return _r.IsClosed
+                Return _closed
             End Get
         End Property
 
         Public Overrides ReadOnly Property RecordsAffected As Integer
             Get
-                Return _r.RecordsAffected
+                Return _affected
             End Get
         End Property
 
         Public Overrides Sub Close()
-            _r.Close()
+            _closed = True
         End Sub
 
-        Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
-            Return _r.GetBoolean(ordinal)
+        Public Overrides Function GetSchemaTable() As DataTable
+            Return _schema
         End Function
 
-        Public Overrides Function GetByte(ordinal As Integer) As Byte
-            Return _r.GetByte(ordinal)
+        Public Overrides Function Read() As Boolean
+            If _closed Then Throw New InvalidOperationException("The reader is closed.")
+            If _pos < _rows.Count Then _pos += 1
+            Return _pos < _rows.Count
         End Function
 
-        Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
-            Return _r.GetBytes(ordinal, dataOffset, buffer, bufferOffset, length)
+        Public Overrides Function NextResult() As Boolean
+            _pos = _rows.Count
+            Return False
         End Function
 
-        Public Overrides Function GetChar(ordinal As Integer) As Char
-            Return _r.GetChar(ordinal)
+        Public Overrides Function GetValue(ordinal As Integer) As Object
+            If _pos < 0 OrElse _pos >= _rows.Count Then Throw New InvalidOperationException("No data exists for the row/column.")
+            Return _rows(_pos)(ordinal)
         End Function
 
-        Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
-            Return _r.GetChars(ordinal, dataOffset, buffer, bufferOffset, length)
+        Public Overrides Function GetValues(values() As Object) As Integer
+            Dim n = Math.Min(values.Length, FieldCount)
+            For i = 0 To n - 1
+                values(i) = GetValue(i)
+            Next
+            Return n
+        End Function
+
+        Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
+            Return TypeOf GetValue(ordinal) Is DBNull
+        End Function
+
+        Public Overrides Function GetName(ordinal As Integer) As String
+            Return _names(ordinal)
+        End Function
+
+        Public Overrides Function GetOrdinal(name As String) As Integer
+            Dim i = Array.FindIndex(_names, Function(x) String.Equals(x, name, StringComparison.OrdinalIgnoreCase))
+            If i < 0 Then Throw New IndexOutOfRangeException(name)
+            Return i
+        End Function
+
+        Public Overrides Function GetFieldType(ordinal As Integer) As Type
+            Return _types(ordinal)
         End Function
 
         Public Overrides Function GetDataTypeName(ordinal As Integer) As String
-            Return _r.GetDataTypeName(ordinal)
-        End Function
-
-        Public Overrides Function GetDateTime(ordinal As Integer) As DateTime
-            Return _r.GetDateTime(ordinal)
-        End Function
-
-        Public Overrides Function GetDecimal(ordinal As Integer) As Decimal
-            Return _r.GetDecimal(ordinal)
-        End Function
-
-        Public Overrides Function GetDouble(ordinal As Integer) As Double
-            Return _r.GetDouble(ordinal)
+            Return _typeNames(ordinal)
         End Function
 
         Public Overrides Function GetEnumerator() As Collections.IEnumerator
             Return New DbEnumerator(Me)
         End Function
 
-        Public Overrides Function GetFieldType(ordinal As Integer) As Type
-            Return _r.GetFieldType(ordinal)
+        Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
+            Return Convert.ToBoolean(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetByte(ordinal As Integer) As Byte
+            Return Convert.ToByte(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetChar(ordinal As Integer) As Char
+            Return Convert.ToChar(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetDateTime(ordinal As Integer) As DateTime
+            Return Convert.ToDateTime(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetDecimal(ordinal As Integer) As Decimal
+            Return Convert.ToDecimal(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetDouble(ordinal As Integer) As Double
+            Return Convert.ToDouble(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetFloat(ordinal As Integer) As Single
-            Return _r.GetFloat(ordinal)
+            Return Convert.ToSingle(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetGuid(ordinal As Integer) As Guid
-            Return _r.GetGuid(ordinal)
+            Dim v = GetValue(ordinal)
+            Return If(TypeOf v Is Guid, CType(v, Guid), New Guid(v.ToString()))
         End Function
 
         Public Overrides Function GetInt16(ordinal As Integer) As Short
-            Return _r.GetInt16(ordinal)
+            Return Convert.ToInt16(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetInt32(ordinal As Integer) As Integer
-            Return _r.GetInt32(ordinal)
+            Return Convert.ToInt32(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetInt64(ordinal As Integer) As Long
-            Return _r.GetInt64(ordinal)
-        End Function
-
-        Public Overrides Function GetName(ordinal As Integer) As String
-            Return _r.GetName(ordinal)
-        End Function
-
-        Public Overrides Function GetOrdinal(name As String) As Integer
-            Return _r.GetOrdinal(name)
+            Return Convert.ToInt64(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetString(ordinal As Integer) As String
-            Return _r.GetString(ordinal)
+            Return Convert.ToString(GetValue(ordinal))
         End Function
 
-        Public Overrides Function GetValue(ordinal As Integer) As Object
-            Return _r.GetValue(ordinal)
+        Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
+            Dim v = CType(GetValue(ordinal), Byte())
+            If buffer Is Nothing Then Return v.Length
+            Dim n = CInt(Math.Max(0, Math.Min(length, v.Length - dataOffset)))
+            Array.Copy(v, dataOffset, buffer, bufferOffset, n)
+            Return n
         End Function
 
-        Public Overrides Function GetValues(values() As Object) As Integer
-            Return _r.GetValues(values)
-        End Function
-
-        Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
-            Return _r.IsDBNull(ordinal)
-        End Function
-
-        Public Overrides Function NextResult() As Boolean
-            Return _r.NextResult()
-        End Function
-
-        Public Overrides Function Read() As Boolean
-            Return _r.Read()
+        Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
+            Dim v = GetString(ordinal)
+            If buffer Is Nothing Then Return v.Length
+            Dim n = CInt(Math.Max(0, Math.Min(length, v.Length - dataOffset)))
+            v.CopyTo(CInt(dataOffset), buffer, bufferOffset, n)
+            Return n
         End Function
     End Class
 
@@ -400,25 +472,13 @@ Namespace System.Data.SqlServerCe
             Me.Value = value
         End Sub
 
-        Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType)
-            Me.ParameterName = parameterName
-            Me.SqlDbType = dbType
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer)
-            Me.New(parameterName, dbType)
-            Me.Size = size
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer, ByVal sourceColumn As String)
-            Me.New(parameterName, dbType, size)
-            Me.SourceColumn = sourceColumn
-        End Sub
-
         Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer, ByVal direction As ParameterDirection,
                        ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String,
                        ByVal sourceVersion As DataRowVersion, ByVal value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
+            Me.ParameterName = parameterName
+            Me.SqlDbType = dbType
+            Me.Size = size
+            Me.SourceColumn = sourceColumn
             Me.Direction = direction
             Me.IsNullable = isNullable
             Me.Precision = precision
@@ -459,14 +519,6 @@ Namespace System.Data.SqlServerCe
             Return _list.Count - 1
         End Function
 
-        Public Overloads Function Add(ByVal parameterName As String, ByVal value As Object) As SqlCeParameter
-            Return Add(New SqlCeParameter(parameterName, value))
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal dbType As SqlDbType) As SqlCeParameter
-            Return Add(New SqlCeParameter(parameterName, dbType))
-        End Function
-
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As SqlCeParameter
             Return Add(New SqlCeParameter(parameterName, value))
         End Function
@@ -477,15 +529,6 @@ Namespace System.Data.SqlServerCe
             End Get
             Set(value As SqlCeParameter)
                 _list(index) = value
-            End Set
-        End Property
-
-        Default Public Shadows Property Item(ByVal name As String) As SqlCeParameter
-            Get
-                Return _list(IndexOf(name))
-            End Get
-            Set(value As SqlCeParameter)
-                _list(IndexOf(name)) = value
             End Set
         End Property
 
@@ -578,14 +621,6 @@ Namespace System.Data.SqlServerCe
             Me.SelectCommand = selectCommand
         End Sub
 
-        Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As SqlCeConnection)
-            Me.SelectCommand = New SqlCeCommand(selectCommandText, selectConnection)
-        End Sub
-
-        Public Sub New(ByVal selectCommandText As String, ByVal selectConnectionString As String)
-            Me.New(selectCommandText, New SqlCeConnection(selectConnectionString))
-        End Sub
-
         Public Shadows Property SelectCommand As SqlCeCommand
             Get
                 Return CType(MyBase.SelectCommand, SqlCeCommand)
@@ -621,14 +656,6 @@ Namespace System.Data.SqlServerCe
                 MyBase.DeleteCommand = value
             End Set
         End Property
-    End Class
-
-    Public Class SqlCeException
-        Inherits DbException
-
-        Public Sub New(ByVal message As String, ByVal inner As Exception)
-            MyBase.New(message, inner)
-        End Sub
     End Class
 
 End Namespace
