@@ -107,8 +107,7 @@ Partial Public Class frm_Wd_Log
         Controllo_Multilog()
         Show_Data()
         Aggiorna_Situa()
-        Data_Time_Utc()
-        sts_Time.Text = X_Dat_Utc & " " & X_Time_Utc
+        tim_Clok_Tick(sender, e)
         btn_Clear_Click(sender, e)
     End Sub
 
