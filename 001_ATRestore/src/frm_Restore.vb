@@ -198,7 +198,7 @@ Public Class frm_Restore
 
     Private Sub btn_Find_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Find.Click
 
-        opd_Back.InitialDirectory = X_Ini(5)
+        opd_Back.InitialDirectory = X_Ini(6)
 
         opd_Back.Filter = "File  (.zip)|*.zip"
         opd_Back.FileName = ""

@@ -257,7 +257,7 @@ Public Class frm_Backup
         Using WD As New Ionic.Zip.ZipFile
             WD.AddFile(X_Path & "\Db_Gen.db.sdf")
             WD.AddFile(X_Path & "\Wd.db.sdf")
-            WD.AddFile(X_Path & "\Readme.txt")
+            WD.AddFile(X_Path & "\ReadMe.txt")
             WD.Comment = "File di Backup Creato il: " & X_Dat_Utc & " - " & X_Time_Utc
             WD.Save(X_Per_Backup & "\" & X_Name_Bak & ".zip")
         End Using

@@ -8,6 +8,8 @@
 ' SQL translations (statement text SQLite reads differently from SQL Server Compact):
 ' - "DELETE <table> ..." without FROM becomes "DELETE FROM <table> ...": sent by frm_Main (X_Sql_Azz),
 '   frm_Gestio_Log, frm_Import_Log, frm_Log_Modif, frm_Anag_Mod_Ins.
+' - A number written against the next word ("NUM_LOG = 5AND ..."), outside quoted text, gets a space
+'   ("5 AND"), as SQL Server Compact reads it: sent by frm_Log_Modif (sSQL(6), sSQL(8)).
 ' Everything else the program sends ([brackets], @name parameters, COUNT/MAX/DISTINCT, LIKE) is read
 ' alike by both.
 '
@@ -219,10 +221,21 @@ Namespace System.Data.SqlServerCe
         Private Shared ReadOnly DeleteNoFrom As New Text.RegularExpressions.Regex("^\s*DELETE\s+(?!FROM\b)",
             Text.RegularExpressions.RegexOptions.IgnoreCase)
 
+        Private Shared ReadOnly NumberThenWord As New Text.RegularExpressions.Regex("(?<=[\s=<>(,])(\d+)(?=[A-Za-z])")
+
+        ' The statement as SQLite reads it (the translations in the file's header).
+        Private Function Translate() As String
+            Dim parts() As String = DeleteNoFrom.Replace(CommandText, "DELETE FROM ", 1).Split("'"c)
+            For i As Integer = 0 To parts.Length - 1 Step 2
+                parts(i) = NumberThenWord.Replace(parts(i), "$1 ")
+            Next
+            Return String.Join("'", parts)
+        End Function
+
         ' Builds the SQLite command that does the work.
         Private Function Make() As SqliteCommand
             If _con Is Nothing Then Throw New InvalidOperationException("Connection property has not been initialized.")
-            Dim c As New SqliteCommand(DeleteNoFrom.Replace(CommandText, "DELETE FROM ", 1), _con.Inner)
+            Dim c As New SqliteCommand(Translate(), _con.Inner)
             If _tr IsNot Nothing Then c.Transaction = _tr.Inner
             For Each p As SqlCeParameter In _params
                 c.Parameters.Add(New SqliteParameter(p.ParameterName, If(p.Value, DBNull.Value)))
