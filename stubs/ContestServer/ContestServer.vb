@@ -50,7 +50,6 @@ Module ContestServer
         Dim X_Url_Path As String = Uri.UnescapeDataString(X_Req.Url.AbsolutePath)
         Dim X_File As String = Path.GetFullPath(Path.Combine(X_Root, X_Url_Path.TrimStart("/"c)))
         Dim X_Body() As Byte = Nothing
-        X_Resp.KeepAlive = False
 
         ' A path that leaves the folder is never served nor written.
         If X_File <> X_Root AndAlso Not X_File.StartsWith(X_Root.TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar) Then
