@@ -1912,6 +1912,9 @@ Public Class frm_Regist
 
         X_New = True
 
+        ' The chosen language is kept for the next starts, as the main window's language menu does.
+        frm_New_Opt.Salva_Lang()
+
         pan_Lang.Visible = False
 
         pan_Avv.Visible = True

@@ -511,7 +511,7 @@ ByVal X_Sc As String
                     X_Cod_Cond(1) = SQLReader("CONDIZ_01").ToString()
                     X_Cod_Cond(2) = SQLReader("CONDIZ_02").ToString()
                     X_Cod_Cond(3) = SQLReader("CONDIZ_03").ToString()
-                    X_Cod_Cond(4) = SQLReader("CONDIZ_03").ToString()
+                    X_Cod_Cond(4) = SQLReader("CONDIZ_04").ToString()
                     X_Cod_Cond(5) = SQLReader("CONDIZ_05").ToString()
                 End While
 

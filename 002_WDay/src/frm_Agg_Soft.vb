@@ -196,6 +196,8 @@ Public Class frm_Agg_Soft
         X_Name_Agg = "Setup_agg_Wd.dat"
         ' *** Carica le variabili per la lettura file temp. genereale download online.
         Leggo_File_Agg_Soft()
+        If X_error = True Then Exit Sub
+        X_Ver_New_Soft = X_Agg_Str(1)
         ' *** Estrare la versione attuale del software.
         Dim Versione_Attuale = CStr(My.Application.Info.Version.Major) + "." + CStr(My.Application.Info.Version.Minor) + "." + CStr(My.Application.Info.Version.MinorRevision) + "." + CStr(My.Application.Info.Version.Build)
         ' *** Controllo le due versioni.

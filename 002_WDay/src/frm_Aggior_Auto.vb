@@ -106,12 +106,10 @@ Public Class frm_Aggior_Auto
             '-----------------------------------------------------------------------------------
 
         Else                                                    ' Se non ci sono errori si procede altrimenti si esce
-            If X_Error = True Then
                 rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(131 + X_Lang_V)))    'File_err
                 tim_Rit.Enabled = True
                 btn_Conf.Enabled = False
                 Exit Sub
-            End If
         End If
     End Sub
 
@@ -345,6 +343,7 @@ Public Class frm_Aggior_Auto
             Dim sr As New IO.StreamReader(MyStream)
 
             X_Agg_Str(0) = sr.ReadLine
+            myResponse.Close()
         Catch ex As Exception
             rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(252 + X_Lang_V))) & Chr(13) & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(253 + X_Lang_V)))     'Requested file not found.  Errore.
             X_Error = True
@@ -363,6 +362,7 @@ Public Class frm_Aggior_Auto
             Dim sr As New IO.StreamReader(MyStream)
 
             X_Agg_Str(1) = sr.ReadLine
+            myResponse.Close()
         Catch ex As Exception
             rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(252 + X_Lang_V))) & Chr(13) & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(253 + X_Lang_V)))     'Requested file not found.  Errore.
             X_Error = True

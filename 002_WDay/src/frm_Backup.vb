@@ -310,7 +310,7 @@ Public Class frm_Backup
         X_Line(0) = "#Restore - " & My.Resources.ResourceManager.GetString("String" & Trim(Str(507 + X_Lang_V)))
         X_Line(1) = "@INI"
         X_Line(2) = "Nome File>" & X_Name_Bak & ".zip"
-        X_Line(3) = "Applicazione >" & Application.StartupPath & "\"
+        X_Line(3) = "Applicazione >" & Application.StartupPath & IO.Path.DirectorySeparatorChar
         X_Line(4) = "Processo >WDay.exe"
         X_Line(5) = "Percorso >" & X_Per_Backup & "\"
         X_Line(6) = "Lingua   >" & Trim(Str(X_Lang_V))

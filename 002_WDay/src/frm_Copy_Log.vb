@@ -45,7 +45,7 @@ Public Class frm_Copy_Log
     Private X_Log_Cart As String = "N"
     Private X_No_Dir As Boolean = False
     ''' <summary>
-    ''' Filled by Legge_Dir. Slots 0 call, 4 operator, 5 M_F, 12 suspension flag and 13 AWC flag are
+    ''' Filled by Legge_Dir. Slots 0 call, 4 operator, 5 M_F, 12 suspension flag and 13 WD flag are
     ''' read here.
     ''' </summary>
     Private X_Dat_D(23) As String
@@ -172,11 +172,11 @@ Public Class frm_Copy_Log
         lbl_Avvi.Text = My.Resources.ResourceManager.GetString("String" & Trim(Str(5)))
     End Sub
     ''' <summary>
-    ''' X_Rice_S is reset to the old call. The check below therefore always tests the source call
-    ''' with the paper flag now chosen, even after a Find for another call.
+    ''' X_Rice_S is reset to the call the copy goes to (lbl_Call_C), so the check below tests it with
+    ''' the paper flag now chosen.
     ''' </summary>
     Private Sub btn_Copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Copy.Click
-        X_Rice_S = X_Dat_Log_OLd(0)
+        X_Rice_S = lbl_Call_C.Text
         If chb_Cart.Checked = True Then
             X_Log_Cart = "C"
         Else
@@ -757,7 +757,7 @@ Public Class frm_Copy_Log
             X_Dat_D(9) = ((reader("REG_RES_SIG")).ToString()) 'Regione
             X_Dat_D(10) = ((reader("PROV_RES_SIG")).ToString()) 'Provincia
             X_Dat_D(12) = ((reader("ABIL_SOSPESA")).ToString())
-            X_Dat_D(13) = ((reader("ABIL_AWC")).ToString())
+            X_Dat_D(13) = ((reader("ABIL_WD")).ToString())
             X_Dat_D(16) = ((reader("COUNTRY_RES")).ToString()) 'COUNTRY
             X_Dat_D(17) = ((reader("COUNTRY_RTX_WD")).ToString()) 'Sigla Nazione RTX WD
             X_Dat_D(18) = ((reader("E_MAIL_1")).ToString())
@@ -770,7 +770,7 @@ Public Class frm_Copy_Log
         End While
     End Sub
     ''' <summary>
-    ''' A suspended call reports 1 even when ABIL_AWC is also "N". X_Err_Num is cleared only by the
+    ''' A suspended call reports 1 even when ABIL_WD is also "N". X_Err_Num is cleared only by the
     ''' caller.
     ''' </summary>
     Private Sub Control_Abil()
@@ -860,7 +860,23 @@ Public Class frm_Copy_Log
                 ' The new LOG_NUM is one above the highest number of year X_Anno_Use.
                 X_Log_Num = X_Log_Num + 1
             Case 2
-
+                ' As case 1, then the station found by btn_Find_Click (X_Dat_D) takes the old one's place.
+                Assegna_Dati_New_Log(1)
+                X_Dat_Log_New(0) = X_Dat_D(0)
+                X_Dat_Log_New(1) = X_Dat_D(4)
+                X_Dat_Log_New(15) = X_Dat_D(6)
+                X_Dat_Log_New(16) = X_Dat_D(22)
+                X_Dat_Log_New(17) = X_Dat_D(9)
+                X_Dat_Log_New(18) = X_Dat_D(15)
+                X_Dat_Log_New(19) = X_Dat_D(16)
+                X_Dat_Log_New(20) = X_Dat_D(17)
+                X_Dat_Log_New(21) = X_Dat_D(2)
+                X_Dat_Log_New(22) = X_Dat_D(2)
+                X_Dat_Log_New(24) = X_Dat_D(5)
+                X_Dat_Log_New(27) = X_Dat_D(2)
+                X_Dat_Log_New(28) = X_Dat_D(1)
+                X_Dat_Log_New(29) = X_Dat_D(3)
+                X_Dat_Log_New(31) = X_Log_Tipo
         End Select
     End Sub
     Private Sub Scrive_Elenco_Log()
@@ -876,8 +892,26 @@ Public Class frm_Copy_Log
         If con_W.State = ConnectionState.Closed Then con_W.Open()
         cmd.ExecuteNonQuery()
     End Sub
+    ''' <summary>
+    ''' Copies the QSOs of the source log (lbl_Id_C) into the new one, under its call, operator,
+    ''' gender and number.
+    ''' </summary>
     Private Sub Scrive_Dati_Log()
-
+        Dim X_Col As String = "PROG_INV,PROG_RIC,CALL_COL,NOME_OPER,GEN_OPE,COUNTRY_COL,DATA_COL,TIME_COL,COL_ANN,DATA_ANN," & _
+            "ANNO_LOG,PROV_USER_SIG,DAT_TIM,DAT_MOD,COD_MOD,POINT_COL,NU_MOD,COLL_FT,PREFIX_COL,CLUB_COL,UNIT_COL,LOG_IMP_NUM," & _
+            "STROKE,PREFIX_STROKE,QSO_RST,QSO_MODE,QSO_BAND,CQ_ZONE,AT_CONT,CONT_DESC,AT_NOAT,ITU_ZON"
+        cmd = New SqlCeCommand("INSERT INTO LOG_WD (" & X_Col & ",CALL_USER,NAME_USER,GEN_USE,NUM_LOG) SELECT " & X_Col & _
+            ",@CALL,@OPER,@GEN,@NUM FROM LOG_WD WHERE CALL_USER = @OLD AND ANNO_LOG = @ANNO " & _
+            "AND NUM_LOG IN (SELECT LOG_NUM FROM ELENCO_LOG WHERE ID_LOG = @ID)", con_W)
+        cmd.Parameters.AddWithValue("@CALL", X_Dat_Log_New(0))
+        cmd.Parameters.AddWithValue("@OPER", X_Dat_Log_New(1))
+        cmd.Parameters.AddWithValue("@GEN", X_Dat_Log_New(24))
+        cmd.Parameters.AddWithValue("@NUM", X_Log_Num)
+        cmd.Parameters.AddWithValue("@OLD", X_Dat_Log_OLd(0))
+        cmd.Parameters.AddWithValue("@ANNO", CInt(X_Dat_Log_OLd(2)))
+        cmd.Parameters.AddWithValue("@ID", CInt(lbl_Id_C.Text))
+        If con_W.State = ConnectionState.Closed Then con_W.Open()
+        cmd.ExecuteNonQuery()
     End Sub
     Private Sub Nome_Log()
         If lbl_Gen.Text = "F" Then X_Log_Tipo = "LADY" Else X_Log_Tipo = "HUNTER"

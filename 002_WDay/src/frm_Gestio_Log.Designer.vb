@@ -35,6 +35,7 @@ Partial Class frm_Gestio_Log
         Me.btn_Clear = New System.Windows.Forms.Button()
         Me.btn_empty = New System.Windows.Forms.Button()
         Me.btn_Mod = New System.Windows.Forms.Button()
+        Me.btn_Copy = New System.Windows.Forms.Button()
         Me.lbl_Cart = New System.Windows.Forms.Label()
         Me.lbl_01 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -211,6 +212,17 @@ Partial Class frm_Gestio_Log
         Me.btn_empty.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.btn_empty.UseVisualStyleBackColor = False
         Me.btn_empty.Visible = False
+        '
+        'btn_Copy
+        '
+        Me.btn_Copy.BackColor = System.Drawing.Color.White
+        Me.btn_Copy.Font = New System.Drawing.Font("Arial Narrow", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_Copy.Location = New System.Drawing.Point(296, 265)
+        Me.btn_Copy.Name = "btn_Copy"
+        Me.btn_Copy.Size = New System.Drawing.Size(54, 54)
+        Me.btn_Copy.Text = "Copy"
+        Me.btn_Copy.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btn_Copy.UseVisualStyleBackColor = False
         '
         'btn_Mod
         '
@@ -483,6 +495,7 @@ Partial Class frm_Gestio_Log
         Me.Controls.Add(Me.btn_empty)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.btn_Mod)
+        Me.Controls.Add(Me.btn_Copy)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
@@ -508,6 +521,7 @@ Partial Class frm_Gestio_Log
     Friend WithEvents btn_Clear As System.Windows.Forms.Button
     Friend WithEvents btn_empty As System.Windows.Forms.Button
     Friend WithEvents btn_Mod As System.Windows.Forms.Button
+    Friend WithEvents btn_Copy As System.Windows.Forms.Button
     Friend WithEvents lbl_Cart As System.Windows.Forms.Label
     Friend WithEvents lbl_01 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -231,6 +231,7 @@ Public Class frm_Gestio_Log
         '----------------------------------------------  Assegna i testi
         lbl_Titol.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(162 + X_Lang_V)))
         btn_Mod.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(214 + X_Lang_V)))
+        btn_Copy.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(561 + X_Lang_V)))
         '-------------------------------------------------------------------
         'Aggiorna la barra stato
         '--stato verde
@@ -795,7 +796,7 @@ Public Class frm_Gestio_Log
         '-----------------------------------------------------------
     End Sub
 
-    Private Sub btn_Copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Copy.Click
         If dgv_Log.RowCount < 1 Then
             Exit Sub
         End If

@@ -99,6 +99,26 @@ Public Class frm_Log_Gest
         Me.Close()
     End Sub
     Private Sub btn_Sav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Sav.Click
+        ' Delete removes the cancelled log with its QSOs and file; Recover makes it valid again and,
+        ' through queries 1 and 2, the log in use.
+        Dim X_Sql As New List(Of String)
+        If X_Conf_Del Then
+            X_Sql.Add("DELETE LOG_WD WHERE EXISTS (SELECT ID_LOG FROM ELENCO_LOG WHERE ID_LOG = @ID AND CALL_LOG = LOG_WD.CALL_USER AND YEAR_LOG = LOG_WD.ANNO_LOG AND LOG_NUM = LOG_WD.NUM_LOG)")
+            X_Sql.Add("DELETE ELENCO_LOG WHERE ID_LOG = @ID")
+        ElseIf X_Conf_Un_Ann Then
+            X_Sql.Add("UPDATE ELENCO_LOG SET LOG_ANNUL = 'N' WHERE ID_LOG = @ID")
+            Crea_sSQL(1) : X_Sql.Add(sSQL(1))
+            Crea_sSQL(2) : X_Sql.Add(sSQL(2))
+        End If
+        For Each X_S As String In X_Sql
+            cmd = New SqlServerCe.SqlCeCommand(X_S, con_W)
+            If X_S.Contains("@ID") Then cmd.Parameters.AddWithValue("@ID", CInt(lbl_Id_Log.Text))
+            If con_W.State = ConnectionState.Closed Then con_W.Open()
+            cmd.ExecuteNonQuery()
+        Next
+        con_W.Close()
+        If X_Conf_Del Then Elimina_File()
+        If X_Sql.Count > 0 Then X_Backup = True : frm_Main.Legge_Log_Uso()
         ' Goes through the Exit handler so X_Esci is set and the close is not cancelled.
         btn_Uscit_Click(sender, e)
     End Sub

@@ -284,7 +284,7 @@ Public Class frm_Log_Modif
             btn_Sav.Enabled = True
         ElseIf X_Mod_Log Then
 
-            ' In this class X_Mod_Log is set only by btn_Cont_Click. The statement writes name,
+            ' X_Mod_Log is set by btn_Cont_Click and the two check boxes. The statement writes name,
             ' paper flag, send counter and CHL as they stand in the labels.
             Crea_sSQL(12)
             cmd = New SqlCeCommand(sSQL(12), con_W)
@@ -305,7 +305,6 @@ Public Class frm_Log_Modif
     Private Sub btn_Cont_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Cont.Click
         btn_Cont.Enabled = False
         lbl_Send_V.Text = "0"
-        X_Mod_Log = True
     End Sub
 
 
@@ -577,7 +576,7 @@ Public Class frm_Log_Modif
         End If
     End Sub
 
-    Dim X_Del_log As Boolean
+    Dim X_Delete As Boolean
     ''' <summary>
     ''' The three action buttons set only one of X_Delete, X_Ann_Log and X_Vuota_Log at a time.
     ''' </summary>

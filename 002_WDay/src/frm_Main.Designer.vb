@@ -590,7 +590,7 @@ Partial Class frm_Main
         Me.MainMenuStrip = Me.mst_1
         Me.MaximizeBox = False
         Me.Name = "frm_Main"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Womans Day"
         Me.Tst.ResumeLayout(False)
         Me.Tst.PerformLayout()

@@ -1251,7 +1251,7 @@ Public Class frm_Modif_Log
     Private Sub btn_Sav_M_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Sav_M.Click
         frm_Wd_Log.lbl_Avvi.Visible = False
         ' Cancel mode, armed by btn_Del_M_Click. Closing the form does not leave this handler, so
-        ' execution continues past End If.
+        ' it exits after the close: the emptied controls must not be saved over the cancelled row.
         If X_Annul Then
             Crea_sSQL(2)
             cmd = New SqlCeCommand(sSQL(2), con_W)
@@ -1268,6 +1268,7 @@ Public Class frm_Modif_Log
             frm_Situa_Coun.Show_Data()
             frm_Situa_Coun.Show_Data_Q()
             Call btn_Exi_M_Click(sender, e)
+            Exit Sub
         End If
         ' With no changed slot nothing is written and the form stays open.
         Controllo_Modifiche()

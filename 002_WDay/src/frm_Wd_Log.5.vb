@@ -460,12 +460,6 @@ Partial Public Class frm_Wd_Log
         X_Back_Man = False
     End Sub
 
-    ''' <summary>
-    ''' Hidden item; like "Help Online" in frm_Main it does nothing.
-    ''' </summary>
-    Private Sub tsm_Guida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsm_Guida.Click
-    End Sub
-
     Private Sub GuidaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuidaToolStripMenuItem.Click
         If X_Lang_V = 0 Then
             Apre_CHM("Introduzione.htm", Me)
@@ -647,11 +641,6 @@ Partial Public Class frm_Wd_Log
         End If
     End Sub
 
-    Private Sub txt_Unit_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Unit.TextChanged
-        txt_Unit.SelectionLength = 0
-        txt_Unit.SelectionStart = txt_Unit.TextLength
-    End Sub
-
     Private Sub txt_Prog_R_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_Prog_R.KeyDown
         FuncKeysModule(e.KeyCode)
     End Sub
@@ -693,21 +682,12 @@ Partial Public Class frm_Wd_Log
         e.KeyChar = Chr(0)
     End Sub
 
-    Private Sub cmb_Mode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_Mode.SelectedIndexChanged
-    End Sub
-
     Private Sub cmb_R_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_R.KeyPress
         e.KeyChar = Chr(0)
     End Sub
 
-    Private Sub cmb_R_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_R.SelectedIndexChanged
-    End Sub
-
     Private Sub cmb_S_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_S.KeyPress
         e.KeyChar = Chr(0)
-    End Sub
-
-    Private Sub cmb_S_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_S.SelectedIndexChanged
     End Sub
 
 #End Region

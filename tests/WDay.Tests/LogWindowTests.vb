@@ -1,0 +1,126 @@
+' The logging window (frm_Wd_Log) on fresh databases, driven through its own handlers: a QSO typed and saved,
+' the checks of find and save, the change and the cancellation through frm_Modif_Log, the deletion of the last QSO.
+Imports System.Reflection
+
+Public Class LogWindowTests
+    Implements IDisposable
+
+    Private Shared ReadOnly F As WDay.My.MyProject.MyForms = WDay.My.MyProject.Forms
+    Private ReadOnly W As frm_Wd_Log
+
+    Public Sub New()
+        TestDb.Fresh()
+        ' Default instances connect where the data was when they were made.
+        F.frm_Wd_Log = Nothing : F.frm_Modif_Log = Nothing : F.frm_Situa_Point = Nothing
+        F.frm_Situa_Coun = Nothing : F.frm_Situa_Qso = Nothing
+        ' The log in use, as frm_Main.Legge_Log_Uso leaves it: ELENCO_LOG row 2 of 1AT100, next QSO 1.
+        TestDb.Scalar("Wd.db", "INSERT INTO ELENCO_LOG (LOG_NUM,CALL_LOG,YEAR_LOG,TIPO_CONTEST,PROG_LOG,LOG_USE) VALUES (1,'1AT100',2026,3,1,'Y')")
+        TestDb.Scalar("Db_Gen.db", "INSERT INTO DIR_GEN (CALL,OPER,M_F,AT_NOAT,CQ_ZONE,ITU_ZON,ABIL_WD,ABIL_SOSPESA) VALUES " &
+            "('1AT200','ANNA','F','A','15','28','Y','N'), ('3AT5','HANS','M','A','14','28','Y','Y')")
+        X_Lang_V = 0 : X_Call_Use = "1AT100" : X_Name_Use = "MARIO" : X_Anno_Use = 2026 : X_N_Log_Use = 1 : X_Id_Log_Use = 2
+        X_Log_Prog = 1 : X_Gen_Use = "HUN" : X_Impos(0) = 400 : X_Multilog = False : X_Log_abb_Key = "N" : X_Fuori_Term = "N"
+        X_Pref_Clu = "" : X_Pref_Mod = "USB" : X_Pref_R = "5" : X_Pref_S = "9" : X_Situa_open = False
+        X_Date_Contest(1) = "20260308" : X_Date_Contest(2) = "20260308"
+        W = F.frm_Wd_Log
+        W.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run(W, "btn_Uscit_Click", Nothing, EventArgs.Empty)
+        ' The close restarts frm_Main's clock, made for it here.
+        F.frm_Main = Nothing
+    End Sub
+
+    Private Shared Sub Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args As Object())
+        o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, args)
+    End Sub
+
+    Private Shared Function S(ByVal n As Integer) As String
+        Return WDay.My.Resources.Resources.ResourceManager.GetString("String" & n)
+    End Function
+
+    ' Prefix, club and unit typed, then Find (Enter in the unit box).
+    Private Sub Find(ByVal pre As String, ByVal club As String, ByVal unit As String)
+        Run(W, "btn_Clear_Click", Nothing, EventArgs.Empty)
+        W.txt_Pre_N.Text = pre : W.txt_Club.Text = club : W.txt_Unit.Text = unit
+        W.btn_Find_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    Private Sub Log_1AT200()
+        Find("1", "AT", "200")
+        W.txt_Prog_R.Text = "5" : W.cmb_Mode.Text = "LSB" : W.cmb_R.Text = "4" : W.cmb_S.Text = "8"
+        Run(W, "btn_Sav_Click", Nothing, EventArgs.Empty)
+    End Sub
+
+    ' A click on the grid row, which hands the QSO to frm_Modif_Log and shows Change and Delete.
+    Private Sub Pick_Row(ByVal r As Integer)
+        W.dgv_Log.CurrentCell = W.dgv_Log(0, r)
+        Run(W, "dgv_Log_CellClick", W.dgv_Log, New DataGridViewCellEventArgs(0, r))
+    End Sub
+
+    <Fact>
+    Public Sub A_QSO_typed_and_saved_lands_in_LOG_WD_the_grid_and_the_score()
+        Log_1AT200()
+        Assert.Equal("1|5|1AT200|ANNA|F|ITALY|4-8|LSB|1|AT|200|N|1", TestDb.Scalar("Wd.db", "SELECT PROG_INV||'|'||PROG_RIC||'|'||" &
+            "CALL_COL||'|'||NOME_OPER||'|'||GEN_OPE||'|'||COUNTRY_COL||'|'||QSO_RST||'|'||QSO_MODE||'|'||PREFIX_COL||'|'||CLUB_COL||'|'||" &
+            "UNIT_COL||'|'||COL_ANN||'|'||(DATA_COL<>'') FROM LOG_WD"))
+        Assert.Equal(2L, TestDb.Scalar("Wd.db", "SELECT PROG_LOG FROM ELENCO_LOG WHERE ID_LOG = 2"))
+        Assert.Equal(1, W.dgv_Log.RowCount)
+        Assert.Equal("2", W.lbl_Prog_I.Text)
+        Assert.Equal("7", W.tst_Score.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Find_and_save_refuse_what_their_checks_catch()
+        Find("1", "AT", "")
+        Assert.False(W.btn_Sav.Enabled)
+        Assert.False(W.lbl_Call_M.Visible)
+        Find("999", "AT", "5")
+        Assert.Equal(S(18), W.lbl_Avvi.Text)
+        Assert.False(W.btn_Sav.Enabled)
+        Find("1", "AT", "999")
+        Assert.Equal(S(192), W.lbl_Avvi.Text)
+        Assert.True(W.btn_Inserim.Visible)
+        Assert.False(W.btn_Sav.Enabled)
+        Find("3", "AT", "5")
+        Assert.Equal(S(586), W.lbl_Avvi.Text)
+        Assert.False(W.btn_Sav.Enabled)
+        Find("1", "AT", "200")
+        Run(W, "btn_Sav_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(S(104), W.lbl_Avvi.Text)
+        Assert.Equal(0L, TestDb.Scalar("Wd.db", "SELECT COUNT(*) FROM LOG_WD"))
+        Log_1AT200()
+        Find("1", "AT", "200")
+        Assert.StartsWith(S(245) & " 1-5", W.lbl_Avvi.Text)
+        Assert.False(W.btn_Sav.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Change_and_cancellation_through_frm_Modif_Log_reach_LOG_WD()
+        Log_1AT200()
+        Pick_Row(0)
+        Assert.True(W.btn_Mod.Visible)
+        F.frm_Modif_Log.Show()
+        F.frm_Modif_Log.txt_Prog_Rm.Text = "7"
+        Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("7|PRG", TestDb.Scalar("Wd.db", "SELECT PROG_RIC||'|'||SUBSTR(COD_MOD,1,3) FROM LOG_WD"))
+        Pick_Row(0)
+        F.frm_Modif_Log.Show()
+        Run(F.frm_Modif_Log, "btn_Del_M_Click", Nothing, EventArgs.Empty)
+        Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
+        ' Cancelled, with its data kept.
+        Assert.Equal("ANU|Y|1|15|28", TestDb.Scalar("Wd.db", "SELECT COD_MOD||'|'||COL_ANN||'|'||(DATA_COL<>'')||'|'||CQ_ZONE||'|'||ITU_ZON FROM LOG_WD"))
+    End Sub
+
+    <Fact>
+    Public Sub Delete_removes_the_last_QSO_and_gives_back_its_number()
+        Log_1AT200()
+        Pick_Row(0)
+        Assert.True(W.btn_Del.Visible)
+        Run(W, "btn_Del_Click", Nothing, EventArgs.Empty)
+        Run(W, "btn_Sav_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(0L, TestDb.Scalar("Wd.db", "SELECT COUNT(*) FROM LOG_WD"))
+        Assert.Equal(1L, TestDb.Scalar("Wd.db", "SELECT PROG_LOG FROM ELENCO_LOG WHERE ID_LOG = 2"))
+        Assert.Equal("1", W.lbl_Prog_I.Text)
+    End Sub
+End Class

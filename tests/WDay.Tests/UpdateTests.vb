@@ -1,0 +1,128 @@
+' Data and software updates read from the contest server stand-in (stubs/ContestServer), which serves a
+' temp copy of tests/data/server on a free port, through the update forms' own code.
+Imports System.Reflection
+
+Public Class UpdateTests
+    Private Shared Function Free_Port() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Free_Port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+    End Function
+
+    ' Starts the stand-in and points the addresses the forms read (frm_Main.Carica_Web) at it.
+    Private Shared Function Start_Server(ByVal port As Integer) As Process
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "wday-srv-" & Guid.NewGuid().ToString("N"))
+        FileIO.FileSystem.CopyDirectory(IO.Path.Combine(RepoDir, "tests", "data", "server"), dir)
+        Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ContestServer.exe")
+        Start_Server = Process.Start(New ProcessStartInfo(exe, """" & dir & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        For i As Integer = 1 To 100
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
+                End Using
+                Exit For
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Set_Addresses(port)
+    End Function
+
+    Private Shared Sub Set_Addresses(ByVal port As Integer)
+        Dim upd As String = "http://127.0.0.1:" & port & "/upd/"
+        X_Web_Addr(14) = upd : X_Web_Addr(17) = upd : X_Web_Addr(21) = upd : X_Web_Addr(22) = upd
+        X_Web_Addr(23) = "Agg_DbG.dat" : X_Web_Addr(24) = "Agg_DbL.dat"
+    End Sub
+
+    Private Shared Sub Click(ByVal f As Form, ByVal handler As String)
+        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Db(ByVal sql As String) As String
+        Return CStr(TestDb.Scalar("Db_Gen.db", sql))
+    End Function
+
+    ' Both status files, then both update files: four requests to one host, so each response must be closed.
+    <Fact>
+    Public Sub Automatic_update_applies_the_served_files_and_moves_AGG_STATUS_on()
+        TestDb.Fresh()
+        Dim p As Process = Start_Server(Free_Port())
+        Try
+            X_Internet = True
+            Using f As New frm_Aggior_Auto
+                f.Controllo_Aggiorn()
+                Assert.True(X_Agg_Disp_D And X_Agg_Disp_L)
+                Click(f, "btn_Conf_Click")
+            End Using
+        Finally
+            p.Kill()
+        End Try
+        Assert.Equal("1|Agg_DbG_1_2026.dat|1|Agg_DbL_1_2026.dat", Db("SELECT group_concat((AGG_NUM_D + AGG_NUM_L) || '|' || FILE_AGG, '|') FROM AGG_STATUS"))
+        Assert.Equal("AUSTRIA", Db("SELECT COUNTRY_NAME FROM COUNTRY WHERE PREFIX = 70"))
+        Assert.Equal("10", Db("SELECT PU_WD_NEW_COUNTRY FROM GEST_PUNTI"))
+    End Sub
+
+    <Fact>
+    Public Sub Manual_update_downloads_the_typed_file_and_applies_it()
+        X_Per_Dow = TestDb.Fresh()
+        Dim p As Process = Start_Server(Free_Port())
+        Try
+            X_Internet = True
+            Using f As New frm_Agg_Man
+                f.txt_01.Text = "Agg_Man_Dbg_2026.dat"
+                Click(f, "btn_Down_Click")
+                Click(f, "btn_Eseg_Click")
+            End Using
+        Finally
+            p.Kill()
+        End Try
+        Assert.Equal("1|Agg_DbG_1_2026.dat", Db("SELECT AGG_NUM_D || '|' || FILE_AGG FROM AGG_STATUS WHERE TIPO_AGG = 'D'"))
+        Assert.Equal("AUSTRIA", Db("SELECT COUNTRY_NAME FROM COUNTRY WHERE PREFIX = 70"))
+    End Sub
+
+    ' Offline (X_Internet False, as Internet_Test leaves it) or online with no server answering.
+    <Fact>
+    Public Sub Offline_or_without_the_server_the_database_stays_as_it_was()
+        X_Per_Dow = TestDb.Fresh()
+        Set_Addresses(Free_Port())
+        X_Internet = False
+        Data_Time_Utc()
+        Using f As New frm_Agg_Man
+            f.Show()
+            Assert.False(f.btn_Down.Visible)
+            f.txt_01.Text = "Agg_Man_Dbg_2026.dat"
+            Click(f, "btn_Down_Click")
+            Click(f, "btn_Eseg_Click")
+        End Using
+        X_Internet = True
+        X_Agg_Disp_D = False : X_Agg_Disp_L = False
+        Using f As New frm_Aggior_Auto
+            f.Controllo_Aggiorn()
+            Assert.False(X_Agg_Disp_D Or X_Agg_Disp_L)
+            Click(f, "btn_Conf_Click")
+        End Using
+        Assert.Equal("0|0", Db("SELECT group_concat((AGG_NUM_D + AGG_NUM_L) || FILE_AGG, '|') FROM AGG_STATUS"))
+        Assert.Equal("0", Db("SELECT COUNT(*) FROM COUNTRY WHERE PREFIX = 70"))
+    End Sub
+
+    ' With no server the check ends quietly (as at the program's start, nothing read yet); then it reads the served version.
+    <Fact>
+    Public Sub Software_check_reads_the_served_version()
+        TestDb.Fresh()
+        Dim port As Integer = Free_Port()
+        Set_Addresses(port)
+        Array.Clear(X_Agg_Str, 0, X_Agg_Str.Length)
+        X_Ver_New_Soft = ""
+        Using f As New frm_Agg_Soft
+            f.Controllo_Soft_Vers()
+            Assert.Equal("", X_Ver_New_Soft)
+            Dim p As Process = Start_Server(port)
+            Try
+                f.Controllo_Soft_Vers()
+            Finally
+                p.Kill()
+            End Try
+        End Using
+        Assert.Equal("1.1.0.0", X_Ver_New_Soft)
+    End Sub
+End Class
