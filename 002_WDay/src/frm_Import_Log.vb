@@ -194,26 +194,33 @@ Public Class frm_Import_Log
             lbl_Imp.Text = X_Path_Imp
             lbl_Nome_Log.Text = X_Filec
             '
-            Legge_Int_Log_Imp()
-            '
-            pgb_Stato.Maximum = X_N
-            pgb_Stato.Visible = True
-            Dim i, j, k As Integer
-            Dim X_pos1 As Integer
-            For i = 2 To X_N - 1
-                X_pos1 = InStr(1, X_Line(i), ":", CompareMethod.Text)
-                k = Trim(Len(X_Line(i))) - X_pos1
-                X_Line(i) = X_Line(i).Substring(X_pos1, k)
-                pgb_Stato.Value = i
-                System.Windows.Forms.Application.DoEvents()
-            Next
-            '
-            j = X_Line(7) - 1
-            lbl_Num_Rec.Text = Trim(Str(j))
-            '
-            X_Err_Num = 0
-            X_error = False
-            Legge_Elen_Log()
+            Try
+                Legge_Int_Log_Imp()
+                '
+                pgb_Stato.Maximum = X_N
+                pgb_Stato.Visible = True
+                Dim i, j, k As Integer
+                Dim X_pos1 As Integer
+                For i = 2 To X_N - 1
+                    X_pos1 = InStr(1, X_Line(i), ":", CompareMethod.Text)
+                    k = Trim(Len(X_Line(i))) - X_pos1
+                    X_Line(i) = X_Line(i).Substring(X_pos1, k)
+                    pgb_Stato.Value = i
+                    System.Windows.Forms.Application.DoEvents()
+                Next
+                '
+                j = X_Line(7) - 1
+                lbl_Num_Rec.Text = Trim(Str(j))
+                '
+                X_Err_Num = 0
+                X_error = False
+                Legge_Elen_Log()
+            Catch ex As Exception
+                ' A file that is not a log has no header to read: it is refused with the import's message.
+                MsgBox("Errore Importazione " & ex.Message)
+                btn_Find.Enabled = True
+                Exit Sub
+            End Try
             '
             If X_error = True Then
                 'gia importato
@@ -412,7 +419,7 @@ Public Class frm_Import_Log
                 sSQL(4) = sSQL(4) & CInt(X_Line(6)) & ","
                 sSQL(4) = sSQL(4) & CInt(X_Line(7)) & ","
                 sSQL(4) = sSQL(4) + "'" & Sql_Str(X_Line(8)) & "',"
-                sSQL(4) = sSQL(4) + "'" & Sql_Str(X_Line(8)) & "',"
+                sSQL(4) = sSQL(4) + "'" & Sql_Str(X_Line(9)) & "',"
                 sSQL(4) = sSQL(4) + "'" & Sql_Str(X_Line(10)) & "',"
                 sSQL(4) = sSQL(4) + "'" & Sql_Str(X_Line(11)) & "',"
                 sSQL(4) = sSQL(4) & CInt(X_Line(12)) & ","

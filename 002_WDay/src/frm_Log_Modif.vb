@@ -305,6 +305,7 @@ Public Class frm_Log_Modif
     Private Sub btn_Cont_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Cont.Click
         btn_Cont.Enabled = False
         lbl_Send_V.Text = "0"
+        X_Mod_Log = True
     End Sub
 
 
@@ -565,6 +566,7 @@ Public Class frm_Log_Modif
     ''' </summary>
     Private Sub chb_Cart_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chb_Cart.CheckedChanged
         Dim X_Campo As String = lbl_N_Log.Text
+        X_Mod_Log = True
         If chb_Cart.Checked Then
             If lbl_Cart_M.Text = "N" Then
                 lbl_Cart_M.Text = "C"
@@ -586,6 +588,7 @@ Public Class frm_Log_Modif
 
 
     Private Sub chb_Check_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chb_Check.CheckedChanged
+        X_Mod_Log = True
         If chb_Check.Checked Then
             lbl_Chl.Text = "Y"
         Else

@@ -417,6 +417,10 @@ Public Class frm_Modif_Country
         Conta_AT()
 
         Crea_sSQL(1)
+        cmd = New SqlCeCommand(sSQL(1), con_D)
+        If con_D.State = ConnectionState.Closed Then con_D.Open()
+        cmd.ExecuteNonQuery()
+        con_D.Close()
 
     End Sub
 
@@ -538,11 +542,11 @@ Public Class frm_Modif_Country
                 sSQL(1) &= "AT_NUM = " & CInt(lbl_AT_n.Text) & ","
                 sSQL(1) &= "PREF_DEL = '" & Sql_Txt(lbl_Dele.Text) & "',"
                 sSQL(1) &= "CONT_AT = '" & Sql_Txt(cmb_Cont_S.Text) & "',"
-                sSQL(1) &= "DESC_CONT = '" & Sql_Txt(lbl_Continent.Text) & "',"
+                sSQL(1) &= "DESC_CON = '" & Sql_Txt(lbl_Continent.Text) & "',"
                 sSQL(1) &= "ZONE_CQ = '" & Sql_Txt(lbl_Zone.Text) & "',"
-                sSQL(1) &= "OM_PEFIX = '" & Sql_Txt(Trim(txt_OM_Pref.Text)) & "',"
+                sSQL(1) &= "OM_PREFIX = '" & Sql_Txt(Trim(txt_OM_Pref.Text)) & "',"
                 sSQL(1) &= "CQ_ZON_DEF = '" & Sql_Txt(lbl_Zon_Def.Text) & "',"
-                sSQL(1) &= "ITU_ZON = '" & Sql_Txt(lbl_Itu.Text) & "',"
+                sSQL(1) &= "ITU_ZONE = '" & Sql_Txt(lbl_Itu.Text) & "',"
                 sSQL(1) &= "ITU_DEF = '" & Sql_Txt(lbl_Itu_Def.Text) & "' "
 
                 sSQL(1) &= "WHERE PREFIX = " & CInt(lbl_Prefix_M.Text)

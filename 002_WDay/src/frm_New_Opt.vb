@@ -465,7 +465,7 @@ Public Class frm_New_Opt
 
         ' The gradient preview follows the colour setting, so reverting restores it and repaints.
         If X_Update_S(1) = "Y" Then X_Gradient = True _
-        Else : X_Gradient = False
+        Else X_Gradient = False
 
         Me.Refresh()
 
@@ -633,7 +633,7 @@ Public Class frm_New_Opt
         X_Update_S(1) = Trim(cmb_Color.Text)
 
         If X_Update_S(1) = "Y" Then X_Gradient = True _
-        Else : X_Gradient = False
+        Else X_Gradient = False
         Me.Refresh()
 
     End Sub
@@ -1006,11 +1006,11 @@ Public Class frm_New_Opt
 
         cmb_Color.Text = X_Old_S(1)
         If X_Old_S(1) = "Y" Then X_Gradient = True _
-        Else : X_Gradient = False
+        Else X_Gradient = False
 
         cmb_Scor.Text = X_Old_S(2)
         If X_Old_S(2) = "Y" Then X_Scorc = True _
-        Else : X_Scorc = False
+        Else X_Scorc = False
 
         cmb_Mult.Text = X_Old_S(3)
         If X_Old_S(3) = "Y" Then
@@ -1032,7 +1032,7 @@ Public Class frm_New_Opt
 
         cmb_S_Sp.Text = X_Old_S(4)
         If X_Old_S(4) = "Y" Then X_Staz_Sp = True _
-        Else : X_Staz_Sp = False
+        Else X_Staz_Sp = False
 
         txt_Back.Text = X_Old_S(5)
         txt_Export.Text = X_Old_S(6)

@@ -306,7 +306,7 @@ Partial Public Class frm_Partecip
             X_Rdb = 0
             X_Select = False
             Crea_sSQL(0)
-            Cerca_Nomin()
+            X_sSQL(0) = sSQL(0) : Show_Data()
         End If
     End Sub
 
@@ -615,8 +615,8 @@ Partial Public Class frm_Partecip
         lbl_Coun.Text = X_Row(5)
         lbl_Abil.Text = X_Row(6)
         lbl_Abil_Sos.Text = X_Row(7)
-        lbl_Onor.Text = X_Row(8)
-        lbl_Ie.Text = X_Row(9)
+        lbl_Onor.Text = X_Row(9)
+        lbl_Ie.Text = X_Row(8)
         ' The labels do not follow column order: column 12 goes to lbl_Con and column 10 to
         ' lbl_Zone.
         lbl_Con.Text = X_Row(12)

@@ -204,6 +204,7 @@ Public Class frm_Print
         Dim X_Pag_Nuo As Integer = 0
         Dim X_mul As Integer
         Dim X_Resto As Integer
+        X_error = False
         Crea_sSQL(1)
         cmd = New SqlServerCe.SqlCeCommand(sSQL(1), con_W)
 
@@ -774,7 +775,7 @@ Public Class frm_Print
         print_Dc.DefaultPageSettings.Landscape = True
         ' logoup.png must exist in the startup folder, because Image.FromFile throws if it is
         ' missing.
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\logoup.png"), 50, 35, 90, 80)
+        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "/logoup.png"), 50, 35, 90, 80)
         ' 480 / 2 + 32 = 272 is the centre x of the title lines.
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 480 / 2 + 32, 50, X_cent)
 
@@ -783,7 +784,7 @@ Public Class frm_Print
         Else
             e.Graphics.DrawString(X_String_Print(0) & " Hunter", Font2, Brushes.Red, 480 / 2 + 32, 75, X_cent)
         End If
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\logoup.png"), 1030, 35, 90, 80)
+        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "/logoup.png"), 1030, 35, 90, 80)
 
         ' X_Fine_Doc and the page and contact counters live on the form, so each call carries on
         ' where the previous page stopped. They return to the start only after the summary page
@@ -945,7 +946,7 @@ Public Class frm_Print
         X_Right.Alignment = StringAlignment.Far
 
         print_Dn.DefaultPageSettings.Landscape = False
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\logoup.png"), 50, 35, 90, 80)
+        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "/logoup.png"), 50, 35, 90, 80)
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 460 / 2 + 32, 50, X_Left)
 
         If X_Gen_Use = "F" Then
@@ -953,7 +954,7 @@ Public Class frm_Print
         Else
             e.Graphics.DrawString(X_String_Print(0) & " Hunter", Font2, Brushes.Red, 480 / 2 + 32, 80, X_Left)
         End If
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\logoup.png"), 675, 35, 90, 80)
+        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "/logoup.png"), 675, 35, 90, 80)
 
         If X_Fine_Doc = True Then
             e.Graphics.DrawRectangle(Pens.Blue, 62, 150, 700, 400)
@@ -1078,7 +1079,7 @@ Public Class frm_Print
         X_Right.Alignment = StringAlignment.Far
 
         print_Dn.DefaultPageSettings.Landscape = False
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\logoup.png"), 50, 35, 90, 80)
+        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "/logoup.png"), 50, 35, 90, 80)
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 480 / 2 + 32, 50, X_cent)
 
         If X_Gen_Use = "F" Then
@@ -1087,7 +1088,7 @@ Public Class frm_Print
             e.Graphics.DrawString(X_String_Print(0) & " Hunter", Font2, Brushes.Red, 480 / 2 + 32, 75, X_cent)
         End If
         ' This layout also needs AT_Logo.jpg in the startup folder.
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\AT_Logo.jpg"), 675, 35, 95, 85)
+        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "/AT_Logo.jpg"), 675, 35, 95, 85)
 
         If X_Fine_Doc = True Then
             e.Graphics.DrawRectangle(Pens.Blue, 62, 150, 700, 400)
