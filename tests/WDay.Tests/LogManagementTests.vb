@@ -4,6 +4,19 @@
 Imports System.Reflection
 
 Public Class LogManagementTests
+    Implements IDisposable
+
+    ' The forms' default instances keep the databases of the test that made them: each test starts
+    ' and ends without them.
+    Public Sub New()
+        Dispose()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim f As WDay.My.MyProject.MyForms = WDay.My.MyProject.Forms
+        f.frm_Main = Nothing : f.frm_Log_Modif = Nothing : f.frm_Log_Gest = Nothing : f.frm_Copy_Log = Nothing
+    End Sub
+
     Private Shared Sub Run(ByVal f As Object, ByVal name As String)
         Dim m As MethodInfo = f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
         m.Invoke(f, If(m.GetParameters().Length = 0, Nothing, {Nothing, Nothing}))

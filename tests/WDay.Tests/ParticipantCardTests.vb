@@ -3,6 +3,18 @@
 Imports System.Reflection
 
 Public Class ParticipantCardTests
+    Implements IDisposable
+
+    ' Send_Reg reads FTP_SITE through frm_Send_Ftp's default instance, which keeps the databases of
+    ' the test that made it: each test starts and ends without it.
+    Public Sub New()
+        Dispose()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        WDay.My.MyProject.Forms.frm_Send_Ftp = Nothing
+    End Sub
+
     Private Shared Sub Save(ByVal f As frm_Anag_Mod_Ins)
         f.GetType().GetMethod("btn_Salv_02_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, Nothing})
     End Sub
