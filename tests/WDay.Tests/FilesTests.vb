@@ -148,6 +148,7 @@ Public Class FilesTests
                                                      Return X_Ctx.Request.Url.AbsolutePath & " " & X_Body
                                                  End Function)
         F.frm_Send_Ftp.Show()
+        Assert.True(X_Internet, "Internet_Test needs www.contestnet.example pointed at this machine (hosts line)")
         F.frm_Send_Ftp.rtb_Comment.Text = "73 de IZ0ABC"
         F.frm_Send_Ftp.btn_Send.PerformClick()
         F.frm_Send_Ftp.btn_Uscit.PerformClick()
