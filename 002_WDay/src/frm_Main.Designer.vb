@@ -257,7 +257,6 @@ Partial Class frm_Main
         Me.CopiaLogToolStripMenuItem.Name = "CopiaLogToolStripMenuItem"
         Me.CopiaLogToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
         Me.CopiaLogToolStripMenuItem.Text = "Copia Log"
-        Me.CopiaLogToolStripMenuItem.Visible = False
         '
         'Utility_mst
         '
