@@ -212,19 +212,49 @@ Public Class frm_Modif_Country
 
     End Sub
 
+    ''' <summary>
+    ''' Save writes ZONE_CQ from lbl_Zone, a comma list such as 3,4,5: the picked zone goes at its end.
+    ''' </summary>
     Private Sub btn_Add_Zon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add_Zon.Click
+
+        If lbl_Zone.Text = "" Then
+
+            lbl_Zone.Text = cmb_Zon_Cer.Text
+
+        Else
+
+            lbl_Zone.Text &= "," & cmb_Zon_Cer.Text
+
+        End If
 
     End Sub
 
     Private Sub btn_Zon_Def_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Zon_Def.Click
 
+        lbl_Zon_Def.Text = cmb_Zon_Cer.Text
+
     End Sub
 
+    ''' <summary>
+    ''' As btn_Add_Zon, for ITU_ZONE from lbl_Itu.
+    ''' </summary>
     Private Sub btn_Itu_Ad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Itu_Ad.Click
+
+        If lbl_Itu.Text = "" Then
+
+            lbl_Itu.Text = cmb_Itu.Text
+
+        Else
+
+            lbl_Itu.Text &= "," & cmb_Itu.Text
+
+        End If
 
     End Sub
 
     Private Sub btn_Itu_D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Itu_D.Click
+
+        lbl_Itu_Def.Text = cmb_Itu.Text
 
     End Sub
 
@@ -251,6 +281,9 @@ Public Class frm_Modif_Country
 
         cmb_Itu.BackColor = Color.Yellow
         cmb_Itu.Enabled = True
+
+        btn_Itu_Ad.Enabled = True
+        btn_Itu_D.Enabled = True
 
         btn_M03.Visible = False
         btn_C03.Visible = True
@@ -305,6 +338,9 @@ Public Class frm_Modif_Country
 
         cmb_Itu.BackColor = Color.White
         cmb_Itu.Enabled = False
+
+        btn_Itu_Ad.Enabled = False
+        btn_Itu_D.Enabled = False
 
         btn_C03.Visible = False
         btn_M03.Visible = True
