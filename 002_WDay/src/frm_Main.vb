@@ -430,9 +430,7 @@ Public Class frm_Main
 
     Private Sub ElencoCountryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElencoCountryToolStripMenuItem.Click
         Me.Visible = False
-        ' The country window edits the country whose prefix it finds in lbl_Prefix_M on load.
-        frm_Modif_Country.lbl_Prefix_M.Text = X_Pref_Use
-        frm_Modif_Country.ShowDialog()
+        frm_Elenco_Country.ShowDialog()
         X_Form_Num = 0
         Me.Visible = True
     End Sub

@@ -1,5 +1,5 @@
 ' The cards, lists, options and help windows of WDay's main window (frm_Ana_U_L, frm_Partecip, frm_Anag,
-' frm_Modif_Country, frm_New_Opt, frm_Volume, frm_Info_Pc, frm_Indir_Ut, frm_Mini_Help, frm_Avvisi), driven
+' frm_Elenco_Country, frm_Modif_Country, frm_New_Opt, frm_Volume, frm_Info_Pc, frm_Indir_Ut, frm_Mini_Help, frm_Avvisi), driven
 ' through their own handlers on fresh databases with three stations in DIR_GEN.
 Imports System.Reflection
 
@@ -99,21 +99,67 @@ Public Class CardsTests
         Assert.Equal("MARIELLE F", Db("Db_Gen.db", "SELECT OPER || ' ' || M_F FROM DIR_GEN WHERE CALL = '2AT7'"))
     End Sub
 
+    ' Opens the country window from the list's row of prefix pref by the list's handler (Modif. or the
+    ' double-click), runs act on it while it is shown, then leaves it by its exit button.
+    Private Shared Sub Country_From_List(ByVal l As frm_Elenco_Country, ByVal pref As Integer, ByVal handler As String, ByVal act As Action(Of frm_Modif_Country))
+        Dim row As Integer
+        For Each r As DataGridViewRow In l.dgv_Coun.Rows
+            If CInt(r.Cells(0).Value) = pref Then row = r.Index
+        Next
+        l.dgv_Coun.CurrentCell = l.dgv_Coun(0, row)
+        Dim err As Exception = Nothing
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                tm.Stop()
+                                Try
+                                    act(F.frm_Modif_Country)
+                                Catch ex As Exception
+                                    err = ex
+                                End Try
+                                Run(F.frm_Modif_Country, "btn_Uscit_Click")
+                            End Sub
+        tm.Start()
+        l.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {l.dgv_Coun, New DataGridViewCellEventArgs(0, row)})
+        tm.Dispose()
+        If err IsNot Nothing Then Throw New Exception("In frm_Modif_Country", err)
+    End Sub
+
     <Fact>
     Public Sub A_country_is_deleted_restored_and_changed()
-        Using c As New frm_Modif_Country()
-            c.lbl_Prefix_M.Text = "1"
-            c.Show()
-            Assert.Equal("ITALY", c.lbl_Cou_Name.Text)
-            Run(c, "btn_Del_Click")
-            Run(c, "btn_Sav_M_Click")
-            Assert.Equal("Y", Db("Db_Gen.db", "SELECT PREF_DEL FROM COUNTRY WHERE PREFIX = 1"))
-            Run(c, "btn_Undel_Click")
-            Run(c, "btn_M04_Click")
-            c.txt_OM_Pref.Text = "I IK"
-            Run(c, "btn_Sav_M_Click")
+        Using l As New frm_Elenco_Country()
+            l.Show()
+            Assert.Equal(S(378), l.Text)
+            Assert.Equal(11, l.dgv_Coun.RowCount)
+            Country_From_List(l, 1, "dgv_Coun_CellDoubleClick",
+                Sub(c)
+                    Assert.Equal("ITALY", c.lbl_Cou_Name.Text)
+                    Run(c, "btn_Del_Click")
+                    Run(c, "btn_Sav_M_Click")
+                    Assert.Equal("Y", Db("Db_Gen.db", "SELECT PREF_DEL FROM COUNTRY WHERE PREFIX = 1"))
+                    Run(c, "btn_Undel_Click")
+                    Run(c, "btn_M04_Click")
+                    c.txt_OM_Pref.Text = "I IK"
+                    Run(c, "btn_Sav_M_Click")
+                End Sub)
+            ' The zone buttons act only once M has enabled them: CQ zone 2 added and made the default,
+            ' ITU zone 7 made the default.
+            Country_From_List(l, 20, "btn_Mod_Click",
+                Sub(c)
+                    Assert.Equal("UNITED STATES", c.lbl_Cou_Name.Text)
+                    c.btn_M02.PerformClick()
+                    c.cmb_Zon_Cer.SelectedItem = "2"
+                    c.btn_Add_Zon.PerformClick()
+                    c.btn_Zon_Def.PerformClick()
+                    c.btn_M03.PerformClick()
+                    c.cmb_Itu.SelectedItem = "7"
+                    c.btn_Itu_D.PerformClick()
+                    Run(c, "btn_Sav_M_Click")
+                End Sub)
+            ' The grid is read again: row 6 is prefix 20, column 3 its CQ zones.
+            Assert.Equal("3,4,5,2", l.dgv_Coun(3, 6).Value.ToString)
         End Using
-        Assert.Equal("N I IK", Db("Db_Gen.db", "SELECT PREF_DEL || ' ' || OM_PREFIX FROM COUNTRY WHERE PREFIX = 1"))
+        Assert.Equal("N I IK 15", Db("Db_Gen.db", "SELECT PREF_DEL || ' ' || OM_PREFIX || ' ' || ZONE_CQ FROM COUNTRY WHERE PREFIX = 1"))
+        Assert.Equal("3,4,5,2 2 6,7,8 7", Db("Db_Gen.db", "SELECT ZONE_CQ || ' ' || CQ_ZON_DEF || ' ' || ITU_ZONE || ' ' || ITU_DEF FROM COUNTRY WHERE PREFIX = 20"))
     End Sub
 
     <Fact>
