@@ -109,6 +109,8 @@ Partial Public Class frm_Anag_Mod_Ins
         X_Delet = False
         ' Legge_Dir sets X_error when the call is in DIR_GEN.
         Legge_Dir()
+        ' A stored card can be deleted, unless the caller locked the search and Delete (frm_Crea_Log).
+        If X_error And btn_Find_M.Enabled Then btn_Delet.Enabled = True
 
         txt_Pref_I.Enabled = False
         txt_Club_I.Enabled = False
@@ -149,18 +151,10 @@ Partial Public Class frm_Anag_Mod_Ins
     End Sub
 
     ''' <summary>
-    ''' A stored card is read again (after a save it shows what was saved). Otherwise, or after a
-    ''' delete, the card is emptied and the keys unlocked for a new search.
+    ''' Empties the card and unlocks the keys for a new search (also Esc, and tim_Ritar after a save).
     ''' </summary>
     Private Sub btn_Clear_I_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Clear_I.Click
         btn_Salv_02.Enabled = True
-        If X_Modif And Not X_Delet And lbl_Call_M2.Text <> "" Then
-            Legge_Dir()
-            Assegna_Old()
-            lbl_Avvi_I.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(237 + X_Lang_V)))
-            Exit Sub
-        End If
-
         X_Delet = False
         txt_Pref_I.Text = ""
         txt_Club_I.Text = ""

@@ -1,5 +1,5 @@
-' Station cards (frm_Anag_Mod_Ins): insert and change through the form's own find and save, which
-' reach DIR_GEN, and the checks of Controllo_Errori that refuse a card.
+' Station cards (frm_Anag_Mod_Ins): insert, change and delete through the form's own find, clear and
+' save, which reach DIR_GEN, and the checks of Controllo_Errori that refuse a card.
 Imports System.Reflection
 
 Public Class ParticipantCardTests
@@ -24,7 +24,7 @@ Public Class ParticipantCardTests
     Private Shared Sub Fresh()
         Dim dir As String = TestDb.Fresh()
         Dim ins As String = IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Ins")).FullName
-        For Each old As String In IO.Directory.GetFiles(ins, "2AT7-*.ins")
+        For Each old As String In IO.Directory.GetFiles(ins, "2AT7*-*.ins")
             IO.File.Delete(old)
         Next
         IO.Directory.CreateDirectory(IO.Path.Combine(dir, "Ins"))
@@ -49,10 +49,15 @@ Public Class ParticipantCardTests
     End Function
 
     <Fact>
-    Public Sub A_card_is_inserted_and_then_changed_in_DIR_GEN()
+    Public Sub A_card_is_inserted_changed_and_deleted_in_DIR_GEN_and_Clear_finds_a_second_one()
         Fresh()
+        X_Call_Use = "1AT100" : X_Anno_Use = 2026
+        TestDb.Scalar("Db_Gen.db", "INSERT INTO DIR_GEN (CALL,CLUB,PREFIX,UNIT,OPER,M_F,ITA_ESTERO,ANNO_VAL,CQ_ZONE,YEAR_OLD) " &
+                      "VALUES ('2AT77','AT',2,77,'LUCA','M','N','2020','14',6)")
+        TestDb.Scalar("Wd.db", "INSERT INTO LOG_WD (CALL_COL,COL_ANN,CALL_USER,ANNO_LOG) VALUES ('2AT7','N','1AT100',2026)")
         Using f As frm_Anag_Mod_Ins = Open("2", "7")
             Assert.True(X_Insert)
+            Assert.False(f.btn_Delet.Enabled)
             f.txt_Oper_I.Text = "ANNA"
             f.txt_Gen_I.Text = "F"
             Save(f)
@@ -65,9 +70,27 @@ Public Class ParticipantCardTests
             f.txt_Oper_I.Text = "ANNA BIANCHI"
             f.txt_Gen_I.Text = "F"
             Save(f)
+            ' Clear empties the card and unlocks the keys: a second station is found and changed.
+            f.btn_Clear_I.PerformClick()
+            Assert.Equal("", f.txt_Oper_I.Text)
+            f.txt_Pref_I.Text = "2"
+            f.txt_Club_I.Text = "AT"
+            f.txt_Uni_I.Text = "77"
+            f.btn_Find_M.PerformClick()
+            Assert.Equal("LUCA", f.txt_Oper_I.Text)
+            f.txt_Oper_I.Text = "LUCA ROSSI"
+            f.txt_Gen_I.Text = "M"
+            Save(f)
         End Using
         Assert.Equal("ANNA BIANCHI", Card("OPER"))
+        Assert.Equal("LUCA ROSSI", TestDb.Scalar("Db_Gen.db", "SELECT OPER FROM DIR_GEN WHERE CALL = '2AT77'"))
+        ' Delete then Save: the row goes and its QSOs in the log in use are cancelled (Allinea_Log).
+        Using f As frm_Anag_Mod_Ins = Open("2", "7")
+            f.btn_Delet.PerformClick()
+            Save(f)
+        End Using
         Assert.Equal(1L, TestDb.Scalar("Db_Gen.db", "SELECT COUNT(*) FROM DIR_GEN"))
+        Assert.Equal("Y|DCA", TestDb.Scalar("Wd.db", "SELECT COL_ANN||'|'||COD_MOD FROM LOG_WD"))
     End Sub
 
     <Fact>
