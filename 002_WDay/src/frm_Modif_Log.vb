@@ -426,11 +426,11 @@ Public Class frm_Modif_Log
         cmb_Date_M.Text = "Select Date"
         cmb_Ora_M.Text = "00"
         cmb_Time_M.Text = "00"
-        cmb_Mode_M.Items.Add("Usb")
-        cmb_Mode_M.Items.Add("Lsb")
+        cmb_Mode_M.Items.Add("USB")
+        cmb_Mode_M.Items.Add("LSB")
         cmb_Mode_M.Items.Add("AM")
         cmb_Mode_M.Items.Add("FM")
-        cmb_Mode_M.Text = "Usb"
+        cmb_Mode_M.Text = "USB"
         cmb_Rm.Items.Add("5")
         cmb_Rm.Items.Add("4")
         cmb_Rm.Items.Add("3")

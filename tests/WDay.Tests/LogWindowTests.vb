@@ -103,7 +103,13 @@ Public Class LogWindowTests
         F.frm_Modif_Log.Show()
         F.frm_Modif_Log.txt_Prog_Rm.Text = "7"
         Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
-        Assert.Equal("7|PRG", TestDb.Scalar("Wd.db", "SELECT PROG_RIC||'|'||SUBSTR(COD_MOD,1,3) FROM LOG_WD"))
+        Assert.Equal("7|PRG|LSB", TestDb.Scalar("Wd.db", "SELECT PROG_RIC||'|'||COD_MOD||'|'||QSO_MODE FROM LOG_WD"))
+        ' A real change of the mode adds its code.
+        Pick_Row(0)
+        F.frm_Modif_Log.Show()
+        F.frm_Modif_Log.cmb_Mode_M.Text = "USB"
+        Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("MOD|USB", TestDb.Scalar("Wd.db", "SELECT SUBSTR(COD_MOD,-3)||'|'||QSO_MODE FROM LOG_WD"))
         Pick_Row(0)
         F.frm_Modif_Log.Show()
         Run(F.frm_Modif_Log, "btn_Del_M_Click", Nothing, EventArgs.Empty)
