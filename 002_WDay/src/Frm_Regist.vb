@@ -65,7 +65,7 @@ Public Class frm_Regist
 
     ''' <summary>
     ''' Every close is cancelled, including the title-bar button, until X_Esci is True. Only a
-    ''' completed registration sets it, just before Me.Close.
+    ''' completed registration and the exits (End, Exit, F2) set it, just before Me.Close.
     ''' </summary>
     Private Sub frm_Regist_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
@@ -733,6 +733,8 @@ Public Class frm_Regist
     Private Sub btn_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Exit.Click
         X_Backup = False
         frm_Main.btn_Exi_Click(sender, e)
+        X_Esci = True
+        Me.Close()
     End Sub
 
     ''' <summary>
@@ -1901,6 +1903,8 @@ Public Class frm_Regist
 
         X_Backup = False
         frm_Main.btn_Exi_Click(sender, e)
+        X_Esci = True
+        Me.Close()
 
     End Sub
 

@@ -270,6 +270,7 @@ Public Class frm_Agg_Soft
                 Application.DoEvents()
                 i = i + 1
             Loop
+            response.Close()
         Catch ex As Exception
             lbl_Msg.Text = My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(252 + X_Lang_V))) + vbCr + My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(253 + X_Lang_V)))
             X_error = True

@@ -60,6 +60,7 @@ Public Class frm_Avvisi
         ' This must be set before Close, or FormClosing would cancel the close.
         X_Esci = True
         Me.Close()
+        End
 
     End Sub
 

@@ -90,8 +90,10 @@ Public Class StartTests
         End Using
     End Sub
 
+    ' Exit (as End and F2) leaves the registration while the main window is still in its load, whose End then runs.
     <Fact>
-    Public Sub Registration_checks_refuse_with_their_message()
+    Public Sub Registration_checks_refuse_with_their_message_and_Exit_writes_nothing()
+        X_First = True
         Dim r As frm_Regist = Found_In_Regist()
         r.txt_Email_2.Text = "m@x.orgx"
         Run(r, "btn_Regis_Click", Nothing, EventArgs.Empty)
@@ -106,8 +108,10 @@ Public Class StartTests
         Assert.Equal("Invalid prefix.", r.lbl_Avv_R.Text)
         Assert.True(r.btn_Regis.Enabled)
         Assert.False(r.IsDisposed)
+        Run(r, "btn_Exit_Click", Nothing, EventArgs.Empty)
+        Assert.True(r.IsDisposed)
+        Assert.True(X_First)
         Assert.Equal(0L, TestDb.Scalar("Wd.db", "SELECT COUNT(*) FROM REG_USER"))
-        r.Dispose()
     End Sub
 
     <Fact>

@@ -105,10 +105,11 @@ Public Class UpdateTests
         Assert.Equal("0", Db("SELECT COUNT(*) FROM COUNTRY WHERE PREFIX = 70"))
     End Sub
 
-    ' With no server the check ends quietly (as at the program's start, nothing read yet); then it reads the served version.
+    ' With no server the check ends quietly (as at the program's start, nothing read yet); then it reads the served version
+    ' three times in a row (start, and the clock's two ticks at hh:05:00) and a manual download follows at once.
     <Fact>
     Public Sub Software_check_reads_the_served_version()
-        TestDb.Fresh()
+        X_Per_Dow = TestDb.Fresh()
         Dim port As Integer = Free_Port()
         Set_Addresses(port)
         Array.Clear(X_Agg_Str, 0, X_Agg_Str.Length)
@@ -118,11 +119,20 @@ Public Class UpdateTests
             Assert.Equal("", X_Ver_New_Soft)
             Dim p As Process = Start_Server(port)
             Try
-                f.Controllo_Soft_Vers()
+                For i As Integer = 1 To 3
+                    X_Ver_New_Soft = ""
+                    f.Controllo_Soft_Vers()
+                    Assert.Equal("1.1.0.0", X_Ver_New_Soft)
+                Next
+                X_Internet = True
+                Using m As New frm_Agg_Man
+                    m.txt_01.Text = "Agg_Man_Dbg_2026.dat"
+                    Click(m, "btn_Down_Click")
+                End Using
             Finally
                 p.Kill()
             End Try
         End Using
-        Assert.Equal("1.1.0.0", X_Ver_New_Soft)
+        Assert.True(IO.File.Exists(IO.Path.Combine(X_Per_Dow, "Agg_Man_Dbg_2026.dat")))
     End Sub
 End Class
