@@ -50,6 +50,13 @@ Public Class frm_Restore
         Dim X_proc As String
         Dim i As Integer
         X_Error = False
+        Dim X_All As Process() = Process.GetProcesses()
+        For i = 0 To X_All.Length - 1
+            If String.Equals(X_All(i).ProcessName, Path.GetFileNameWithoutExtension(X_Ini(5)), StringComparison.OrdinalIgnoreCase) Then
+                X_All(i).Kill()
+                X_All(i).WaitForExit()
+            End If
+        Next
         Estrae_Zip()
         If X_Error = True Then
             Exit Sub
@@ -64,14 +71,14 @@ Public Class frm_Restore
         lbl_Bac.Visible = False
 
         btn_Close.Enabled = False
-        Dim X_All As Process() = Process.GetProcesses()
-        For i = 0 To X_All.Length - 1
-            If X_All(i).ProcessName = X_Ini(3) Then X_All(i).Kill()
-        Next
 
         rtb_Avv_1.AppendText(My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(543 + X_Lang_V))) & vbLf)
         Allinea()
         File_Restore()
+        If X_Error = True Then
+            btn_Close.Enabled = True
+            Exit Sub
+        End If
         tim_Prb.Enabled = True
 
     End Sub
@@ -81,9 +88,10 @@ Public Class frm_Restore
         If My.Computer.FileSystem.FileExists(X_PahtsDb_1) = True Then
             Try
                 My.Computer.FileSystem.CopyFile(X_PahtsDb_1, X_Ini(7), True)
-                X_Start_New = True
+                X_Start_New = chb_Open.Checked
             Catch ex As Exception
-
+                MsgBox("Error : " + ex.Message.ToString, MsgBoxStyle.Critical, My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(532 + X_Lang_V))))
+                X_Error = True
             End Try
         End If
     End Sub
@@ -188,8 +196,9 @@ Public Class frm_Restore
 
         Dim c1 As Color = Color.Yellow
         Dim c2 As Color = Color.Red
-        Dim linGrBrush As New LinearGradientBrush(New Point(0, 0), New Point(0, Width), c1, c2)
-        e.Graphics.FillRectangle(linGrBrush, 0, 0, Width, Height)
+        Using linGrBrush As New LinearGradientBrush(New Point(0, 0), New Point(0, Height), c1, c2)
+            e.Graphics.FillRectangle(linGrBrush, 0, 0, Width, Height)
+        End Using
     End Sub
 
     Private Sub frm_Restore_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
