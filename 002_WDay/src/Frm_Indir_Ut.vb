@@ -98,8 +98,9 @@ Public Class frm_Indir_Ut
         If X_Gradient = True Then
             Dim C2 As Color = System.Drawing.Color.Cyan
             Dim C1 As Color = System.Drawing.Color.DarkBlue
-            Dim LGBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), C2, C1)
-            e.Graphics.FillRectangle(LGBrush, 0, 0, Me.Width, Me.Height)
+            Using LGBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), C2, C1)
+                e.Graphics.FillRectangle(LGBrush, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
     Private Sub frm_Indir_Ut_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
@@ -184,15 +185,20 @@ Public Class frm_Indir_Ut
         If con_W.State = ConnectionState.Closed Then
             con_W.Open()
         End If
-        Dim X_rd As SqlCeDataReader
-        X_rd = cmd.ExecuteReader()
-        ' If several rows match, the last one wins. If none match, both values stay 0 and the
-        ' window goes to the top-left corner.
-        While X_rd.Read()
-            X_Form_Pos_X = CInt(X_rd("POS_X").ToString)
-            X_Form_Pos_Y = CInt(X_rd("POS_Y").ToString)
-        End While
-        con_W.Close()
+        Dim X_rd As SqlCeDataReader = Nothing
+        Try
+            X_rd = cmd.ExecuteReader()
+            ' If several rows match, the last one wins. If none match, both values stay 0 and the
+            ' window goes to the top-left corner.
+            While X_rd.Read()
+                X_Form_Pos_X = CInt(X_rd("POS_X").ToString)
+                X_Form_Pos_Y = CInt(X_rd("POS_Y").ToString)
+            End While
+        Finally
+            If X_rd IsNot Nothing Then X_rd.Dispose()
+            cmd.Dispose()
+            con_W.Close()
+        End Try
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
     End Sub
     Private Sub Salva_Pos()
