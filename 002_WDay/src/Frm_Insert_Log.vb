@@ -171,7 +171,9 @@ Public Class frm_Insert_Log
         If X_Gradient = False Then Exit Sub
         ' The gradient runs from red at the top to orange at the bottom, across the full form
         ' height.
-        e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Red, Color.Orange), 0, 0, Me.Width, Me.Height)
+        Using brush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Red, Color.Orange)
+            e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
+        End Using
 
     End Sub
 
@@ -191,6 +193,7 @@ Public Class frm_Insert_Log
         ' below. Any key not accepted is replaced by Chr(0), which enters nothing.
         e.KeyChar = UCase(e.KeyChar)
         Dim X_Key As Short = Asc(e.KeyChar)
+        X_Last_chr = If(txt_Oper_I.TextLength > 0, txt_Oper_I.Text.Substring(txt_Oper_I.TextLength - 1), "")
         ' Backspace is let through only when there is text to delete.
         If X_Key = Keys.Back And txt_Oper_I.TextLength > 0 Then e.KeyChar = Chr(X_Key) : Exit Sub
         If X_Key = Keys.Enter Then txt_Gen_M.Focus() : Exit Sub
@@ -311,10 +314,14 @@ Public Class frm_Insert_Log
     Private Sub btn_Sav_M_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Sav_M.Click
 
         ' Error 2 (gender not M or F) stops the save and returns focus to the gender box. Error 1
-        ' (flag not N or Y) only sets frm_Wd_Log.lbl_Avvi to "N", and the save still goes ahead.
+        ' (flag not N or Y) sets frm_Wd_Log.lbl_Avvi to "N", stops the save and returns focus to the flag box.
         Controllo_Errori()
         If X_error = True Then
-            If X_Err_Num = 1 Then frm_Wd_Log.lbl_Avvi.Text = "N"
+            If X_Err_Num = 1 Then
+                frm_Wd_Log.lbl_Avvi.Text = "N"
+                txt_It_E_I.Focus()
+                Exit Sub
+            End If
             If X_Err_Num = 2 Then
                 frm_Wd_Log.lbl_Avvi.Visible = True
                 frm_Wd_Log.lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(203 + X_Lang_V)))
@@ -440,7 +447,7 @@ Public Class frm_Insert_Log
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(15) & "',"
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(10) & "',"
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(13) & "',"
-                sSQL(5) = sSQL(5) & "'" & X_Insert_S(4) & "',"
+                sSQL(5) = sSQL(5) & "'" & X_Insert_S(3) & "',"
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(5) & "',"
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(6) & "',"
                 sSQL(5) = sSQL(5) & "'" & "N" & "',"
@@ -454,8 +461,8 @@ Public Class frm_Insert_Log
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(3) & "',"
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(5) & "',"
                 sSQL(5) = sSQL(5) & "'" & Replace(Trim(lbl_Coun_Rtx.Text), "'", "''") & "',"
-                ' CQ_ZONE takes lbl_Zon_S, which Legge_Country fills from CQ_ZON_DEF.
-                sSQL(5) = sSQL(5) & "'" & Replace(Trim(lbl_Zon_S.Text), "'", "''") & "',"
+                ' CQ_ZONE takes the zone chosen in cmb_Zon, which Legge_Country presets from CQ_ZON_DEF.
+                sSQL(5) = sSQL(5) & "'" & X_Insert_S(30) & "',"
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(28) & "',"
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(29) & "',"
                 sSQL(5) = sSQL(5) & "'" & X_Insert_S(26) & "',"
@@ -649,13 +656,21 @@ Public Class frm_Insert_Log
         cmd = New SqlCeCommand(sSQL(15), con_D)  'Ce
         cmd.Parameters.AddWithValue("@NAME", Trim(X_Nome))
         Dim reader As SqlCeDataReader           'Ce
-        If con_D.State = ConnectionState.Closed Then con_D.Open()    'Ce
-        reader = cmd.ExecuteReader()           'Ce
-        ' If several rows match, the last one read wins.
-        While reader.Read()
-            X_Find = reader("CODE_NAME").ToString
-        End While
-        con_D.Close()  'Ce
+        Try
+            If con_D.State = ConnectionState.Closed Then con_D.Open()    'Ce
+            reader = cmd.ExecuteReader()           'Ce
+            Try
+                ' If several rows match, the last one read wins.
+                While reader.Read()
+                    X_Find = reader("CODE_NAME").ToString
+                End While
+            Finally
+                reader.Dispose()
+            End Try
+        Finally
+            con_D.Close()  'Ce
+            cmd.Dispose()
+        End Try
         txt_Gen_M.Text = X_Find
     End Sub
 
@@ -841,10 +856,11 @@ Public Class frm_Insert_Log
     End Sub 'cmb_Pvre_KeyPress
 
     ''' <summary>
-    ''' This repeats the residence region lookup with whatever X_Reg_Cer holds at that moment. The
+    ''' This repeats the residence region lookup for the province currently in cmb_Pvre. The
     ''' selection handlers set X_Reg_Cer.
     ''' </summary>
     Private Sub cmb_Pvre_LostFocus(sender As Object, e As System.EventArgs) Handles cmb_Pvre.LostFocus
+        X_Reg_Cer = cmb_Pvre.Text
         Legge_Region(1)
     End Sub
 
