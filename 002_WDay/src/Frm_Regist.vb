@@ -142,8 +142,14 @@ Public Class frm_Regist
 
             Case Keys.F9
 
-                ' F9 calls the handler directly, so it runs even while btn_Regis is disabled.
-                btn_Regis_Click(sender, e)
+                ' F9 acts only while btn_Regis is enabled.
+                If btn_Regis.Enabled = True Then
+
+                    btn_Regis_Click(sender, e)
+
+                Else
+
+                End If
 
 
             Case Keys.F10
@@ -213,6 +219,8 @@ Public Class frm_Regist
         BrushBack = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), MyColor1, MyColor2)
         'fill the background of the form
         MyGrfx.FillRectangle(BrushBack, 0, 0, Me.Width, Me.Height)
+
+        BrushBack.Dispose()
 
     End Sub
 
@@ -1639,17 +1647,25 @@ Public Class frm_Regist
         End If
 
 
-        Dim RdrConta As SqlCeDataReader = cmd.ExecuteReader
+        Try
 
-        Do While RdrConta.Read
+            Using RdrConta As SqlCeDataReader = cmd.ExecuteReader
 
-            txt_Cou_R.Text = RdrConta("COUNTRY_NAME").ToString
+                Do While RdrConta.Read
 
-            X_Pref_Del = RdrConta("PREF_DEL").ToString
+                    txt_Cou_R.Text = RdrConta("COUNTRY_NAME").ToString
 
-        Loop
+                    X_Pref_Del = RdrConta("PREF_DEL").ToString
 
-        con_D.Close()
+                Loop
+
+            End Using
+
+        Finally
+
+            con_D.Close()
+
+        End Try
 
     End Sub
 
@@ -1828,16 +1844,11 @@ Public Class frm_Regist
 
         End If
 
-        ' When X_Code_Abil is not 1, a residence province shorter than two characters ends the
-        ' checks as passed. The province check below and the e-mail comparison are then not
-        ' reached.
+        ' When X_Code_Abil is not 1, a residence province shorter than two characters is
+        ' accepted and the province check below and the e-mail comparison still run.
         If txt_Pv_Rr.TextLength < 2 Then
 
             If X_Code_Abil <> 1 Then
-
-                X_Error = False
-
-                Exit Sub
 
             Else
 
@@ -1855,10 +1866,6 @@ Public Class frm_Regist
         If txt_Pv_Tr.TextLength < 2 Then
 
             If X_Code_Abil <> 1 Then
-
-                X_Error = False
-
-                Exit Sub
 
             Else
 
