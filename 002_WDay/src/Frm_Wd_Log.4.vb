@@ -35,7 +35,6 @@ Partial Public Class frm_Wd_Log
             frm_Anag.txt_Pref_I.Text = txt_Pre_N.Text
         End If
 
-        frm_Anag.txt_Pref_I.Text = txt_Pre_N.Text
         frm_Anag.txt_Club_I.Text = txt_Club.Text
         frm_Anag.txt_Uni_I.Text = txt_Unit.Text
         ' These flags stay set through the find call and the modal dialog, and are cleared only
@@ -92,6 +91,7 @@ Partial Public Class frm_Wd_Log
         ' Only prefix codes 1 through 352 are visited. DIR_GEN rows with any other prefix keep
         ' their values.
         For X_Prefix = 1 To 352
+            Array.Clear(X_Dat_Vet, 0, X_Dat_Vet.Length)
 
 
             X_sSQL = "SELECT * FROM COUNTRY WHERE PREFIX = " & X_Prefix
