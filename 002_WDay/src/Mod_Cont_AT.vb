@@ -35,6 +35,7 @@ Module mod_Cont_AT
             X_Pref = myreader("PREFIX").ToString()
             Conta()
         End While
+        myreader.Close()
 
         con_D.Close()
 
@@ -60,6 +61,7 @@ Module mod_Cont_AT
 
             Agg_AT_Num(X_Num_AT)
         End While
+        myreader.Close()
 
     End Sub
 
@@ -71,7 +73,6 @@ Module mod_Cont_AT
 
         If con_D.State = ConnectionState.Closed Then con_D.Open()
         cmd2.ExecuteNonQuery()
-        con_D.Close()
 
     End Sub
 
