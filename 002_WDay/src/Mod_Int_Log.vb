@@ -49,6 +49,10 @@ Module mod_Int_Log
         If con_W.State = ConnectionState.Closed Then con_W.Open()
         Dim myreader As SqlCeDataReader = cmd.ExecuteReader
 
+        For K As Integer = 1 To 45
+            X_Dat_Str(K) = ""
+        Next
+
         While myreader.Read()
 
             X_Dat_Str(1) = myreader("LOG_NUM").ToString
@@ -373,9 +377,8 @@ Module mod_Int_Log
     Public Sub Scrive_Comment()
 
         Dim X As String
-        ' The path uses the NAME_LOG value as read, without the fallback, extension change or
-        ' slash replacement done in Scrive_Intest_Log.
-        X = X_Per_Log & "\" & X_Dat_Str(13)
+        ' The path is the file written by Scrive_Intest_Log.
+        X = X_Percorso
 
         Using pippo As StreamWriter = File.AppendText(X)
             pippo.WriteLine("COMMENT")
@@ -389,7 +392,7 @@ Module mod_Int_Log
     Public Sub Scrive_New_Ema()
 
         Dim X As String
-        X = X_Per_Log & "\" & X_Dat_Str(13)
+        X = X_Percorso
 
         Using pippo As StreamWriter = File.AppendText(X)
             pippo.WriteLine("NEW_EMA")
