@@ -117,6 +117,7 @@ Public Class frm_Agg_Soft
             Dim pt As New Point(0, 0)
             brGradiant = New Drawing2D.LinearGradientBrush(pt, New Point(0, Me.Height), Color.Yellow, Color.Red)
             e.Graphics.FillRectangle(brGradiant, 0, 0, Me.Width, Me.Height)
+            brGradiant.Dispose()
         End If
 
     End Sub
@@ -211,18 +212,21 @@ Public Class frm_Agg_Soft
             ' *** Controllo Major Release
             If CInt(strArr2(0)) < CInt(strArr(0)) Then
                 r = True
-            End If
-            ' *** Controllo Minor Release
-            If CInt(strArr2(1)) < CInt(strArr(1)) Then
-                r = True
-            End If
-            ' *** Controllo Minor Rev Release
-            If CInt(strArr2(2)) < CInt(strArr(2)) Then
-                r = True
-            End If
-            ' *** Controllo Build Release
-            If CInt(strArr2(3)) < CInt(strArr(3)) Then
-                r = True
+            ElseIf CInt(strArr2(0)) = CInt(strArr(0)) Then
+                ' *** Controllo Minor Release
+                If CInt(strArr2(1)) < CInt(strArr(1)) Then
+                    r = True
+                ElseIf CInt(strArr2(1)) = CInt(strArr(1)) Then
+                    ' *** Controllo Minor Rev Release
+                    If CInt(strArr2(2)) < CInt(strArr(2)) Then
+                        r = True
+                    ElseIf CInt(strArr2(2)) = CInt(strArr(2)) Then
+                        ' *** Controllo Build Release
+                        If CInt(strArr2(3)) < CInt(strArr(3)) Then
+                            r = True
+                        End If
+                    End If
+                End If
             End If
             ' *** Costruisco il form con le varianti x SI e NO 
             If r = True Then
@@ -259,18 +263,19 @@ Public Class frm_Agg_Soft
             ' *** Trova il file sul server una volta trovato subito x il riconoscimento
             ' *** della versione del software rispetto a quella sul server.
             Dim request As System.Net.WebRequest = System.Net.WebRequest.Create(xWeb)
-            Dim response As System.Net.WebResponse = request.GetResponse()
-            Dim dataStream As Stream = response.GetResponseStream()
-            Dim reader As New StreamReader(dataStream)
-            ' **** Leggo il FILE e carico variabili.
-            Dim responseFromServer As String = ""
-            Do While responseFromServer IsNot Nothing
-                responseFromServer = reader.ReadLine
-                X_Agg_Str(i) = responseFromServer
-                Application.DoEvents()
-                i = i + 1
-            Loop
-            response.Close()
+            Using response As System.Net.WebResponse = request.GetResponse()
+                Dim dataStream As Stream = response.GetResponseStream()
+                Using reader As New StreamReader(dataStream)
+                    ' **** Leggo il FILE e carico variabili.
+                    Dim responseFromServer As String = ""
+                    Do While responseFromServer IsNot Nothing
+                        responseFromServer = reader.ReadLine
+                        X_Agg_Str(i) = responseFromServer
+                        Application.DoEvents()
+                        i = i + 1
+                    Loop
+                End Using
+            End Using
         Catch ex As Exception
             lbl_Msg.Text = My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(252 + X_Lang_V))) + vbCr + My.Resources.Resources.ResourceManager.GetString("String" + Trim(Str(253 + X_Lang_V)))
             X_error = True
@@ -327,6 +332,9 @@ Public Class frm_Agg_Soft
             If e.Error IsNot Nothing Then
                 ' *** Download fallito.
                 lbl_Msg.Text = strS(2) + vbCr + strS(3) + strS(4)
+                ' *** Agisco sui comandi
+                btn_Download.Enabled = True
+                btn_Man.Visible = True
             Else
                 ' *** Download completato.
                 lbl_Msg.Text = strS(0)
