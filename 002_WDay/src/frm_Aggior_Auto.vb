@@ -120,8 +120,9 @@ Public Class frm_Aggior_Auto
         If X_Gradient = True Then
             Dim Gradient_Color_Start As Color = Color.Yellow
             Dim Gradient_Color_End As Color = Color.Red
-            Dim Gradient_Background As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Gradient_Color_Start, Gradient_Color_End)
-            e.Graphics.FillRectangle(Gradient_Background, 0, 0, Me.Width, Me.Height)
+            Using Gradient_Background As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Gradient_Color_Start, Gradient_Color_End)
+                e.Graphics.FillRectangle(Gradient_Background, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
     Private Sub frm_Auto_Agg_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
@@ -136,35 +137,40 @@ Public Class frm_Aggior_Auto
         btn_End.Enabled = False
         btn_Conf.Enabled = False
         pgb_Status.Visible = True
-        Dim X_Agg_Max_D As Integer
-        Dim X_Agg_Max_L As Integer
-        Dim X_Agg_Min_D As Integer
-        Dim X_Agg_Min_L As Integer
-        Dim X_My_Ciclo_D As Integer
-        Dim X_My_Ciclo_L As Integer
-        If X_Agg_Disp_D = True Then
-            rtb_Text.Text = ""
-            Carica_Stringhe(1)
-            X_Agg_Min_D = X_Agg_D(0)
-            X_Agg_Max_D = X_Agg_Value_D(0)
-            For X_My_Ciclo_D = X_Agg_Min_D To X_Agg_Max_D
-                If X_My_Ciclo_D > CInt(X_Agg_D(0)) Then
-                    Carica_Aggiorn(0, X_My_Ciclo_D)
-                End If
-            Next
-        End If
-        If X_Agg_Disp_L = True Then
-            rtb_Text_L.Text = ""
+        Try
+            Dim X_Agg_Max_D As Integer
+            Dim X_Agg_Max_L As Integer
+            Dim X_Agg_Min_D As Integer
+            Dim X_Agg_Min_L As Integer
+            Dim X_My_Ciclo_D As Integer
+            Dim X_My_Ciclo_L As Integer
+            If X_Agg_Disp_D = True Then
+                rtb_Text.Text = ""
+                Carica_Stringhe(1)
+                X_Agg_Min_D = X_Agg_D(0)
+                X_Agg_Max_D = X_Agg_Value_D(0)
+                For X_My_Ciclo_D = X_Agg_Min_D To X_Agg_Max_D
+                    If X_My_Ciclo_D > CInt(X_Agg_D(0)) Then
+                        Carica_Aggiorn(0, X_My_Ciclo_D)
+                    End If
+                Next
+            End If
+            If X_Agg_Disp_L = True Then
+                rtb_Text_L.Text = ""
 
-            Carica_Stringhe(2)
-            X_Agg_Min_L = X_Agg_L(0)
-            X_Agg_Max_L = X_Agg_Value_L(1)
-            For X_My_Ciclo_L = X_Agg_Min_L To X_Agg_Max_L
-                If X_My_Ciclo_L > CInt(X_Agg_L(0)) Then
-                    Carica_Aggiorn(1, X_My_Ciclo_L)
-                End If
-            Next
-        End If
+                Carica_Stringhe(2)
+                X_Agg_Min_L = X_Agg_L(0)
+                X_Agg_Max_L = X_Agg_Value_L(1)
+                For X_My_Ciclo_L = X_Agg_Min_L To X_Agg_Max_L
+                    If X_My_Ciclo_L > CInt(X_Agg_L(0)) Then
+                        Carica_Aggiorn(1, X_My_Ciclo_L)
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            con_D.Close()
+            rtb_Text.AppendText(ex.Message & Chr(10))
+        End Try
         pgb_Status.Visible = False
         Impost_Close()
         btn_End.Enabled = True
@@ -338,12 +344,13 @@ Public Class frm_Aggior_Auto
         X_File_Nome = X_Web_Addr(21) & X_Web_Addr(23)
         Try
             Dim sFile As WebRequest = WebRequest.Create(X_File_Nome)
-            Dim myResponse As WebResponse = sFile.GetResponse()
-            Dim MyStream As IO.Stream = myResponse.GetResponseStream
-            Dim sr As New IO.StreamReader(MyStream)
+            Using myResponse As WebResponse = sFile.GetResponse()
+                Dim MyStream As IO.Stream = myResponse.GetResponseStream
+                Using sr As New IO.StreamReader(MyStream)
 
-            X_Agg_Str(0) = sr.ReadLine
-            myResponse.Close()
+                    X_Agg_Str(0) = sr.ReadLine
+                End Using
+            End Using
         Catch ex As Exception
             rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(252 + X_Lang_V))) & Chr(13) & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(253 + X_Lang_V)))     'Requested file not found.  Errore.
             X_Error = True
@@ -357,12 +364,13 @@ Public Class frm_Aggior_Auto
         X_File_Nome = X_Web_Addr(22) & X_Web_Addr(24)
         Try
             Dim sFile As WebRequest = WebRequest.Create(X_File_Nome)
-            Dim myResponse As WebResponse = sFile.GetResponse()
-            Dim MyStream As IO.Stream = myResponse.GetResponseStream
-            Dim sr As New IO.StreamReader(MyStream)
+            Using myResponse As WebResponse = sFile.GetResponse()
+                Dim MyStream As IO.Stream = myResponse.GetResponseStream
+                Using sr As New IO.StreamReader(MyStream)
 
-            X_Agg_Str(1) = sr.ReadLine
-            myResponse.Close()
+                    X_Agg_Str(1) = sr.ReadLine
+                End Using
+            End Using
         Catch ex As Exception
             rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(252 + X_Lang_V))) & Chr(13) & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(253 + X_Lang_V)))     'Requested file not found.  Errore.
             X_Error = True
@@ -397,6 +405,7 @@ Public Class frm_Aggior_Auto
             X_Agg_D(5) = reader_D("TIPO_AGG").ToString()
             X_Agg_D(6) = reader_D("FILE_AGG").ToString()
         Loop
+        reader_D.Close()
         con_D.Close()
         '-------------------------------------------------------------------------------------
         Crea_sSQL(2)                                                    ' Legge l'ultimo aggiornamento presente nel file AGGIORN.DAT (Db. L)
@@ -414,6 +423,7 @@ Public Class frm_Aggior_Auto
             X_Agg_L(5) = reader_L("TIPO_AGG").ToString()
             X_Agg_L(6) = reader_L("FILE_AGG").ToString()
         Loop
+        reader_L.Close()
         con_D.Close()
     End Sub
 
@@ -447,7 +457,7 @@ Public Class frm_Aggior_Auto
                     Aggiorna_Tabelle(0, X_Tipe)
                     X_Tipe = ""
                 Case 1      'Secondario D.B. LOG
-                    X_End_Ciclo_ = X_Num_Agg_L
+                    X_End_Ciclo_ = X_Num
                     X_Tipe = X_Web_Addr(22) & X_File_Agg_L
                     If X_End_Ciclo_ < 10 Then
                         X_Tipe = X_File_Agg_L
@@ -498,51 +508,51 @@ Public Class frm_Aggior_Auto
                 Application.DoEvents()
                 X_Url = X_Web_Addr(14) & X_Str
                 Dim sfile As HttpWebRequest = WebRequest.Create(X_Url)
-                Dim myResponse As HttpWebResponse = sfile.GetResponse()
-                Dim str As StreamReader = New StreamReader(myResponse.GetResponseStream)
-                Dim X_Testo As String
-                X_Testo = str.ReadLine
-                X_Commando = ""
-                While Not X_Testo Is Nothing
-                    X_Testo = str.ReadLine()
-                    If Not X_Testo Is Nothing Then
-                        myStr_Varie = Split(X_Testo, "<", )
-                        X_Container = UBound(myStr_Varie)
-                        For X_Ciclo = 0 To X_Container
-                            myStr_Varie(X_Ciclo) = Trim(myStr_Varie(X_Ciclo))
-                        Next
-                    End If
-                    X_Val_ = myStr_Varie(0)
-                    Select Case X_Val_
-                        Case "INS_01"               'Inserisce una nuova stringa.
-                            X_Commando = X_Str_Init_DbG(1) & myStr_Varie(1)
-                        Case "DEL_01"               'Cancella una vecchia stringa.
-                            X_Commando = X_Str_Init_DbG(2) & myStr_Varie(1)
-                        Case "NO_STR"               'Nessuna azione per la stringa.
-                            X_Commando = myStr_Varie(1)
-                        Case "END_AG"               'Fine dell' aggiornamento.
-                            X_Commando = ""
-                    End Select
-                    If Len(X_Commando) > 0 Then
-                        rtb_Text.AppendText(X_Commando & Environment.NewLine)
-                        Application.DoEvents()
-                        cmd = New SqlCeCommand(X_Commando, con_D)
-                        If con_D.State = ConnectionState.Closed Then
-                            con_D.Open()
+                Using myResponse As HttpWebResponse = sfile.GetResponse()
+                    Dim str As StreamReader = New StreamReader(myResponse.GetResponseStream)
+                    Dim X_Testo As String
+                    X_Testo = str.ReadLine
+                    X_Commando = ""
+                    While Not X_Testo Is Nothing
+                        X_Testo = str.ReadLine()
+                        If Not X_Testo Is Nothing Then
+                            myStr_Varie = Split(X_Testo, "<", )
+                            X_Container = UBound(myStr_Varie)
+                            For X_Ciclo = 0 To X_Container
+                                myStr_Varie(X_Ciclo) = Trim(myStr_Varie(X_Ciclo))
+                            Next
                         End If
-                        cmd.ExecuteNonQuery()
-                        X_Commando = ""
-                    End If
-                    con_D.Close()
-                    pgb_Status.Value = X_Id_N
-                    X_Id_N = X_Id_N + 1
-                    If X_Id_N = 100 Then
-                        X_Id_N = 1
-                    End If
+                        X_Val_ = myStr_Varie(0)
+                        Select Case X_Val_
+                            Case "INS_01"               'Inserisce una nuova stringa.
+                                X_Commando = X_Str_Init_DbG(1) & myStr_Varie(1)
+                            Case "DEL_01"               'Cancella una vecchia stringa.
+                                X_Commando = X_Str_Init_DbG(2) & myStr_Varie(1)
+                            Case "NO_STR"               'Nessuna azione per la stringa.
+                                X_Commando = myStr_Varie(1)
+                            Case "END_AG"               'Fine dell' aggiornamento.
+                                X_Commando = ""
+                        End Select
+                        If Len(X_Commando) > 0 Then
+                            rtb_Text.AppendText(X_Commando & Environment.NewLine)
+                            Application.DoEvents()
+                            cmd = New SqlCeCommand(X_Commando, con_D)
+                            If con_D.State = ConnectionState.Closed Then
+                                con_D.Open()
+                            End If
+                            cmd.ExecuteNonQuery()
+                            X_Commando = ""
+                        End If
+                        con_D.Close()
+                        pgb_Status.Value = X_Id_N
+                        X_Id_N = X_Id_N + 1
+                        If X_Id_N = 100 Then
+                            X_Id_N = 1
+                        End If
+                        Application.DoEvents()
+                    End While
                     Application.DoEvents()
-                End While
-                Application.DoEvents()
-                myResponse.Close()  '<--Libera le risorse che possono essere utilizzate da altri programmi.
+                End Using  '<--Libera le risorse che possono essere utilizzate da altri programmi.
                 Allinea_Aggiorn(1)
                 rtb_Text.SelectionAlignment = HorizontalAlignment.Center
                 rtb_Text.AppendText(My.Resources.Resources.ResourceManager.GetString("String" & Trim(Microsoft.VisualBasic.Str(149 + X_Lang_V))) & Chr(10))       'Aggiornam.
@@ -556,52 +566,52 @@ Public Class frm_Aggior_Auto
                 Application.DoEvents()
                 X_Url = X_Web_Addr(22) & X_Str
                 Dim sfile As HttpWebRequest = WebRequest.Create(X_Url)
-                Dim myResponse As HttpWebResponse = sfile.GetResponse()
-                Dim str As StreamReader = New StreamReader(myResponse.GetResponseStream)
-                Dim X_Testo As String
-                X_Testo = str.ReadLine
-                X_Commando_l = ""
-                While Not X_Testo Is Nothing
-                    X_Testo = str.ReadLine()
-                    If Not X_Testo Is Nothing Then
-                        myStr_Varie = Split(X_Testo, "<", )
-                        X_Container = UBound(myStr_Varie)
-                        For X_Ciclo = 0 To X_Container
-                            myStr_Varie(X_Ciclo) = Trim(myStr_Varie(X_Ciclo))
-                        Next
-                    End If
-                    X_Val_ = myStr_Varie(0)
-                    Select Case X_Val_
-                        Case "INS_02"               'Inserisce una nuova stringa.
-                            X_Commando_l = X_Str_Init_DbL(1) & myStr_Varie(1)
-                        Case "DEL_02"               'Cancella una vecchia stringa.
-                            X_Commando_l = X_Str_Init_DbL(2) & myStr_Varie(1)
-                        Case "NO_STR"               'Nessuna azione per la stringa.
-                            X_Commando_l = myStr_Varie(1)
-                        Case "END_AG"               'Fine dell' aggiornamento.
-                            X_Commando_l = ""
-                    End Select
-                    If Len(X_Commando_l) > 0 Then
-                        rtb_Text_L.AppendText(X_Commando_l & Environment.NewLine)
-                        Application.DoEvents()
-                        cmd = New SqlCeCommand(X_Commando_l, con_D)
-                        If con_D.State = ConnectionState.Closed Then
-                            con_D.Open()
+                Using myResponse As HttpWebResponse = sfile.GetResponse()
+                    Dim str As StreamReader = New StreamReader(myResponse.GetResponseStream)
+                    Dim X_Testo As String
+                    X_Testo = str.ReadLine
+                    X_Commando_l = ""
+                    While Not X_Testo Is Nothing
+                        X_Testo = str.ReadLine()
+                        If Not X_Testo Is Nothing Then
+                            myStr_Varie = Split(X_Testo, "<", )
+                            X_Container = UBound(myStr_Varie)
+                            For X_Ciclo = 0 To X_Container
+                                myStr_Varie(X_Ciclo) = Trim(myStr_Varie(X_Ciclo))
+                            Next
                         End If
-                        cmd.ExecuteNonQuery()
-                        X_Commando_l = ""
-                        con_D.Close()
-                    End If
+                        X_Val_ = myStr_Varie(0)
+                        Select Case X_Val_
+                            Case "INS_02"               'Inserisce una nuova stringa.
+                                X_Commando_l = X_Str_Init_DbL(1) & myStr_Varie(1)
+                            Case "DEL_02"               'Cancella una vecchia stringa.
+                                X_Commando_l = X_Str_Init_DbL(2) & myStr_Varie(1)
+                            Case "NO_STR"               'Nessuna azione per la stringa.
+                                X_Commando_l = myStr_Varie(1)
+                            Case "END_AG"               'Fine dell' aggiornamento.
+                                X_Commando_l = ""
+                        End Select
+                        If Len(X_Commando_l) > 0 Then
+                            rtb_Text_L.AppendText(X_Commando_l & Environment.NewLine)
+                            Application.DoEvents()
+                            cmd = New SqlCeCommand(X_Commando_l, con_D)
+                            If con_D.State = ConnectionState.Closed Then
+                                con_D.Open()
+                            End If
+                            cmd.ExecuteNonQuery()
+                            X_Commando_l = ""
+                            con_D.Close()
+                        End If
 
-                    pgb_Status.Value = X_Id_N
-                    X_Id_N = X_Id_N + 1
-                    If X_Id_N = 100 Then
-                        X_Id_N = 1
-                    End If
+                        pgb_Status.Value = X_Id_N
+                        X_Id_N = X_Id_N + 1
+                        If X_Id_N = 100 Then
+                            X_Id_N = 1
+                        End If
+                        Application.DoEvents()
+                    End While
                     Application.DoEvents()
-                End While
-                Application.DoEvents()
-                myResponse.Close()
+                End Using
                 Allinea_Aggiorn(2)
                 rtb_Text_L.SelectionAlignment = HorizontalAlignment.Center
                 rtb_Text_L.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Microsoft.VisualBasic.Str(149 + X_Lang_V))) & Chr(10)      'Aggiornam.
@@ -664,6 +674,7 @@ Public Class frm_Aggior_Auto
                     While reader.Read
                         X_Str_Init_DbG(X_Id) = reader("STRING_DATA").ToString()
                     End While
+                    reader.Close()
                 Next
                 con_D.Close()
             Case 2
@@ -686,6 +697,7 @@ Public Class frm_Aggior_Auto
                     While reader_L.Read
                         X_Str_Init_DbL(X_Ciclo) = reader_L("STRING_DATA").ToString()
                     End While
+                    reader_L.Close()
                 Next
                 con_D.Close()
 
