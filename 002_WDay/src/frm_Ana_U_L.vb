@@ -124,18 +124,20 @@ Public Class frm_Ana_U_L
                 CL_1 = Color.Yellow
                 CL_2 = Color.Green
 
-                L1 = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), CL_1, CL_2)
+                L1 = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), CL_1, CL_2)
 
                 e.Graphics.FillRectangle(L1, 0, 0, Me.Width, Me.Height)
+                L1.Dispose()
             Else
                 CL_3 = Color.Yellow
                 CL_4 = Color.Cyan
 
                 ' The gradient is vertical and the colours depend on X_Anag: yellow to green for
                 ' 1, yellow to cyan otherwise.
-                L2 = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), CL_3, CL_4)
+                L2 = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), CL_3, CL_4)
 
                 e.Graphics.FillRectangle(L2, 0, 0, Me.Width, Me.Height)
+                L2.Dispose()
             End If
         End If
 
@@ -184,45 +186,50 @@ Public Class frm_Ana_U_L
         ' A missing call is passed as an empty string, so the query still runs and simply finds no
         ' row.
         cmd.Parameters.AddWithValue("@CALL", If(X_Ric_Call, ""))
-        Dim dr As SqlCeDataReader
+        Dim dr As SqlCeDataReader = Nothing
 
-        If con_D.State = ConnectionState.Closed Then con_D.Open()
+        Try
+            If con_D.State = ConnectionState.Closed Then con_D.Open()
 
-        dr = cmd.ExecuteReader
-        ' If several rows share the call, the last one is shown. With no match, the labels keep
-        ' their designer text, so lbl_Anz stays "0".
-        While dr.Read()
-            lbl_Call_M1.Text = dr("CALL").ToString()
-            lbl_Oper.Text = dr("OPER").ToString()
-            lbl_Gen.Text = dr("M_F").ToString()
-            lbl_Pv_r.Text = dr("PROV_RES_SIG").ToString()
-            lbl_Re_Re.Text = dr("REG_RES_SIG").ToString()
-            lbl_Cap_R.Text = dr("CAP_RES").ToString()
-            lbl_Countr_Re.Text = dr("COUNTRY_RES").ToString()
-            lbl_coun_Rt.Text = dr("COUNTRY_RTX_WD").ToString()
-            lbl_Pv_T.Text = dr("PROV_RTX_SIG_WD").ToString()
-            lbl_Re_Tx.Text = dr("REG_RTX_SIG_WD").ToString()
-            lbl_Cap_T.Text = dr("CAP_RTX_WD").ToString()
-            lbl_Naz_M.Text = dr("ABIL_NAZ").ToString()
-            lbl_Ita_M.Text = dr("ABIL_ITA").ToString()
-            lbl_Wd_M.Text = dr("ABIL_WD").ToString()
-            lbl_Aw_M.Text = dr("ABIL_AWC").ToString()
-            lbl_As_M.Text = dr("ABIL_SOSPESA").ToString()
-            lbl_I_Est.Text = dr("ITA_ESTERO").ToString()
-            lbl_Cqz.Text = dr("CQ_ZONE").ToString()
-            lbl_Itu.Text = dr("ITU_ZON").ToString()
-            lbl_Sig_Con_I.Text = dr("AT_CONT").ToString()
-            lbl_Desc_Con_I.Text = dr("CONT_DESC").ToString()
-            lbl_Ema_1.Text = dr("E_MAIL_1").ToString()
-            lbl_Ema_2.Text = dr("E_MAIL_2").ToString()
-            lbl_Onor.Text = dr("STAZ_ONOR").ToString()
-            lbl_Year.Text = dr("ANNO_VAL").ToString()
-            lbl_Anz.Text = dr("YEAR_OLD").ToString()
-            lbl_Id.Text = dr("ID_DIR").ToString()
+            dr = cmd.ExecuteReader
+            ' If several rows share the call, the last one is shown. With no match, the labels keep
+            ' their designer text, so lbl_Anz stays "0".
+            While dr.Read()
+                lbl_Call_M1.Text = dr("CALL").ToString()
+                lbl_Oper.Text = dr("OPER").ToString()
+                lbl_Gen.Text = dr("M_F").ToString()
+                lbl_Pv_r.Text = dr("PROV_RES_SIG").ToString()
+                lbl_Re_Re.Text = dr("REG_RES_SIG").ToString()
+                lbl_Cap_R.Text = dr("CAP_RES").ToString()
+                lbl_Countr_Re.Text = dr("COUNTRY_RES").ToString()
+                lbl_coun_Rt.Text = dr("COUNTRY_RTX_WD").ToString()
+                lbl_Pv_T.Text = dr("PROV_RTX_SIG_WD").ToString()
+                lbl_Re_Tx.Text = dr("REG_RTX_SIG_WD").ToString()
+                lbl_Cap_T.Text = dr("CAP_RTX_WD").ToString()
+                lbl_Naz_M.Text = dr("ABIL_NAZ").ToString()
+                lbl_Ita_M.Text = dr("ABIL_ITA").ToString()
+                lbl_Wd_M.Text = dr("ABIL_WD").ToString()
+                lbl_Aw_M.Text = dr("ABIL_AWC").ToString()
+                lbl_As_M.Text = dr("ABIL_SOSPESA").ToString()
+                lbl_I_Est.Text = dr("ITA_ESTERO").ToString()
+                lbl_Cqz.Text = dr("CQ_ZONE").ToString()
+                lbl_Itu.Text = dr("ITU_ZON").ToString()
+                lbl_Sig_Con_I.Text = dr("AT_CONT").ToString()
+                lbl_Desc_Con_I.Text = dr("CONT_DESC").ToString()
+                lbl_Ema_1.Text = dr("E_MAIL_1").ToString()
+                lbl_Ema_2.Text = dr("E_MAIL_2").ToString()
+                lbl_Onor.Text = dr("STAZ_ONOR").ToString()
+                lbl_Year.Text = dr("ANNO_VAL").ToString()
+                lbl_Anz.Text = dr("YEAR_OLD").ToString()
+                lbl_Id.Text = dr("ID_DIR").ToString()
 
-        End While
+            End While
 
-        con_D.Close()
+        Finally
+            If dr IsNot Nothing Then dr.Dispose()
+            cmd.Dispose()
+            con_D.Close()
+        End Try
     End Sub
 
     Private Sub Assegna_Stringhe()
@@ -264,6 +271,8 @@ Public Class frm_Ana_U_L
             X_Form_Pos_Y = dr("POS_Y").ToString()
         End While
 
+        dr.Close()
+        cmd.Dispose()
         con_W.Close()
 
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
