@@ -29,16 +29,15 @@ Partial Public Class frm_Anag
             Case (e.Control And Keys.F1)
                 Apre_CHM("Introduzione.htm", Me)
             Case Keys.F1
-                Apre_CHM("CallRegistrato.htm", Me)
-            Case Keys.F1
                 mod_Variabili.X_Vis_Guide = 1
-            ' F9 picks the save routine by mode: 0, 1 and 2 each have their own button handler.
-            ' Any other value, including mode 3, does nothing.
+                Apre_CHM("CallRegistrato.htm", Me)
+            ' F9 picks the save routine by mode: 1, 2 and 3 each have their own button handler.
+            ' Any other value does nothing.
             Case Keys.F2
                 btn_Usit_01_Click(sender, e)
             Case Keys.F9
                 Select Case mod_Variabili.X_Anag
-                    Case 0
+                    Case 3
                         btn_Salv_03_Click(sender, e)
                     Case 1
                         btn_Salv_01_Click(sender, e)
