@@ -157,7 +157,7 @@ Partial Public Class frm_Anag
                             ' follows CAP, PROV, REG, COUNTRY order, matching its four columns
                             ' above.
                             sSQL(5) = sSQL(5) & "'" & Sql_Str(X_Insert_S(13)) & "',"
-                            sSQL(5) = sSQL(5) & "'" & Sql_Str(X_Insert_S(4)) & "',"
+                            sSQL(5) = sSQL(5) & "'" & Sql_Str(X_Insert_S(3)) & "',"
                             sSQL(5) = sSQL(5) & "'" & Sql_Str(X_Insert_S(5)) & "',"
                             sSQL(5) = sSQL(5) & "'" & Sql_Str(X_Insert_S(6)) & "',"
                             ' PRIMI_20_NAZ and PRIMI_20_ITA always start as 'N' for a new entry.
