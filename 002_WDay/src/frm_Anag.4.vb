@@ -215,28 +215,40 @@ Partial Public Class frm_Anag
                 X_Lbl_Call = Trim(lbl_Call_M1.Text) ' - Idem per sSQL che contine le righe di codice SQL da scrivere sul DB.
                 Crea_sSQL(17)                       ' Aggiorna Anagrafica -- Va eseguita per l'update dopo avere caricato la griglia
                 cmd = New SqlCeCommand(sSQL(17), con_W)
-                If con_W.State = ConnectionState.Closed Then
-                    con_W.Open()
-                End If
-                cmd.ExecuteNonQuery()
-                con_W.Close()
+                Try
+                    If con_W.State = ConnectionState.Closed Then
+                        con_W.Open()
+                    End If
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Dispose()
+                    con_W.Close()
+                End Try
 
                 frm_Main.Legge_First()
                 frm_Main.Assegna_Stringhe()
                 Crea_sSQL(16)
                 cmd = New SqlCeCommand(sSQL(16), con_W)
-                If con_W.State = ConnectionState.Closed Then
-                    con_W.Open()
-                End If
-                cmd.ExecuteNonQuery()
-                con_W.Close()
+                Try
+                    If con_W.State = ConnectionState.Closed Then
+                        con_W.Open()
+                    End If
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Dispose()
+                    con_W.Close()
+                End Try
                 Crea_sSQL(18)
                 cmd = New SqlCeCommand(sSQL(18), con_W)
-                If con_W.State = ConnectionState.Closed Then
-                    con_W.Open()
-                End If
-                cmd.ExecuteNonQuery()
-                con_W.Close()
+                Try
+                    If con_W.State = ConnectionState.Closed Then
+                        con_W.Open()
+                    End If
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Dispose()
+                    con_W.Close()
+                End Try
 
                 frm_Main.Legge_Log_Uso()
 
@@ -246,28 +258,40 @@ Partial Public Class frm_Anag
                 X_Lbl_Call = Trim(lbl_Call_M3.Text)
                 Crea_sSQL(17)                       ' Aggiorna Anagrafica -- Va eseguita per l'update dopo avere caricato la griglia
                 cmd = New SqlCeCommand(sSQL(17), con_W)
-                If con_W.State = ConnectionState.Closed Then
-                    con_W.Open()
-                End If
-                cmd.ExecuteNonQuery()
-                con_W.Close()
+                Try
+                    If con_W.State = ConnectionState.Closed Then
+                        con_W.Open()
+                    End If
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Dispose()
+                    con_W.Close()
+                End Try
 
                 frm_Main.Legge_First()
                 frm_Main.Assegna_Stringhe()
                 Crea_sSQL(16)
                 cmd = New SqlCeCommand(sSQL(16), con_W)
-                If con_W.State = ConnectionState.Closed Then
-                    con_W.Open()
-                End If
-                cmd.ExecuteNonQuery()
-                con_W.Close()
+                Try
+                    If con_W.State = ConnectionState.Closed Then
+                        con_W.Open()
+                    End If
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Dispose()
+                    con_W.Close()
+                End Try
                 Crea_sSQL(18)
                 cmd = New SqlCeCommand(sSQL(18), con_W)
-                If con_W.State = ConnectionState.Closed Then
-                    con_W.Open()
-                End If
-                cmd.ExecuteNonQuery()
-                con_W.Close()
+                Try
+                    If con_W.State = ConnectionState.Closed Then
+                        con_W.Open()
+                    End If
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Dispose()
+                    con_W.Close()
+                End Try
 
                 frm_Main.Legge_First()
                 frm_Main.Legge_Log_Uso()
