@@ -208,6 +208,7 @@ Partial Public Class frm_Anag
         While readerD.Read
 
         End While
+        readerD.Close()
         con_W.Close()
 
     End Sub
@@ -218,45 +219,49 @@ Partial Public Class frm_Anag
         ' Leggo dir di lavoro per riempire Schermata
         Crea_sSQL(1)
         cmd = New SqlCeCommand(sSQL(1), con_D)
-        Dim readerD As SqlCeDataReader
-        If con_D.State = ConnectionState.Closed Then
-            con_D.Open()
-        End If
-        readerD = cmd.ExecuteReader
+        Dim readerD As SqlCeDataReader = Nothing
+        Try
+            If con_D.State = ConnectionState.Closed Then
+                con_D.Open()
+            End If
+            readerD = cmd.ExecuteReader
 
-        While readerD.Read
-            X_Old_S(0) = readerD("OPER").ToString
-            X_Old_S(1) = readerD("M_F").ToString
-            X_Old_S(2) = readerD("PROV_RES_SIG").ToString
-            X_Old_S(3) = readerD("PROV_RTX_SIG_WD").ToString
-            X_Old_S(4) = readerD("REG_RES_SIG").ToString
-            X_Old_S(5) = readerD("REG_RTX_SIG_WD").ToString
-            X_Old_S(6) = readerD("COUNTRY_RES").ToString
-            X_Old_S(7) = readerD("COUNTRY_RTX_WD").ToString
-            X_Old_S(8) = readerD("CLUB").ToString
-            X_Old_S(9) = readerD("PREFIX").ToString
-            X_Old_S(10) = readerD("STAZ_ONOR").ToString
-            X_Old_S(11) = readerD("ITA_ESTERO").ToString
-            X_Old_S(12) = readerD("CAP_RES").ToString
-            X_Old_S(13) = readerD("CAP_RTX_WD").ToString
-            X_Old_S(14) = readerD("E_MAIL_1").ToString
-            X_Old_S(15) = readerD("E_MAIL_2").ToString
-            X_Old_S(16) = readerD("ITA_ESTERO").ToString
-            X_Old_S(17) = readerD("UNIT").ToString
-            X_Old_S(18) = readerD("ABIL_NAZ").ToString
-            X_Old_S(19) = readerD("ABIL_ITA").ToString
-            X_Old_S(20) = readerD("ABIL_WD").ToString
-            X_Old_S(21) = readerD("ABIL_AWC").ToString
-            X_Old_S(22) = readerD("ABIL_SOSPESA").ToString
-            X_Old_S(23) = readerD("ANNO_VAL").ToString
-            X_Old_S(24) = readerD("AT_NOAT").ToString
-            X_Old_S(28) = readerD("AT_CONT").ToString
-            X_Old_S(29) = readerD("CONT_DESC").ToString
-            X_Old_S(30) = readerD("CQ_ZONE").ToString
+            While readerD.Read
+                X_Old_S(0) = readerD("OPER").ToString
+                X_Old_S(1) = readerD("M_F").ToString
+                X_Old_S(2) = readerD("PROV_RES_SIG").ToString
+                X_Old_S(3) = readerD("PROV_RTX_SIG_WD").ToString
+                X_Old_S(4) = readerD("REG_RES_SIG").ToString
+                X_Old_S(5) = readerD("REG_RTX_SIG_WD").ToString
+                X_Old_S(6) = readerD("COUNTRY_RES").ToString
+                X_Old_S(7) = readerD("COUNTRY_RTX_WD").ToString
+                X_Old_S(8) = readerD("CLUB").ToString
+                X_Old_S(9) = readerD("PREFIX").ToString
+                X_Old_S(10) = readerD("STAZ_ONOR").ToString
+                X_Old_S(11) = readerD("ITA_ESTERO").ToString
+                X_Old_S(12) = readerD("CAP_RES").ToString
+                X_Old_S(13) = readerD("CAP_RTX_WD").ToString
+                X_Old_S(14) = readerD("E_MAIL_1").ToString
+                X_Old_S(15) = readerD("E_MAIL_2").ToString
+                X_Old_S(16) = readerD("ITA_ESTERO").ToString
+                X_Old_S(17) = readerD("UNIT").ToString
+                X_Old_S(18) = readerD("ABIL_NAZ").ToString
+                X_Old_S(19) = readerD("ABIL_ITA").ToString
+                X_Old_S(20) = readerD("ABIL_WD").ToString
+                X_Old_S(21) = readerD("ABIL_AWC").ToString
+                X_Old_S(22) = readerD("ABIL_SOSPESA").ToString
+                X_Old_S(23) = readerD("ANNO_VAL").ToString
+                X_Old_S(24) = readerD("AT_NOAT").ToString
+                X_Old_S(28) = readerD("AT_CONT").ToString
+                X_Old_S(29) = readerD("CONT_DESC").ToString
+                X_Old_S(30) = readerD("CQ_ZONE").ToString
 
-            X_error = False
-        End While
-        con_D.Close()
+                X_error = False
+            End While
+        Finally
+            If readerD IsNot Nothing Then readerD.Close()
+            con_D.Close()
+        End Try
 
     End Sub
     Private Sub Carica_Cmb()
@@ -330,7 +335,7 @@ Partial Public Class frm_Anag
         End While
         con_D.Close()
 
-        If InStr(Zon, ",") <> 0 Then
+        If Zon <> "" Then
             Dim stringa As String = Zon
             Dim separatore As Char = ","c
             Dim elementi As String() = stringa.Split(separatore)
@@ -382,6 +387,10 @@ Partial Public Class frm_Anag
     End Sub
 
     Private Sub btn_Salv_02_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Salv_02.Click
+        ' After Clear no station has been searched yet: there is nothing to save.
+        If lbl_Call_M2.Text = "" Then
+            Exit Sub
+        End If
         Controllo_Salva(2)
         If X_Mod_New Then
             Exit Sub
@@ -421,9 +430,9 @@ Partial Public Class frm_Anag
             Select Case X_Err_Num
                 Case 1
                     lbl_Avv_Mu.Text = My.Resources.ResourceManager.GetString("String" & Trim(Str(23 + X_Lang_V)))
-                    txt_Oper.SelectionStart = 0
-                    txt_Oper.SelectionLength = txt_Oper.Text.Length
-                    txt_Oper.Focus()
+                    txt_Oper_U.SelectionStart = 0
+                    txt_Oper_U.SelectionLength = txt_Oper_U.Text.Length
+                    txt_Oper_U.Focus()
                     Exit Sub
                 Case 2
                     lbl_Avv_Mu.Text = My.Resources.ResourceManager.GetString("String" & Trim(Str(202 + X_Lang_V)))
@@ -554,7 +563,7 @@ Partial Public Class frm_Anag
             lbl_Onor.Text = "N"
 
             lbl_Ins_Mod.Text = My.Resources.ResourceManager.GetString("String" & Trim(Str(311 + X_Lang_V)))
-            Assegna_Abilitazioni(txt_Pref_I.Text, txt_Club_I.Text, txt_Uni_I.Text, txt_Ita_Est_I.Text, lbl_Onor.Text)
+            Assegna_Abilitazioni(txt_Pref_I.Text, txt_Club_I.Text, txt_Uni_I.Text, txt_Ita_Est_I.Text, lbl_Onor_I.Text)
 
             ' Inizializza Dati anno Val
             lbl_Year_I.Text = X_Year_Utc
