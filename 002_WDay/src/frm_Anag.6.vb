@@ -56,6 +56,7 @@ Partial Public Class frm_Anag
         ' The key is upper-cased before Asc, so lower-case letters also fall in the 65–90 range
         ' below.
         Dim N_Char As Short = Asc(e.KeyChar)
+        If txt_Oper_I.TextLength > 0 Then X_Last_chr = txt_Oper_I.Text.Substring(txt_Oper_I.TextLength - 1, 1)
 
         ' Select Case True takes the first case that holds, so the order matters. Backspace or
         ' Enter on an empty box matches nothing above Case Else and is dropped.
@@ -445,10 +446,9 @@ Partial Public Class frm_Anag
 
                 N_Char = 0 : e.KeyChar = Chr(N_Char)
 
-            ' An underscore, a minus or a dot is accepted only when at least two characters are
-            ' present and the last character is not the same one. With exactly one character, it
-            ' falls to Case Else and is dropped.
-            Case N_Char = 95 And txt_Ema_1_I.TextLength > 1
+            ' An underscore, a minus or a dot is accepted only after a first character, and not
+            ' right after the same one.
+            Case N_Char = 95 And txt_Ema_1_I.TextLength > 0
                 ' CONTROLLO CHE IL TASTO SIA STATO GIA' PREMUTO
                 If (X_Last_chr = Chr(N_Char)) Then
                     N_Char = 0
@@ -460,7 +460,7 @@ Partial Public Class frm_Anag
                 N_Char = 0 : e.KeyChar = Chr(N_Char)
 
                 ' MENO
-            Case N_Char = 45 And txt_Ema_1_I.TextLength > 1
+            Case N_Char = 45 And txt_Ema_1_I.TextLength > 0
                 ' CONTROLLO CHE IL TASTO SIA STATO GIA' PREMUTO
                 If (X_Last_chr = Chr(N_Char)) Then
                     N_Char = 0
@@ -472,7 +472,7 @@ Partial Public Class frm_Anag
 
                 N_Char = 0 : e.KeyChar = Chr(N_Char)
 
-            Case N_Char = 46 And txt_Ema_1_I.TextLength > 1
+            Case N_Char = 46 And txt_Ema_1_I.TextLength > 0
 
                 ' CONTROLLO CHE IL TASTO SIA STATO GIA' PREMUTO
                 If (X_Last_chr = Chr(N_Char)) Then
@@ -684,6 +684,7 @@ Partial Public Class frm_Anag
         ' TOGLIE MINUSCOLO DA INPUT KEY
         e.KeyChar = UCase(e.KeyChar)
         Dim N_Char As Short = Asc(e.KeyChar)
+        If txt_Oper.TextLength > 0 Then X_Last_chr = txt_Oper.Text.Substring(txt_Oper.TextLength - 1, 1)
 
         Select Case True
 
@@ -837,7 +838,7 @@ Partial Public Class frm_Anag
                 cmb_PV_Rt.Focus()
 
                 ' CONTROLLO BACK SPACE
-            Case N_Char = 8 And Trim(Len(cmb_PV_Rt.Text)) > 0
+            Case N_Char = 8 And Trim(Len(cmb_Pv_Re.Text)) > 0
                 e.KeyChar = Chr(N_Char)
 
                 ' CONTROLLA IL NOME DELLA REGIONE
