@@ -21,6 +21,8 @@ Partial Public Class frm_Anag
         Do While Rs_Dep.Read()
             X_Pre = Rs_Dep("PROV_NAM").ToString()
         Loop
+        Rs_Dep.Close()
+        cmd.Dispose()
         toolTip2.SetToolTip(cmb_Pv_Re, X_Pre)
     End Sub
     Private Sub cmb_Pv_Re_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Pv_Re.SelectedIndexChanged
@@ -82,6 +84,8 @@ Partial Public Class frm_Anag
         Do While Rs_Dep.Read()
             X_Pre = Rs_Dep("PROV_NAM").ToString()
         Loop
+        Rs_Dep.Close()
+        cmd.Dispose()
         toolTip3.SetToolTip(cmb_PV_Rt, X_Pre)
     End Sub
     Private Sub cmb_PV_Rt_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_PV_Rt.SelectedIndexChanged
@@ -159,7 +163,7 @@ Partial Public Class frm_Anag
         ElseIf xx = 95 And txt_Email_1.TextLength = 0 Then
             xx = 0
             e.KeyChar = Chr(xx)
-        ElseIf xx = 95 And txt_Email_1.TextLength > 1 Then
+        ElseIf xx = 95 And txt_Email_1.TextLength > 0 Then
             If X_Last_chr = Chr(xx) Then
                 xx = 0
             End If
@@ -167,7 +171,7 @@ Partial Public Class frm_Anag
         ElseIf xx = 45 And txt_Email_1.TextLength = 0 Then
             xx = 0
             e.KeyChar = Chr(xx)
-        ElseIf xx = 45 And txt_Email_1.TextLength > 1 Then
+        ElseIf xx = 45 And txt_Email_1.TextLength > 0 Then
             If X_Last_chr = Chr(xx) Then
                 xx = 0
             End If
@@ -175,7 +179,7 @@ Partial Public Class frm_Anag
         ElseIf xx = 46 And txt_Email_1.TextLength = 0 Then
             xx = 0
             e.KeyChar = Chr(xx)
-        ElseIf xx = 46 And txt_Email_1.TextLength > 1 Then
+        ElseIf xx = 46 And txt_Email_1.TextLength > 0 Then
             If X_Last_chr = Chr(xx) Then
                 xx = 0
             End If
@@ -248,7 +252,7 @@ Partial Public Class frm_Anag
         ElseIf xx = 95 And txt_Email_2.TextLength = 0 Then
             xx = 0
             e.KeyChar = Chr(xx)
-        ElseIf xx = 95 And txt_Email_2.TextLength > 1 Then
+        ElseIf xx = 95 And txt_Email_2.TextLength > 0 Then
             If X_Last_chr = Chr(xx) Then
                 xx = 0
             End If
@@ -256,7 +260,7 @@ Partial Public Class frm_Anag
         ElseIf xx = 45 And txt_Email_2.TextLength = 0 Then
             xx = 0
             e.KeyChar = Chr(xx)
-        ElseIf xx = 45 And txt_Email_2.TextLength > 1 Then
+        ElseIf xx = 45 And txt_Email_2.TextLength > 0 Then
             If X_Last_chr = Chr(xx) Then
                 xx = 0
             End If
@@ -264,7 +268,7 @@ Partial Public Class frm_Anag
         ElseIf xx = 46 And txt_Email_2.TextLength = 0 Then
             xx = 0
             e.KeyChar = Chr(xx)
-        ElseIf xx = 46 And txt_Email_2.TextLength > 1 Then
+        ElseIf xx = 46 And txt_Email_2.TextLength > 0 Then
             If X_Last_chr = Chr(xx) Then
                 xx = 0
             End If
@@ -326,6 +330,7 @@ Partial Public Class frm_Anag
                             ) Handles txt_Oper_U.KeyPress
         e.KeyChar = UCase(e.KeyChar)
         Dim xx As Int16 = Asc(e.KeyChar)
+        If txt_Oper_U.TextLength > 0 Then Me.X_Last_chr = txt_Oper_U.Text.Substring(txt_Oper_U.TextLength - 1, 1)
         If xx = 8 And txt_Oper_U.TextLength > 0 Then
             e.KeyChar = Chr(xx)
         ElseIf xx = 13 And txt_Oper_U.TextLength > 0 Then
