@@ -87,7 +87,7 @@ Partial Public Class frm_Anag
             KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
 
-        ElseIf KeyAscii = 95 And txt_Ema1_Us.TextLength > 1 Then
+        ElseIf KeyAscii = 95 And txt_Ema1_Us.TextLength > 0 Then
             If X_Last_chr = Chr(KeyAscii) Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
 
@@ -95,7 +95,7 @@ Partial Public Class frm_Anag
             KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
 
-        ElseIf KeyAscii = 45 And txt_Ema1_Us.TextLength > 1 Then
+        ElseIf KeyAscii = 45 And txt_Ema1_Us.TextLength > 0 Then
             If X_Last_chr = Chr(KeyAscii) Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
 
@@ -103,7 +103,7 @@ Partial Public Class frm_Anag
             KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
 
-        ElseIf KeyAscii = 46 And txt_Ema1_Us.TextLength > 1 Then
+        ElseIf KeyAscii = 46 And txt_Ema1_Us.TextLength > 0 Then
             If X_Last_chr = Chr(KeyAscii) Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
 
@@ -213,7 +213,7 @@ Partial Public Class frm_Anag
     Private Sub lbl_Re_Re_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Re_Re.MouseHover
         X_Prov_Cer = cmb_Pv_Re.Text
 
-        Dim readerD As SqlCeDataReader
+        Dim readerD As SqlCeDataReader = Nothing
         Dim X_Desc_Prov As String
 
         If X_Prov_Cer = "" Then
@@ -230,14 +230,18 @@ Partial Public Class frm_Anag
             con_D.Open()
         End If
 
-        readerD = cmd.ExecuteReader()
+        Try
+            readerD = cmd.ExecuteReader()
 
-        ' If several rows match, the last one wins. No rows leaves an empty tooltip.
-        While readerD.Read()
-            X_Desc_Prov = readerD("REG_NAM").ToString
-        End While
-
-        con_D.Close()
+            ' If several rows match, the last one wins. No rows leaves an empty tooltip.
+            While readerD.Read()
+                X_Desc_Prov = readerD("REG_NAM").ToString
+            End While
+        Finally
+            If readerD IsNot Nothing Then readerD.Close()
+            cmd.Dispose()
+            con_D.Close()
+        End Try
 
         toolTip4.SetToolTip(Me.lbl_Re_Re, X_Desc_Prov)
 
@@ -249,7 +253,7 @@ Partial Public Class frm_Anag
     Private Sub lbl_Re_Tx_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl_Re_Tx.MouseHover
         X_Prov_Cer = cmb_PV_Rt.Text
 
-        Dim readerD As SqlCeDataReader
+        Dim readerD As SqlCeDataReader = Nothing
         Dim X_Desc_Prov As String
 
         If X_Prov_Cer = "" Then
@@ -265,13 +269,17 @@ Partial Public Class frm_Anag
             con_D.Open()
         End If
 
-        readerD = cmd.ExecuteReader()
+        Try
+            readerD = cmd.ExecuteReader()
 
-        While readerD.Read()
-            X_Desc_Prov = readerD("REG_NAM").ToString
-        End While
-
-        con_D.Close()
+            While readerD.Read()
+                X_Desc_Prov = readerD("REG_NAM").ToString
+            End While
+        Finally
+            If readerD IsNot Nothing Then readerD.Close()
+            cmd.Dispose()
+            con_D.Close()
+        End Try
 
         toolTip5.SetToolTip(Me.lbl_Re_Tx, X_Desc_Prov)
 
@@ -483,6 +491,10 @@ Partial Public Class frm_Anag
         End If
     End Sub
     Private Sub cmb_Country_Ut_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Country_Ut.SelectedIndexChanged
+        If Trim(cmb_Country_Ut.Text) = "" Then
+            Exit Sub
+        End If
+
         X_Pref_C = CInt(cmb_Country_Ut.Text)
 
         Legge_Country(1)
@@ -500,6 +512,10 @@ Partial Public Class frm_Anag
         End If
     End Sub
     Private Sub cmb_Country_F_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Country_F.SelectedIndexChanged
+        If Trim(cmb_Country_F.Text) = "" Then
+            Exit Sub
+        End If
+
         X_Pref_C = CInt(cmb_Country_F.Text)
 
         Legge_Country(1)
