@@ -105,7 +105,7 @@ Partial Public Class frm_Anag_Mod_Ins
         ElseIf X_Key = 95 And txt_Ema_1_I.TextLength = 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
-        ElseIf X_Key = 95 And txt_Ema_1_I.TextLength > 1 Then
+        ElseIf X_Key = 95 And txt_Ema_1_I.TextLength > 0 Then
             ' X_Last_chr holds the last character of the text, not the character before the caret.
             ' Typing "a." then "." drops the second dot, even with the caret placed earlier.
             If X_Last_chr = Chr(X_Key) Then
@@ -115,7 +115,7 @@ Partial Public Class frm_Anag_Mod_Ins
         ElseIf X_Key = 45 And txt_Ema_1_I.TextLength = 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
-        ElseIf X_Key = 45 And txt_Ema_1_I.TextLength > 1 Then
+        ElseIf X_Key = 45 And txt_Ema_1_I.TextLength > 0 Then
             If X_Last_chr = Chr(X_Key) Then
                 X_Key = 0
             End If
@@ -123,7 +123,7 @@ Partial Public Class frm_Anag_Mod_Ins
         ElseIf X_Key = 46 And txt_Ema_1_I.TextLength = 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
-        ElseIf X_Key = 46 And txt_Ema_1_I.TextLength > 1 Then
+        ElseIf X_Key = 46 And txt_Ema_1_I.TextLength > 0 Then
             If X_Last_chr = Chr(X_Key) Then
                 X_Key = 0
             End If
@@ -329,12 +329,18 @@ Partial Public Class frm_Anag_Mod_Ins
         ' The connection is opened only when closed and is always closed afterwards, so it ends up
         ' closed after every hover.
         If con_D.State = ConnectionState.Closed Then con_D.Open()
-        ds = cmd.ExecuteReader()
-        ' If several rows come back, the last PROV_NAM wins. No rows gives an empty tooltip.
-        Do While ds.Read
-            X_Province = "" & ds("PROV_NAM").ToString
-        Loop
-        con_D.Close()
+        ds = Nothing
+        Try
+            ds = cmd.ExecuteReader()
+            ' If several rows come back, the last PROV_NAM wins. No rows gives an empty tooltip.
+            Do While ds.Read
+                X_Province = "" & ds("PROV_NAM").ToString
+            Loop
+        Finally
+            If ds IsNot Nothing Then ds.Dispose()
+            cmd.Dispose()
+            con_D.Close()
+        End Try
         toolTip2.SetToolTip(cmb_Pvre, X_Province)
     End Sub
     Private Sub cmb_Pvre_I_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmb_Pvre.SelectedIndexChanged
@@ -384,11 +390,17 @@ Partial Public Class frm_Anag_Mod_Ins
         Crea_sSQL(0)
         cmd = New SqlCeCommand(sSQL(0), con_D)
         If con_D.State = ConnectionState.Closed Then con_D.Open()
-        ds = cmd.ExecuteReader()
-        Do While ds.Read
-            X_Province = "" & ds("PROV_NAM").ToString
-        Loop
-        con_D.Close()
+        ds = Nothing
+        Try
+            ds = cmd.ExecuteReader()
+            Do While ds.Read
+                X_Province = "" & ds("PROV_NAM").ToString
+            Loop
+        Finally
+            If ds IsNot Nothing Then ds.Dispose()
+            cmd.Dispose()
+            con_D.Close()
+        End Try
         toolTip3.SetToolTip(cmb_Pvrt, X_Province)
 
     End Sub
