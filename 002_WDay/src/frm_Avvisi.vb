@@ -34,12 +34,13 @@ Public Class frm_Avvisi
             Dim s_Col_01 As Color
             s_Col_00 = Color.Yellow
             s_Col_01 = Color.Red
-            ' The gradient is vertical, but its end point sits at the form's width. On a form
-            ' wider than tall, the bottom edge stops short of full red.
-            Dim myBrush As New System.Drawing.Drawing2D.LinearGradientBrush( _
-                  New Point(0, 0), New Point(0, Me.Width), _
+            ' The gradient is vertical, and its end point sits at the form's height, so the
+            ' bottom edge reaches full red.
+            Using myBrush As New System.Drawing.Drawing2D.LinearGradientBrush( _
+                  New Point(0, 0), New Point(0, Me.Height), _
                   s_Col_00, s_Col_01)
-            e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+                e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
 
     End Sub
