@@ -63,7 +63,7 @@ Public Class frm_Backup
                     Apre_CHM("Backup.htm", Me)
                 End If
             Case Keys.F2
-                btn_Op_exit_Click(sender, e)
+                If btn_Op_exit.Enabled Then btn_Op_exit_Click(sender, e)
             Case Keys.F3
                 Exit Select
             Case Keys.F4
@@ -77,7 +77,7 @@ Public Class frm_Backup
             Case Keys.F8
                 Exit Select
             Case Keys.F9
-                btn_Back_Click(sender, e)
+                If btn_Back.Enabled Then btn_Back_Click(sender, e)
             Case Keys.F10
                 Exit Select
             Case Keys.F11
@@ -127,8 +127,9 @@ Public Class frm_Backup
             Dim X_Start_Color, X_End_Col As Color
             X_Start_Color = System.Drawing.Color.Yellow
             X_End_Col = System.Drawing.Color.Red
-            Dim bGrandienteCorrente As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Start_Color, X_End_Col)
-            e.Graphics.FillRectangle(bGrandienteCorrente, 0, 0, Me.Width, Me.Height)
+            Using bGrandienteCorrente As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Start_Color, X_End_Col)
+                e.Graphics.FillRectangle(bGrandienteCorrente, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
 
