@@ -105,6 +105,7 @@ Partial Public Class frm_Country_Modif
             Dim X_Lin As LinearGradientBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Col_01, X_Col_02)
 
             e.Graphics.FillRectangle(X_Lin, 0, 0, Me.Width, Me.Height)
+            X_Lin.Dispose()
 
         End If
 
@@ -219,6 +220,7 @@ Partial Public Class frm_Country_Modif
         cmb_Cont_S.Enabled = False
         btn_M05.Visible = True
         btn_C05.Visible = False
+        cmb_Cont_S.Text = X_Old_Cou(4)
         btn_Sav_M.Focus()
 
     End Sub
@@ -274,10 +276,11 @@ Partial Public Class frm_Country_Modif
 
         Else
             lbl_Dele.Text = X_Old_Cou(3)
-            btn_Del.Visible = False
-            btn_Undel.Visible = True
+            btn_Del.Visible = (X_Old_Cou(3) = "N")
+            btn_Undel.Visible = (X_Old_Cou(3) <> "N")
 
         End If
+        X_New_Cou(3) = X_Old_Cou(3)
 
 
     End Sub
@@ -323,7 +326,7 @@ Partial Public Class frm_Country_Modif
     End Sub
 
     Private Sub cmb_Zon_Cer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_Zon_Cer.SelectedIndexChanged
-        cmb_Zon_Cer.Text = X_New_Cou(8)
+        X_New_Cou(8) = cmb_Zon_Cer.Text
     End Sub
 
 #Region "Database"
@@ -423,7 +426,7 @@ Partial Public Class frm_Country_Modif
                 ' O''Neil.
                 sSQL(6) = sSQL(6) & "COUNTRY_NAME = '" & Replace(Trim(X_New_Cou(1)), "'", "''") & "',"
                 sSQL(6) = sSQL(6) & "AT_NUM = " & CInt(X_New_Cou(2)) & ","
-                sSQL(6) = sSQL(6) & "PREF_DEL = " & CInt(X_New_Cou(3)) & ","
+                sSQL(6) = sSQL(6) & "PREF_DEL = '" & Replace(Trim(X_New_Cou(3)), "'", "''") & "',"
                 sSQL(6) = sSQL(6) & "CONT_AT = '" & Replace(Trim(X_New_Cou(4)), "'", "''") & "',"
                 sSQL(6) = sSQL(6) & "DESC_CON = '" & Replace(Trim(X_New_Cou(5)), "'", "''") & "',"
                 sSQL(6) = sSQL(6) & "ZONE_CQ = '" & Replace(Trim(X_New_Cou(6)), "'", "''") & "',"
@@ -508,7 +511,7 @@ Partial Public Class frm_Country_Modif
     End Sub
 
     Private Sub Conta_AT()
-        Dim rd As SqlCeDataReader
+        Dim rd As SqlCeDataReader = Nothing
 
         Crea_sSQL(3)
 
@@ -518,18 +521,23 @@ Partial Public Class frm_Country_Modif
             con_D.Open()
         End If
 
-        rd = cmd.ExecuteReader
+        Try
+            rd = cmd.ExecuteReader
 
-        ' COUNT(*) yields one row, so this runs once; X_New_Cou(2) takes the fresh count so it
-        ' replaces the stored AT_NUM in the new values.
-        Do While rd.Read = True
-            lbl_AT_n.Text = (rd("X_Tot").ToString)
-            X_AT_Num = CInt(rd("X_Tot").ToString)
-            X_New_Cou(2) = (rd("X_Tot").ToString)
+            ' COUNT(*) yields one row, so this runs once; X_New_Cou(2) takes the fresh count so it
+            ' replaces the stored AT_NUM in the new values.
+            Do While rd.Read = True
+                lbl_AT_n.Text = (rd("X_Tot").ToString)
+                X_AT_Num = CInt(rd("X_Tot").ToString)
+                X_New_Cou(2) = (rd("X_Tot").ToString)
 
-        Loop
+            Loop
 
-        con_D.Close()
+        Finally
+            If rd IsNot Nothing Then rd.Close()
+            cmd.Dispose()
+            con_D.Close()
+        End Try
 
     End Sub
 
@@ -574,6 +582,7 @@ Partial Public Class frm_Country_Modif
 
         Loop
 
+        rd.Close()
         con_D.Close()
 
     End Sub
