@@ -24,7 +24,7 @@ Public Class frm_Crea_Log
     Dim X_Dat_D(23) As String
     Dim X_Last_chr As String
     ''' <summary>
-    ''' Selects this form's row in POS_FORM. btn_Modif_Click and btn_Ins_An_Click change it to 16.
+    ''' Selects this form's row in POS_FORM.
     ''' </summary>
     Dim X_Form_Num As Integer = 10
     Dim X_Log_Num As Double = 0
@@ -98,13 +98,13 @@ Public Class frm_Crea_Log
 
     Private Sub frm_Crea_Log_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Legge_Pos()
-        Conta_Log()
         Assegna_Stringhe()
         lbl_Year.Text = X_Year_Utc
         ' When no year has been chosen, the current UTC year is used.
         If X_Anno_Use = 0 Then
             X_Anno_Use = CInt(X_Year_Utc)
         End If
+        Conta_Log()
         pcb_1.Image = My.Resources.ResourceManager.GetObject("_1")
         pcb_2.Image = My.Resources.ResourceManager.GetObject("_1")
         ' Fills the key fields from the prefix, club and unit currently in use when a new log is
@@ -134,8 +134,9 @@ Public Class frm_Crea_Log
         If X_Gradient = True Then
             Dim c1 As Color = Color.Lime
             Dim c2 As Color = Color.Yellow
-            Dim LGrad As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), c1, c2)
-            e.Graphics.FillRectangle(LGrad, 0, 0, Me.Width, Me.Height)
+            Using LGrad As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), c1, c2)
+                e.Graphics.FillRectangle(LGrad, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
 
     End Sub
@@ -171,9 +172,7 @@ Public Class frm_Crea_Log
         frm_Anag_Mod_Ins.txt_Club_I.ReadOnly = False
         frm_Anag_Mod_Ins.txt_Uni_I.ReadOnly = False
         frm_Anag_Mod_Ins.btn_Find_M.Enabled = True
-        ' From here on, Legge_Pos and Salva_Pos address the POS_FORM row of form 16 instead of 10.
         ' The search then reloads the station as edited.
-        X_Form_Num = 16
         btn_Find_Click(sender, e)
         Me.Visible = True
         X_Modif = False
@@ -202,7 +201,6 @@ Public Class frm_Crea_Log
         frm_Anag_Mod_Ins.txt_Club_I.Enabled = True
         frm_Anag_Mod_Ins.txt_Uni_I.Enabled = True
         frm_Anag_Mod_Ins.btn_Find_M.Enabled = True
-        X_Form_Num = 16
         btn_Find_Click(sender, e)
         Me.Visible = True
         X_Insert = False
@@ -418,11 +416,11 @@ Public Class frm_Crea_Log
                                         Nome_Log()
                                         lbl_Avvi.Text = lbl_Avvi.Text & Chr(13) & My.Resources.ResourceManager.GetString("String" & Trim(Str(60 + X_Lang_V)))
                                         btn_Modif.Visible = True
+                                        btn_Crea.Enabled = True
                                         ' This raises chb_Cart_CheckedChanged only if the box was
                                         ' checked. That handler repeats the duplicate check and
-                                        ' the naming for flag "N".
+                                        ' the naming for flag "N", and disables create on a duplicate.
                                         chb_Cart.Checked = False
-                                        btn_Crea.Enabled = True
                                     End If
 
                                 End If
@@ -704,8 +702,10 @@ Public Class frm_Crea_Log
                         lbl_Avvi.BackColor = Color.Yellow
                         lbl_Avvi.ForeColor = Color.Red
                         lbl_Avvi.Text = My.Resources.ResourceManager.GetString("String" & Trim(Str(10 + X_Lang_V)))
+                        btn_Crea.Enabled = False
                     Else
                         Nome_Log()
+                        If btn_Find.Enabled = False Then btn_Crea.Enabled = True
                         btn_Crea.Focus()
                     End If
 
@@ -1045,7 +1045,8 @@ Public Class frm_Crea_Log
         ' Marks that the directory has no e-mail, so Crea_Log may store the one typed here.
         If X_Dat_D(18) = "" Then
             X_Save_Mail = True
-
+        Else
+            X_Save_Mail = False
         End If
     End Sub
 
@@ -1129,14 +1130,18 @@ Public Class frm_Crea_Log
     Private Sub Controllo_Prefix()
         X_Error = False
         If X_Stroke = True Then
-            ' With a stroke, equal parts give error 3 and only the part before "/" is compared
-            ' with X_Impos(0) (error 1). Without a stroke, the prefix is compared with the same
-            ' limit (error 2). Callers show one message for 1 and 2 and another for 3.
+            ' With a stroke, equal parts give error 3, nothing after "/" gives error 1, and only the
+            ' part before "/" is compared with X_Impos(0) (error 1). Without a stroke, the prefix is
+            ' compared with the same limit (error 2). Callers show one message for 1 and 2 and
+            ' another for 3.
             If lbl_Pre_S.Text = lbl_Pre.Text Then
                 X_Error = True
                 X_Err_Num = 3
 
 
+            ElseIf lbl_Pre.Text = "" Then
+                X_Error = True
+                X_Err_Num = 1
             Else
 
                 If CInt(lbl_Pre_S.Text) > X_Impos(0) Then
