@@ -54,11 +54,11 @@ Public Class frm_Export
     End Sub
 
     ''' <summary>
-    ''' Closing is cancelled unless X_Esci is set. Only btn_Exi_Click sets it, so the title-bar
-    ''' close button and Alt+F4 leave the form open.
+    ''' A user's close is cancelled unless X_Esci is set. Only btn_Exi_Click sets it, so the
+    ''' title-bar close button and Alt+F4 leave the form open.
     ''' </summary>
     Private Sub frm_Export_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub
@@ -84,7 +84,7 @@ Public Class frm_Export
                 End If
             Case Keys.F2
                 ' Going through btn_Exi_Click sets X_Esci, so the close is not cancelled.
-                Call btn_Exi_Click(sender, e)
+                If btn_Exi.Enabled Then Call btn_Exi_Click(sender, e)
             Case Keys.F3
             Case Keys.F4
             Case Keys.F5
@@ -93,12 +93,12 @@ Public Class frm_Export
             Case Keys.F8
             Case Keys.F9
                 ' F9 runs the export handler directly, whatever the state of btn_Exp.
-                Call btn_Exp_Click(sender, e)
+                If btn_Exi.Enabled Then Call btn_Exp_Click(sender, e)
             Case Keys.F10
             Case Keys.F11
             Case Keys.F12
             Case Keys.Escape
-                Call btn_Clear_Click(sender, e)
+                If btn_Exi.Enabled Then Call btn_Clear_Click(sender, e)
         End Select
 
     End Sub
@@ -161,6 +161,7 @@ Public Class frm_Export
             Dim XL As New Drawing2D.LinearGradientBrush(New Point(0, 0), _
             New Point(0, Me.Height), X1, X2)
             e.Graphics.FillRectangle(XL, 0, 0, Me.Width, Me.Height)
+            XL.Dispose()
         End If
     End Sub
 
@@ -182,6 +183,7 @@ Public Class frm_Export
     ''' buttons are re-enabled at Termina. btn_Exp and btn_Clear wait for tim_Rit.
     ''' </summary>
     Private Sub btn_Exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Exp.Click
+        If X_Export_Tip = 0 Then Exit Sub
         btn_Exp.Enabled = False
         btn_Clear.Enabled = False
         btn_Exi.Enabled = False
@@ -371,12 +373,18 @@ Termina:
         If con_W.State = ConnectionState.Closed Then
             con_W.Open()
         End If
-        Dim dr As SqlCeDataReader = cmd.ExecuteReader()
-        While dr.Read()
-            X_Form_Pos_X = CInt(dr.Item("POS_X").ToString())
-            X_Form_Pos_Y = CInt(dr.Item("POS_Y").ToString())
-        End While
-        con_W.Close()
+        Dim dr As SqlCeDataReader = Nothing
+        Try
+            dr = cmd.ExecuteReader()
+            While dr.Read()
+                X_Form_Pos_X = CInt(dr.Item("POS_X").ToString())
+                X_Form_Pos_Y = CInt(dr.Item("POS_Y").ToString())
+            End While
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            cmd.Dispose()
+            con_W.Close()
+        End Try
         ' Setting Location raises LocationChanged, which copies the position into X_Pos_Form_X/Y.
         ' Salva_Pos therefore writes back the same place even if the form is never moved.
         Me.Location = New System.Drawing.Point(X_Form_Pos_X, X_Form_Pos_Y)
@@ -406,47 +414,53 @@ Termina:
         If con_W.State = ConnectionState.Closed Then
             con_W.Open()
         End If
-        Dim dr As SqlCeDataReader = cmd.ExecuteReader()
-        While dr.Read()
-            X_Dat_Str(1) = dr.Item("LOG_NUM").ToString
-            X_Dat_Str(2) = dr.Item("CALL_LOG").ToString
-            X_Dat_Str(3) = dr.Item("OPER_LOG").ToString
-            X_Dat_Str(4) = dr.Item("YEAR_LOG").ToString
-            X_Dat_Str(5) = dr.Item("TIPO_CONTEST").ToString
-            X_Dat_Str(6) = dr.Item("PROG_LOG").ToString
-            X_Dat_Str(7) = dr.Item("CART_LOG").ToString
-            X_Dat_Str(8) = dr.Item("AT_NAT_LOG").ToString
-            X_Dat_Str(9) = dr.Item("KEY_LOG").ToString
-            X_Dat_Str(10) = dr.Item("ABBIN_LOG").ToString
-            X_Dat_Str(11) = dr.Item("NUM_ABBIN_LOG").ToString
-            X_Dat_Str(12) = dr.Item("LOG_SIN_MUL").ToString
-            X_Dat_Str(13) = dr.Item("NAME_LOG").ToString
-            X_Dat_Str(14) = dr.Item("LOG_USE").ToString
-            X_Dat_Str(15) = dr.Item("LOG_ANNUL").ToString
-            X_Dat_Str(16) = dr.Item("LOG_CODE_DT").ToString
-            X_Dat_Str(17) = dr.Item("PV_RES_SIG").ToString
-            X_Dat_Str(18) = dr.Item("PV_RTX_SIG").ToString
-            X_Dat_Str(19) = dr.Item("REG_RES_SIG").ToString
-            X_Dat_Str(20) = dr.Item("REG_RTX_SIG").ToString
-            X_Dat_Str(21) = dr.Item("COUNTRY_RES").ToString
-            X_Dat_Str(22) = dr.Item("COUNTRY_RTX").ToString
-            X_Dat_Str(23) = dr.Item("PREFIX_RES").ToString
-            X_Dat_Str(24) = dr.Item("PREFIX_RTX").ToString
-            X_Dat_Str(25) = dr.Item("LOG_STROKE").ToString
-            X_Dat_Str(26) = dr.Item("LOG_WD_YL_HUN").ToString
-            X_Dat_Str(27) = dr.Item("ABBIN_KEY").ToString
-            X_Dat_Str(28) = dr.Item("SCORE").ToString
-            X_Dat_Str(29) = dr.Item("PREF_LOG").ToString
-            X_Dat_Str(30) = dr.Item("CLUB_LOG").ToString
-            X_Dat_Str(31) = dr.Item("UNIT_LOG").ToString
-            X_Dat_Str(32) = dr.Item("STA_SP_AWC").ToString
-            X_Dat_Str(33) = dr.Item("TIPO_LOG").ToString
-            X_Dat_Str(34) = dr.Item("ID_LOG").ToString
-            X_Dat_Str(35) = dr.Item("CALL_MAN_SSP").ToString
-            X_Dat_Str(36) = dr.Item("OPER_MAN_SSP").ToString
-            X_error = False
-        End While
-        con_W.Close()
+        Dim dr As SqlCeDataReader = Nothing
+        Try
+            dr = cmd.ExecuteReader()
+            While dr.Read()
+                X_Dat_Str(1) = dr.Item("LOG_NUM").ToString
+                X_Dat_Str(2) = dr.Item("CALL_LOG").ToString
+                X_Dat_Str(3) = dr.Item("OPER_LOG").ToString
+                X_Dat_Str(4) = dr.Item("YEAR_LOG").ToString
+                X_Dat_Str(5) = dr.Item("TIPO_CONTEST").ToString
+                X_Dat_Str(6) = dr.Item("PROG_LOG").ToString
+                X_Dat_Str(7) = dr.Item("CART_LOG").ToString
+                X_Dat_Str(8) = dr.Item("AT_NAT_LOG").ToString
+                X_Dat_Str(9) = dr.Item("KEY_LOG").ToString
+                X_Dat_Str(10) = dr.Item("ABBIN_LOG").ToString
+                X_Dat_Str(11) = dr.Item("NUM_ABBIN_LOG").ToString
+                X_Dat_Str(12) = dr.Item("LOG_SIN_MUL").ToString
+                X_Dat_Str(13) = dr.Item("NAME_LOG").ToString
+                X_Dat_Str(14) = dr.Item("LOG_USE").ToString
+                X_Dat_Str(15) = dr.Item("LOG_ANNUL").ToString
+                X_Dat_Str(16) = dr.Item("LOG_CODE_DT").ToString
+                X_Dat_Str(17) = dr.Item("PV_RES_SIG").ToString
+                X_Dat_Str(18) = dr.Item("PV_RTX_SIG").ToString
+                X_Dat_Str(19) = dr.Item("REG_RES_SIG").ToString
+                X_Dat_Str(20) = dr.Item("REG_RTX_SIG").ToString
+                X_Dat_Str(21) = dr.Item("COUNTRY_RES").ToString
+                X_Dat_Str(22) = dr.Item("COUNTRY_RTX").ToString
+                X_Dat_Str(23) = dr.Item("PREFIX_RES").ToString
+                X_Dat_Str(24) = dr.Item("PREFIX_RTX").ToString
+                X_Dat_Str(25) = dr.Item("LOG_STROKE").ToString
+                X_Dat_Str(26) = dr.Item("LOG_WD_YL_HUN").ToString
+                X_Dat_Str(27) = dr.Item("ABBIN_KEY").ToString
+                X_Dat_Str(28) = dr.Item("SCORE").ToString
+                X_Dat_Str(29) = dr.Item("PREF_LOG").ToString
+                X_Dat_Str(30) = dr.Item("CLUB_LOG").ToString
+                X_Dat_Str(31) = dr.Item("UNIT_LOG").ToString
+                X_Dat_Str(32) = dr.Item("STA_SP_AWC").ToString
+                X_Dat_Str(33) = dr.Item("TIPO_LOG").ToString
+                X_Dat_Str(34) = dr.Item("ID_LOG").ToString
+                X_Dat_Str(35) = dr.Item("CALL_MAN_SSP").ToString
+                X_Dat_Str(36) = dr.Item("OPER_MAN_SSP").ToString
+                X_error = False
+            End While
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            cmd.Dispose()
+            con_W.Close()
+        End Try
 
         Call Crea_sSQL(6)
         cmd = New SqlCeCommand(sSQL(6), con_W)
@@ -454,15 +468,21 @@ Termina:
         If con_W.State = ConnectionState.Closed Then
             con_W.Open()
         End If
-        Dim dr_M As SqlCeDataReader = cmd.ExecuteReader()
-        While dr_M.Read()
-            X_Dat_Str(37) = dr_M.Item("CALL_M1").ToString
-            X_Dat_Str(38) = dr_M.Item("OPER_M1").ToString
-            X_Dat_Str(39) = dr_M.Item("CALL_M2").ToString
-            X_Dat_Str(40) = dr_M.Item("OPER_M2").ToString
-            X_Err_Num = 0
-        End While
-        con_W.Close()
+        Dim dr_M As SqlCeDataReader = Nothing
+        Try
+            dr_M = cmd.ExecuteReader()
+            While dr_M.Read()
+                X_Dat_Str(37) = dr_M.Item("CALL_M1").ToString
+                X_Dat_Str(38) = dr_M.Item("OPER_M1").ToString
+                X_Dat_Str(39) = dr_M.Item("CALL_M2").ToString
+                X_Dat_Str(40) = dr_M.Item("OPER_M2").ToString
+                X_Err_Num = 0
+            End While
+        Finally
+            If dr_M IsNot Nothing Then dr_M.Close()
+            cmd.Dispose()
+            con_W.Close()
+        End Try
 
     End Sub
 
@@ -474,11 +494,17 @@ Termina:
         If con_W.State = ConnectionState.Closed Then
             con_W.Open()
         End If
-        Dim dr As SqlCeDataReader = cmd.ExecuteReader()
-        While dr.Read()
-            X_Max = CInt(dr.Item("X_Conta").ToString)
-        End While
-        con_W.Close()
+        Dim dr As SqlCeDataReader = Nothing
+        Try
+            dr = cmd.ExecuteReader()
+            While dr.Read()
+                X_Max = CInt(dr.Item("X_Conta").ToString)
+            End While
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            cmd.Dispose()
+            con_W.Close()
+        End Try
         ' Zero records, or a count that never arrived, disables the export options in Load.
         If X_Max < 1 Then
             X_error = True
@@ -518,175 +544,179 @@ Termina:
         If con_W.State = ConnectionState.Closed Then
             con_W.Open()
         End If
-        Dim dr As SqlCeDataReader = cmd.ExecuteReader()
+        Dim dr As SqlCeDataReader = Nothing
+        Try
+            dr = cmd.ExecuteReader()
 
-        ' Row 1 holds the title, row 2 the headers, and data starts at row 3.
-        oSheet.Cells(1, 1) = lbl_Int.Text
-        oSheet.Cells(2, 1) = "Pi"
-        oSheet.Cells(2, 2) = "Pr"
-        oSheet.Cells(2, 3) = "Call"
-        oSheet.Cells(2, 4) = "Oper."
-        oSheet.Cells(2, 5) = "Gen."
-        oSheet.Cells(2, 6) = "Country"
-        oSheet.Cells(2, 7) = "Data"
-        oSheet.Cells(2, 8) = "Time"
-        oSheet.Cells(2, 9) = "Mode"
-        oSheet.Cells(2, 10) = "Rst"
-        oSheet.Cells(2, 11) = "Band"
-        oSheet.Cells(2, 12) = "Cq z"
-        oSheet.Cells(2, 13) = "Cont."
-        oSheet.Cells(2, 14) = "F.t."
-        oSheet.Cells(2, 15) = "Ann"
+            ' Row 1 holds the title, row 2 the headers, and data starts at row 3.
+            oSheet.Cells(1, 1) = lbl_Int.Text
+            oSheet.Cells(2, 1) = "Pi"
+            oSheet.Cells(2, 2) = "Pr"
+            oSheet.Cells(2, 3) = "Call"
+            oSheet.Cells(2, 4) = "Oper."
+            oSheet.Cells(2, 5) = "Gen."
+            oSheet.Cells(2, 6) = "Country"
+            oSheet.Cells(2, 7) = "Data"
+            oSheet.Cells(2, 8) = "Time"
+            oSheet.Cells(2, 9) = "Mode"
+            oSheet.Cells(2, 10) = "Rst"
+            oSheet.Cells(2, 11) = "Band"
+            oSheet.Cells(2, 12) = "Cq z"
+            oSheet.Cells(2, 13) = "Cont."
+            oSheet.Cells(2, 14) = "F.t."
+            oSheet.Cells(2, 15) = "Ann"
 
-        ' Quale riga di partenza dell'excell
-        oSheet.Range("A1").EntireRow.Font.Bold = True
-        oSheet.Range("A1").EntireRow.Font.Name = "Arial"
-        oSheet.Range("A1").EntireRow.Font.Size = 14
-        ' -4108 is Excel's xlCenter. Further down, -4152 is xlRight and -4131 is xlLeft.
-        oSheet.Range("A1").EntireRow.HorizontalAlignment = -4108
-        ' A1:O1 covers the 15 columns of the header row, so the title spans the whole table.
-        oSheet.Range("A1:O1").MergeCells = True
-        ' Columns M and J get the text format "@" before any data is written, so Excel keeps those
-        ' values as typed rather than converting them to numbers.
-        oSheet.Range("M2").EntireColumn.NumberFormat = "@"
-        oSheet.Range("J2").EntireColumn.NumberFormat = "@"
-        oSheet.Range("A2").EntireRow.Font.Bold = True
-        oSheet.Range("A2").EntireRow.Font.Name = "Arial"
-        oSheet.Range("A2").EntireRow.Font.Size = 10
-        oSheet.Range("A2").EntireRow.HorizontalAlignment = -4108
+            ' Quale riga di partenza dell'excell
+            oSheet.Range("A1").EntireRow.Font.Bold = True
+            oSheet.Range("A1").EntireRow.Font.Name = "Arial"
+            oSheet.Range("A1").EntireRow.Font.Size = 14
+            ' -4108 is Excel's xlCenter. Further down, -4152 is xlRight and -4131 is xlLeft.
+            oSheet.Range("A1").EntireRow.HorizontalAlignment = -4108
+            ' A1:O1 covers the 15 columns of the header row, so the title spans the whole table.
+            oSheet.Range("A1:O1").MergeCells = True
+            ' Columns M and J get the text format "@" before any data is written, so Excel keeps those
+            ' values as typed rather than converting them to numbers.
+            oSheet.Range("M2").EntireColumn.NumberFormat = "@"
+            oSheet.Range("J2").EntireColumn.NumberFormat = "@"
+            oSheet.Range("A2").EntireRow.Font.Bold = True
+            oSheet.Range("A2").EntireRow.Font.Name = "Arial"
+            oSheet.Range("A2").EntireRow.Font.Size = 10
+            oSheet.Range("A2").EntireRow.HorizontalAlignment = -4108
 
-        oSheet.Range("A1:O1").borders.LineStyle = 1
-        oSheet.Range("A1:O1").borders.Weight = 2
+            oSheet.Range("A1:O1").borders.LineStyle = 1
+            oSheet.Range("A1:O1").borders.Weight = 2
 
-        oSheet.Range("A2:O2").borders.LineStyle = 1
-        oSheet.Range("A2:O2").borders.Weight = 2
+            oSheet.Range("A2:O2").borders.LineStyle = 1
+            oSheet.Range("A2:O2").borders.Weight = 2
 
-        'Inizio salvataggio Dati on Foglio di lavoro
-        qrow = 3
-        ' Rows arrive in PROG_INV order, from the ORDER BY in sSQL(2).
-        Do While dr.Read()
-            oSheet.Cells(qrow, 1) = dr.Item("PROG_INV").ToString
-            oSheet.Cells(qrow, 2) = dr.Item("PROG_RIC").ToString
-            oSheet.Cells(qrow, 3) = dr.Item("CALL_COL").ToString
-            oSheet.Cells(qrow, 4) = dr.Item("NOME_OPER").ToString
-            oSheet.Cells(qrow, 5) = dr.Item("GEN_OPE").ToString
-            oSheet.Cells(qrow, 6) = dr.Item("COUNTRY_COL").ToString
-            oSheet.Cells(qrow, 7) = dr.Item("DATA_COL").ToString
-            oSheet.Cells(qrow, 8) = dr.Item("TIME_COL").ToString
-            oSheet.Cells(qrow, 9) = dr.Item("QSO_MODE").ToString
-            oSheet.Cells(qrow, 10) = dr.Item("QSO_RST").ToString
-            oSheet.Cells(qrow, 11) = dr.Item("QSO_BAND").ToString
-            oSheet.Cells(qrow, 12) = dr.Item("CQ_ZONE").ToString
-            oSheet.Cells(qrow, 13) = dr.Item("AT_CONT").ToString
-            oSheet.Cells(qrow, 14) = dr.Item("COLL_FT").ToString
-            oSheet.Cells(qrow, 15) = dr.Item("COL_ANN").ToString
+            'Inizio salvataggio Dati on Foglio di lavoro
+            qrow = 3
+            ' Rows arrive in PROG_INV order, from the ORDER BY in sSQL(2).
+            Do While dr.Read()
+                oSheet.Cells(qrow, 1) = dr.Item("PROG_INV").ToString
+                oSheet.Cells(qrow, 2) = dr.Item("PROG_RIC").ToString
+                oSheet.Cells(qrow, 3) = dr.Item("CALL_COL").ToString
+                oSheet.Cells(qrow, 4) = dr.Item("NOME_OPER").ToString
+                oSheet.Cells(qrow, 5) = dr.Item("GEN_OPE").ToString
+                oSheet.Cells(qrow, 6) = dr.Item("COUNTRY_COL").ToString
+                oSheet.Cells(qrow, 7) = dr.Item("DATA_COL").ToString
+                oSheet.Cells(qrow, 8) = dr.Item("TIME_COL").ToString
+                oSheet.Cells(qrow, 9) = dr.Item("QSO_MODE").ToString
+                oSheet.Cells(qrow, 10) = dr.Item("QSO_RST").ToString
+                oSheet.Cells(qrow, 11) = dr.Item("QSO_BAND").ToString
+                oSheet.Cells(qrow, 12) = dr.Item("CQ_ZONE").ToString
+                oSheet.Cells(qrow, 13) = dr.Item("AT_CONT").ToString
+                oSheet.Cells(qrow, 14) = dr.Item("COLL_FT").ToString
+                oSheet.Cells(qrow, 15) = dr.Item("COL_ANN").ToString
 
-            ' Testo il Valore per Foglio elettronico
-            X_Call = dr.Item("CALL_USER").ToString
-            X_Name = dr.Item("NAME_USER").ToString
-            ' A slash would be taken as a folder separator in the saved file name.
-            X_Call = Replace(X_Call, "/", "_")
-            With oSheet.Cells(qrow, 1)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 2)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 3)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 4)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 5)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 6)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 7)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 8)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 9)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 10)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 11)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 12)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 13)
-                .borders.LineStyle = 1
-            End With
-            With oSheet.Cells(qrow, 14)
-                .borders.Weight = 2
-            End With
-            With oSheet.Cells(qrow, 15)
-                .borders.LineStyle = 1
-                .borders.Weight = 2
-            End With
-            ' DoEvents lets lbl_Num_Rec repaint during a long export. This is also why the
-            ' controls were disabled beforehand.
-            System.Windows.Forms.Application.DoEvents()
-            ' The sheet row minus the two heading rows. Row 3 shows record 1.
-            lbl_Num_Rec.Text = Str(qrow - 2)
-            qrow = qrow + 1
+                ' Testo il Valore per Foglio elettronico
+                X_Call = dr.Item("CALL_USER").ToString
+                X_Name = dr.Item("NAME_USER").ToString
+                ' A slash would be taken as a folder separator in the saved file name.
+                X_Call = Replace(X_Call, "/", "_")
+                With oSheet.Cells(qrow, 1)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 2)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 3)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 4)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 5)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 6)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 7)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 8)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 9)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 10)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 11)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 12)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 13)
+                    .borders.LineStyle = 1
+                End With
+                With oSheet.Cells(qrow, 14)
+                    .borders.Weight = 2
+                End With
+                With oSheet.Cells(qrow, 15)
+                    .borders.LineStyle = 1
+                    .borders.Weight = 2
+                End With
+                ' DoEvents lets lbl_Num_Rec repaint during a long export. This is also why the
+                ' controls were disabled beforehand.
+                System.Windows.Forms.Application.DoEvents()
+                ' The sheet row minus the two heading rows. Row 3 shows record 1.
+                lbl_Num_Rec.Text = Str(qrow - 2)
+                qrow = qrow + 1
 
-        Loop
-        ' Auto ridimensiona colonne
-        Dim I As Integer = 1
-        ' Column widths are fitted only after all rows are written, so they account for the data
-        ' as well as the headers.
-        For I = 1 To 15
-            oSheet.Cells(2, I).EntireColumn.AutoFit()
-        Next I
-        ' Allinea Colonne
-        For I = 5 To 8
-            oSheet.Cells(3, I).EntireColumn.HorizontalAlignment = -4108
-        Next I
-        oSheet.Cells(3, 1).EntireColumn.HorizontalAlignment = -4108
-        oSheet.Cells(3, 2).EntireColumn.HorizontalAlignment = -4108
-        oSheet.Cells(3, 3).EntireColumn.HorizontalAlignment = -4152
-        oSheet.Cells(3, 4).EntireColumn.HorizontalAlignment = -4131
-        oSheet.Cells(3, 9).EntireColumn.HorizontalAlignment = -4108
-        oSheet.Cells(3, 10).EntireColumn.HorizontalAlignment = -4108
-        oSheet.Cells(3, 11).EntireColumn.HorizontalAlignment = -4108
-        oSheet.Cells(3, 12).EntireColumn.HorizontalAlignment = -4108
-        oSheet.Cells(3, 13).EntireColumn.HorizontalAlignment = -4108
-        oSheet.Cells(3, 14).EntireColumn.HorizontalAlignment = -4108
-        oSheet.Cells(3, 15).EntireColumn.HorizontalAlignment = -4108
-        oExcel.visible = True    ' let the user see and interact
-        ' With alerts off, SaveAs replaces an existing file of the same name without asking.
-        oExcel.DisplayAlerts = False
-        ' A version above 11 saves as .xlsx; 11 or lower saves as .xls.
-        If Xversion > 11 Then
-            oBook.SaveAs(X_Per_Export & "\" & X_Call & "_" & X_Name & "_WD_" & Trim(Str(X_Year_Utc)) & ".xlsx")
-        Else
-            oBook.SaveAs(X_Per_Export & "\" & X_Call & "_" & X_Name & "_WD_" & Trim(Str(X_Year_Utc)) & ".xls")
-        End If
-        oExcel.DisplayAlerts = True
-        ' The reader stays open for the whole Excel run and is closed only after the save.
-        dr.Close()
-        con_W.Close()
+            Loop
+            ' Auto ridimensiona colonne
+            Dim I As Integer = 1
+            ' Column widths are fitted only after all rows are written, so they account for the data
+            ' as well as the headers.
+            For I = 1 To 15
+                oSheet.Cells(2, I).EntireColumn.AutoFit()
+            Next I
+            ' Allinea Colonne
+            For I = 5 To 8
+                oSheet.Cells(3, I).EntireColumn.HorizontalAlignment = -4108
+            Next I
+            oSheet.Cells(3, 1).EntireColumn.HorizontalAlignment = -4108
+            oSheet.Cells(3, 2).EntireColumn.HorizontalAlignment = -4108
+            oSheet.Cells(3, 3).EntireColumn.HorizontalAlignment = -4152
+            oSheet.Cells(3, 4).EntireColumn.HorizontalAlignment = -4131
+            oSheet.Cells(3, 9).EntireColumn.HorizontalAlignment = -4108
+            oSheet.Cells(3, 10).EntireColumn.HorizontalAlignment = -4108
+            oSheet.Cells(3, 11).EntireColumn.HorizontalAlignment = -4108
+            oSheet.Cells(3, 12).EntireColumn.HorizontalAlignment = -4108
+            oSheet.Cells(3, 13).EntireColumn.HorizontalAlignment = -4108
+            oSheet.Cells(3, 14).EntireColumn.HorizontalAlignment = -4108
+            oSheet.Cells(3, 15).EntireColumn.HorizontalAlignment = -4108
+            oExcel.visible = True    ' let the user see and interact
+            ' With alerts off, SaveAs replaces an existing file of the same name without asking.
+            oExcel.DisplayAlerts = False
+            ' A version above 11 saves as .xlsx; 11 or lower saves as .xls.
+            If Xversion > 11 Then
+                oBook.SaveAs(X_Per_Export & "\" & X_Call & "_" & X_Name & "_WD_" & Trim(Str(X_Year_Utc)) & ".xlsx")
+            Else
+                oBook.SaveAs(X_Per_Export & "\" & X_Call & "_" & X_Name & "_WD_" & Trim(Str(X_Year_Utc)) & ".xls")
+            End If
+            oExcel.DisplayAlerts = True
+            ' The reader stays open for the whole Excel run and is closed only after the save.
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con_W.Close()
+        End Try
         pgb_Stato.Value = 0
         lbl_Avvi_Ex.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(122 + X_Lang_V)))
         lbl_Exp.Text = ""
