@@ -34,7 +34,6 @@ Public Class frm_Gest_Mult_Log
     Dim X_Id_Log(3) As Integer
     Dim X_Func_Na(3) As String
     Dim X_Key_Val(3) As String
-    Dim X_Abb_Nu(3) As Integer
     Dim X_Abb_Call(3) As String
     Dim X_Id_Log_sc As Integer
     '***********************************************************************
@@ -114,7 +113,7 @@ Public Class frm_Gest_Mult_Log
             X_Id_Log(x) = 0
             X_Func_Na(x) = ""
             X_Key_Val(x) = "0"
-            X_Abb_Nu(x) = 0
+            X_Abb_Num(x) = 0
             X_Abb_Call(x) = ""
         Next
         Assegna_Abbin()
@@ -141,6 +140,7 @@ Public Class frm_Gest_Mult_Log
             New Point(0, Me.Width), _
             topColor, bottomColor)
             e.Graphics.FillRectangle(customBrush, 0, 0, Me.Width, Me.Height)
+            customBrush.Dispose()
         End If
     End Sub
     Private Sub frm_Gest_Mult_Log_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
@@ -266,6 +266,8 @@ Public Class frm_Gest_Mult_Log
         ' shows empty.
         Conta_Abbin()
         Abilita_Scelta()
+        btn_Canc_F10.Enabled = True
+        btn_Canc_F11.Enabled = True
         X_Abb_Cerc = ""
         lbl_F_10.Text = ""
         lbl_F10.Text = ""
@@ -342,7 +344,7 @@ Public Class frm_Gest_Mult_Log
         ' per filled slot, so a log dropped from the pairing loses its key. The statements run one
         ' by one with no transaction; if one throws, the ones before it stay written and the
         ' exception leaves this handler. One pairing alone is refused with a message, and zero
-        ' pairings write only after Del. A. has set X_Del_Abb.
+        ' pairings write only after Del. A. or the F10 cancel button has set X_Del_Abb.
         Select Case X_Num_Abb
             Case 0
                 If X_Del_Abb = True Then
@@ -462,6 +464,7 @@ Public Class frm_Gest_Mult_Log
         ' previous click left them in.
         If dgv_Log.CurrentRow.Cells(6).Value.ToString = "Y" Then 'CONTROLLA SE IL LOG E' GIA ABBINATO
             X_Abb_Value = True
+            X_Cal_Abb = ""
         Else
             ' Only the button for the next free slot is enabled, so slots fill in the order F10,
             ' F11, F12. X_Num_Abb = n therefore means slots 1 to n are taken.
@@ -506,12 +509,14 @@ Public Class frm_Gest_Mult_Log
             Case 1
                 ' COUNT(*) always returns exactly one row, so the reader loop in Conta_Abbin runs
                 ' once.
-                sSQL(1) = "SELECT COUNT(*) AS X_Tot FROM ELENCO_LOG WHERE ABBIN_LOG = 'Y'"
+                sSQL(1) = "SELECT COUNT(*) AS X_Tot FROM ELENCO_LOG WHERE ABBIN_LOG = 'Y' "
+                sSQL(1) &= "AND YEAR_LOG = " & X_Anno_Use
             Case 2
                 sSQL(2) = "UPDATE ELENCO_LOG SET "
                 ' Single quotes are doubled to keep the call sign inside the literal. X_Id_Log and
                 ' X_Anno_Use go in as plain numbers.
                 sSQL(2) &= "ABBIN_LOG = '" & Replace(X_Key_Val(1), "'", "''") & "',"
+                sSQL(2) &= "NUM_ABBIN_LOG = " & X_Abb_Num(1) & ","
                 sSQL(2) &= "KEY_LOG = '" & Replace(X_Func_Na(1), "'", "''") & "' "
                 sSQL(2) &= "WHERE CALL_LOG = '" & Replace(X_Abb_Call(1), "'", "''") & "' "
                 sSQL(2) &= "AND ID_LOG = " & X_Id_Log(1) & " "
@@ -519,6 +524,7 @@ Public Class frm_Gest_Mult_Log
             Case 3
                 sSQL(3) = "UPDATE ELENCO_LOG SET "
                 sSQL(3) &= "ABBIN_LOG = '" & Replace(X_Key_Val(2), "'", "''") & "',"
+                sSQL(3) &= "NUM_ABBIN_LOG = " & X_Abb_Num(2) & ","
                 sSQL(3) &= "KEY_LOG = '" & Replace(X_Func_Na(2), "'", "''") & "' "
                 sSQL(3) &= "WHERE CALL_LOG = '" & Replace(X_Abb_Call(2), "'", "''") & "' "
                 sSQL(3) &= "AND ID_LOG = " & X_Id_Log(2) & " "
@@ -526,6 +532,7 @@ Public Class frm_Gest_Mult_Log
             Case 4
                 sSQL(4) = "UPDATE ELENCO_LOG SET "
                 sSQL(4) &= "ABBIN_LOG = '" & Replace(X_Key_Val(3), "'", "''") & "',"
+                sSQL(4) &= "NUM_ABBIN_LOG = " & X_Abb_Num(3) & ","
                 sSQL(4) &= "KEY_LOG = '" & Replace(X_Func_Na(3), "'", "''") & "' "
                 sSQL(4) &= "WHERE CALL_LOG = '" & Replace(X_Abb_Call(3), "'", "''") & "' "
                 sSQL(4) &= "AND ID_LOG = " & X_Id_Log(3) & " "
@@ -663,32 +670,32 @@ Public Class frm_Gest_Mult_Log
                 Select Case X_Key_Lg
                     Case "F10"
                         lbl_F_10.Text = X_Cal_Lg
-                        lbl_F10.Text = (myReader("ID_LOG").ToString)
-                        lbl_Id_F10.Text = (myReader("NUM_ABBIN_LOG").ToString)
+                        lbl_Id_F10.Text = (myReader("ID_LOG").ToString)
+                        lbl_F10.Text = (myReader("NUM_ABBIN_LOG").ToString)
                         X_Id_Log(1) = CInt(myReader("ID_LOG").ToString)
                         X_Key_Val(1) = (myReader("ABBIN_LOG").ToString)
                         X_Func_Na(1) = X_Key_Lg
-                        X_Abb_Nu(1) = CInt(myReader("NUM_ABBIN_LOG").ToString)
+                        X_Abb_Num(1) = CInt(myReader("NUM_ABBIN_LOG").ToString)
                         X_Abb_Call(1) = X_Cal_Lg
                         X_Log_Abb_Nome(1) = X_Cal_Lg
                     Case "F11"
                         lbl_F_11.Text = X_Cal_Lg
-                        lbl_F11.Text = (myReader("ID_LOG").ToString)
-                        lbl_Id_F11.Text = (myReader("NUM_ABBIN_LOG").ToString)
+                        lbl_Id_F11.Text = (myReader("ID_LOG").ToString)
+                        lbl_F11.Text = (myReader("NUM_ABBIN_LOG").ToString)
                         X_Id_Log(2) = CInt(myReader("ID_LOG").ToString)
                         X_Key_Val(2) = (myReader("ABBIN_LOG").ToString)
                         X_Func_Na(2) = X_Key_Lg
-                        X_Abb_Nu(2) = CInt(myReader("NUM_ABBIN_LOG").ToString)
+                        X_Abb_Num(2) = CInt(myReader("NUM_ABBIN_LOG").ToString)
                         X_Abb_Call(2) = X_Cal_Lg
                         X_Log_Abb_Nome(2) = X_Cal_Lg
                     Case "F12"
                         lbl_F_12.Text = X_Cal_Lg
-                        lbl_F12.Text = (myReader("ID_LOG").ToString)
-                        lbl_Id_F12.Text = (myReader("NUM_ABBIN_LOG").ToString)
+                        lbl_Id_F12.Text = (myReader("ID_LOG").ToString)
+                        lbl_F12.Text = (myReader("NUM_ABBIN_LOG").ToString)
                         X_Id_Log(3) = CInt(myReader("ID_LOG").ToString)
                         X_Key_Val(3) = (myReader("ABBIN_LOG").ToString)
                         X_Func_Na(3) = X_Key_Lg
-                        X_Abb_Nu(3) = CInt(myReader("NUM_ABBIN_LOG").ToString)
+                        X_Abb_Num(3) = CInt(myReader("NUM_ABBIN_LOG").ToString)
                         X_Abb_Call(3) = X_Cal_Lg
                         X_Log_Abb_Nome(3) = X_Cal_Lg
                 End Select
@@ -890,6 +897,7 @@ Public Class frm_Gest_Mult_Log
         lbl_Id_F10.Text = ""
         ' Agg_Dgv must run before Abilita_Scelta, which reads the X_Num_Abb it sets.
         Agg_Dgv(10)
+        X_Del_Abb = True
         Abilita_Scelta()
     End Sub
 End Class
