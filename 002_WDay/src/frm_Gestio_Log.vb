@@ -166,6 +166,7 @@ Public Class frm_Gestio_Log
             Dim myBrush As System.Drawing.Drawing2D.LinearGradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Width), Col1, Col2)
             ' Overwrite background by using the FillRectangle method of the System.Drawing.Graphics object
             e.Graphics.FillRectangle(myBrush, 0, 0, Width, Height)
+            myBrush.Dispose()
         End If
 
     End Sub
@@ -261,12 +262,16 @@ Public Class frm_Gestio_Log
             con_W.Open()
         End If
         Dim rdr As SqlCeDataReader = cmd.ExecuteReader()
-        While rdr.Read()
-            ' If several rows match, the last one read wins.
-            X_Form_Pos_X = CInt((rdr("POS_X")).ToString)
-            X_Form_Pos_Y = CInt((rdr("POS_Y")).ToString)
-        End While
-        con_W.Close()
+        Try
+            While rdr.Read()
+                ' If several rows match, the last one read wins.
+                X_Form_Pos_X = CInt((rdr("POS_X")).ToString)
+                X_Form_Pos_Y = CInt((rdr("POS_Y")).ToString)
+            End While
+        Finally
+            rdr.Close()
+            con_W.Close()
+        End Try
 
         ' Setting Location raises LocationChanged, which copies the position into X_Pos_Form_X/Y
         ' for Salva_Pos. With no POS_FORM row the form opens at 0,0.
@@ -423,46 +428,49 @@ Public Class frm_Gestio_Log
         End If
         '------------------------------------
         Dim rdr As SqlCeDataReader = cmd.ExecuteReader()
-
-        ' If no record matches, X_Log_Val keeps the values of the previous read.
-        While rdr.Read()
-            X_Log_Val(0) = ((rdr("LOG_NUM")).ToString)
-            X_Log_Val(1) = ((rdr("CALL_LOG")).ToString)
-            X_Log_Val(2) = ((rdr("OPER_LOG")).ToString)
-            X_Log_Val(3) = ((rdr("YEAR_LOG")).ToString)
-            X_Log_Val(4) = ((rdr("TIPO_CONTEST")).ToString)
-            X_Log_Val(5) = ((rdr("PROG_LOG")).ToString)
-            X_Log_Val(6) = ((rdr("CART_LOG")).ToString)
-            X_Log_Val(7) = ((rdr("AT_NAT_LOG")).ToString)
-            X_Log_Val(8) = ((rdr("KEY_LOG")).ToString)
-            X_Log_Val(9) = ((rdr("ABBIN_LOG")).ToString)
-            X_Log_Val(10) = ((rdr("LOG_SIN_MUL")).ToString)
-            X_Log_Val(11) = ((rdr("NAME_LOG")).ToString)
-            X_Log_Val(12) = ((rdr("LOG_USE")).ToString)
-            X_Log_Val(13) = ((rdr("LOG_ANNUL")).ToString)
-            X_Log_Val(14) = ((rdr("LOG_CODE_DT")).ToString)
-            X_Log_Val(15) = ((rdr("PV_RES_SIG")).ToString)
-            X_Log_Val(16) = ((rdr("PV_RTX_SIG")).ToString)
-            X_Log_Val(17) = ((rdr("REG_RES_SIG")).ToString)
-            X_Log_Val(18) = ((rdr("REG_RTX_SIG")).ToString)
-            X_Log_Val(19) = ((rdr("COUNTRY_RES")).ToString)
-            X_Log_Val(20) = ((rdr("COUNTRY_RTX")).ToString)
-            X_Log_Val(21) = ((rdr("PREFIX_RES")).ToString)
-            X_Log_Val(22) = ((rdr("PREFIX_RTX")).ToString)
-            X_Log_Val(23) = ((rdr("LOG_STROKE")).ToString)
-            X_Log_Val(24) = ((rdr("LOG_WD_YL_HUN")).ToString)
-            X_Log_Val(25) = ((rdr("ABBIN_KEY")).ToString)
-            X_Log_Val(26) = ((rdr("SCORE")).ToString)
-            X_Log_Val(27) = ((rdr("PREF_LOG")).ToString)
-            X_Log_Val(28) = ((rdr("CLUB_LOG")).ToString)
-            X_Log_Val(29) = ((rdr("UNIT_LOG")).ToString)
-            X_Log_Val(30) = ((rdr("STA_SP_AWC")).ToString)
-            X_Log_Val(31) = ((rdr("TIPO_LOG")).ToString)
-            X_Log_Val(32) = ((rdr("ID_LOG")).ToString)
-            X_Log_Val(33) = ((rdr("CALL_MAN_SSP")).ToString)
-            X_Log_Val(34) = ((rdr("OPER_MAN_SSP")).ToString)
-        End While
-        con_W.Close()
+        Try
+            ' If no record matches, X_Log_Val keeps the values of the previous read.
+            While rdr.Read()
+                X_Log_Val(0) = ((rdr("LOG_NUM")).ToString)
+                X_Log_Val(1) = ((rdr("CALL_LOG")).ToString)
+                X_Log_Val(2) = ((rdr("OPER_LOG")).ToString)
+                X_Log_Val(3) = ((rdr("YEAR_LOG")).ToString)
+                X_Log_Val(4) = ((rdr("TIPO_CONTEST")).ToString)
+                X_Log_Val(5) = ((rdr("PROG_LOG")).ToString)
+                X_Log_Val(6) = ((rdr("CART_LOG")).ToString)
+                X_Log_Val(7) = ((rdr("AT_NAT_LOG")).ToString)
+                X_Log_Val(8) = ((rdr("KEY_LOG")).ToString)
+                X_Log_Val(9) = ((rdr("ABBIN_LOG")).ToString)
+                X_Log_Val(10) = ((rdr("LOG_SIN_MUL")).ToString)
+                X_Log_Val(11) = ((rdr("NAME_LOG")).ToString)
+                X_Log_Val(12) = ((rdr("LOG_USE")).ToString)
+                X_Log_Val(13) = ((rdr("LOG_ANNUL")).ToString)
+                X_Log_Val(14) = ((rdr("LOG_CODE_DT")).ToString)
+                X_Log_Val(15) = ((rdr("PV_RES_SIG")).ToString)
+                X_Log_Val(16) = ((rdr("PV_RTX_SIG")).ToString)
+                X_Log_Val(17) = ((rdr("REG_RES_SIG")).ToString)
+                X_Log_Val(18) = ((rdr("REG_RTX_SIG")).ToString)
+                X_Log_Val(19) = ((rdr("COUNTRY_RES")).ToString)
+                X_Log_Val(20) = ((rdr("COUNTRY_RTX")).ToString)
+                X_Log_Val(21) = ((rdr("PREFIX_RES")).ToString)
+                X_Log_Val(22) = ((rdr("PREFIX_RTX")).ToString)
+                X_Log_Val(23) = ((rdr("LOG_STROKE")).ToString)
+                X_Log_Val(24) = ((rdr("LOG_WD_YL_HUN")).ToString)
+                X_Log_Val(25) = ((rdr("ABBIN_KEY")).ToString)
+                X_Log_Val(26) = ((rdr("SCORE")).ToString)
+                X_Log_Val(27) = ((rdr("PREF_LOG")).ToString)
+                X_Log_Val(28) = ((rdr("CLUB_LOG")).ToString)
+                X_Log_Val(29) = ((rdr("UNIT_LOG")).ToString)
+                X_Log_Val(30) = ((rdr("STA_SP_AWC")).ToString)
+                X_Log_Val(31) = ((rdr("TIPO_LOG")).ToString)
+                X_Log_Val(32) = ((rdr("ID_LOG")).ToString)
+                X_Log_Val(33) = ((rdr("CALL_MAN_SSP")).ToString)
+                X_Log_Val(34) = ((rdr("OPER_MAN_SSP")).ToString)
+            End While
+        Finally
+            rdr.Close()
+            con_W.Close()
+        End Try
     End Sub
     '*********************************************************************************
     Private Sub Salva_Pos()    'Salva Posizione finestra
@@ -750,7 +758,7 @@ Public Class frm_Gestio_Log
 
             End Select
         Else            'Colora lo sfondo dela entry
-            lbl_I.BackColor = Color.White
+            lbl_N.BackColor = Color.White
         End If
         Ass_Dgv_dati()
     End Sub
