@@ -85,6 +85,7 @@ Public Class frm_Info_Pc
         Assegna_Stringhe()
         Scrive_Dati()
         Me.ResizeRedraw = True
+        Me.KeyPreview = True
     End Sub
 
     Private Sub frm_Info_Pc_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
@@ -100,6 +101,7 @@ Public Class frm_Info_Pc
 
             X_Brush = New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Col1, X_Col2)
             e.Graphics.FillRectangle(X_Brush, 0, 0, Me.Width, Me.Height)
+            X_Brush.Dispose()
 
         End If
     End Sub
