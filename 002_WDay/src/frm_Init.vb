@@ -64,6 +64,7 @@ Public Class frm_Init
             myLinear = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Lime)
 
             e.Graphics.FillRectangle(myLinear, 0, 0, Me.Width, Me.Height)
+            myLinear.Dispose()
         End If
     End Sub
     Private Sub frm_Init_SizeChanged(sender As Object, e As System.EventArgs) Handles Me.SizeChanged
@@ -99,27 +100,32 @@ Public Class frm_Init
             con_W.Open()
         End If
 
-        rdr = cmd.ExecuteReader()
+        Try
+            rdr = cmd.ExecuteReader()
 
-        ' If there are several rows, the last row wins. If there are none, the arrays stay unset
-        ' and the labels show only "-".
-        While rdr.Read
-            X_Date(0) = rdr("DAT_INI").ToString()
-            X_Date(1) = rdr("DAT_END").ToString()
-            ' These are implicit string-to-Integer conversions, so a non-numeric column value
-            ' throws here.
-            X_Day_In = rdr("DAY_INI").ToString()
-            x_Day_En = rdr("DAY_END").ToString()
-            X_Time(0) = rdr("TIM_INI").ToString()
-            X_Time(1) = rdr("TIM_END").ToString()
-            X_Cod_T_In = rdr("CODE_TIM_INI").ToString()
-            X_Cod_T_En = rdr("CODE_TIM_END").ToString()
-        End While
+            ' If there are several rows, the last row wins. If there are none, the arrays stay unset
+            ' and the labels show only "-".
+            While rdr.Read
+                X_Date(0) = rdr("DAT_INI").ToString()
+                X_Date(1) = rdr("DAT_END").ToString()
+                ' These are implicit string-to-Integer conversions, so a non-numeric column value
+                ' throws here.
+                X_Day_In = rdr("DAY_INI").ToString()
+                x_Day_En = rdr("DAY_END").ToString()
+                X_Time(0) = rdr("TIM_INI").ToString()
+                X_Time(1) = rdr("TIM_END").ToString()
+                X_Cod_T_In = rdr("CODE_TIM_INI").ToString()
+                X_Cod_T_En = rdr("CODE_TIM_END").ToString()
+            End While
 
-        con_W.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Dispose()
+            cmd.Dispose()
+            con_W.Close()
+        End Try
 
         X_Date_Contest(1) = X_Date(0)
-        X_Date_Contest(2) = X_Date(0)
+        X_Date_Contest(2) = X_Date(1)
 
         lbl_Tim_In.Text = X_Date(0) + "-" + X_Time(0)
         lbl_Tim_End.Text = X_Date(1) + "-" + X_Time(1)
@@ -142,14 +148,14 @@ Public Class frm_Init
 
             X_Fuori_Term = "Ya"
 
-        ElseIf X_D_A > X_Day_In Then
+        ElseIf X_D_A > X_Day_In AndAlso X_D_A > x_Day_En Then
             lbl_Day.Visible = False
             frm_Wd_Log.tss_Ok.Image = CType(My.Resources.ResourceManager.GetObject("Rosso_2"), Image)
 
             frm_Main.tst_Abil.Image = CType(My.Resources.ResourceManager.GetObject("Rosso_2"), Image)
 
             X_Fuori_Term = "Yd"
-        ElseIf X_D_A = X_Day_In Then
+        ElseIf X_D_A >= X_Day_In Then
             lbl_Day.Visible = False
 
             frm_Wd_Log.tss_Ok.Image = CType(My.Resources.ResourceManager.GetObject("Verde_2"), Image)
