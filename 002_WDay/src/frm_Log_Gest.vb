@@ -86,6 +86,7 @@ Public Class frm_Log_Gest
             Dim myBrush As New Drawing2D.LinearGradientBrush(X_PInt, X_PEnd, X_Col_In, X_Col_out)
 
             e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            myBrush.Dispose()
         End If
     End Sub
     Private Sub frm_Log_Gest_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
@@ -200,11 +201,13 @@ Public Class frm_Log_Gest
     Private Sub Controllo_Pres_Log()
     End Sub
     Private Sub rdb_Del_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb_Del.CheckedChanged
-        X_Conf_Del = True
-        X_Conf_Un_Ann = False
-        lbl_Avv_Lm.Text = My.Resources.ResourceManager.GetString("String" & Trim(Str(213 + X_Lang_V))) & Chr(13) & My.Resources.ResourceManager.GetString("String" & Trim(Str(109 + X_Lang_V)))
-        btn_Sav.Enabled = True
-        btn_Sav.Focus()
+        If rdb_Del.Checked = True Then
+            X_Conf_Del = True
+            X_Conf_Un_Ann = False
+            lbl_Avv_Lm.Text = My.Resources.ResourceManager.GetString("String" & Trim(Str(213 + X_Lang_V))) & Chr(13) & My.Resources.ResourceManager.GetString("String" & Trim(Str(109 + X_Lang_V)))
+            btn_Sav.Enabled = True
+            btn_Sav.Focus()
+        End If
     End Sub
     Private Sub rdb_Abil_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb_Abil.CheckedChanged
         ' CheckedChanged also fires when the button is unchecked, so act only when it becomes
