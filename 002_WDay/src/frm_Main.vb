@@ -189,7 +189,11 @@ Public Class frm_Main
     End Sub
 
     Private Sub frm_Main_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        If X_Gradient Then e.Graphics.FillRectangle(New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.Cyan, Color.DarkBlue), 0, 0, Me.Width, Me.Height)
+        If X_Gradient Then
+            Using X_Brush As New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Cyan, Color.DarkBlue)
+                e.Graphics.FillRectangle(X_Brush, 0, 0, Me.Width, Me.Height)
+            End Using
+        End If
     End Sub
 
     ''' <summary>
@@ -370,19 +374,19 @@ Public Class frm_Main
         frm_Agg_Man.ShowDialog()
         frm_Init.Legge_Aggior()
         Assegna_Stringhe()
-        X_Form_Num = 16
+        X_Form_Num = 0
     End Sub
 
     Private Sub VersioneSoftwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VersioneSoftwareToolStripMenuItem.Click
         frm_Agg_Soft.Controllo_Soft_Vers()
         frm_Agg_Soft.ShowDialog()
-        X_Form_Num = 16
+        X_Form_Num = 0
     End Sub
 
     Private Sub SoftwareManualeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoftwareManualeToolStripMenuItem.Click
         X_Manual = True
         frm_Agg_Soft_Man.ShowDialog()
-        X_Form_Num = 16
+        X_Form_Num = 0
     End Sub
 
     Private Sub UtenteRegistratoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UtenteRegistratoToolStripMenuItem.Click
@@ -944,44 +948,49 @@ Public Class frm_Main
         cmd = New SqlCeCommand(sSQL(12), con_W)
         If con_W.State = ConnectionState.Closed Then con_W.Open()
         X_Reader = cmd.ExecuteReader()
-        ' Every row with LOG_USE = 'Y' overwrites the globals, so with several rows the last one
-        ' read wins. With none, the globals keep their earlier values. CInt of an empty string
-        ' throws, so the numeric columns read here must not be null.
-        Do While (X_Reader.Read())
-            X_N_Log_Use = CInt(X_Reader("LOG_NUM").ToString())
-            X_Call_Use = X_Reader("CALL_LOG").ToString()
-            X_Name_Use = X_Reader("OPER_LOG").ToString()
-            X_Anno_Use = CInt(X_Reader("YEAR_LOG").ToString())
-            X_Email_Use = X_Reader("EMAIL").ToString()
-            X_Log_Prog = CInt(X_Reader("PROG_LOG").ToString())
-            X_Log_Cart = X_Reader("CART_LOG").ToString()
-            X_Log_abb_Key = X_Reader("KEY_LOG").ToString()
-            X_Log_Name_Use = X_Reader("NAME_LOG").ToString()
-            X_Score = X_Reader("SCORE").ToString()
-            X_Prov_Res_Use = X_Reader("PV_RES_SIG").ToString()
-            X_Reg_Rtx_Use = X_Reader("REG_RTX_SIG").ToString()
-            X_Prov_Rtx_Use = X_Reader("PV_RTX_SIG").ToString()
-            X_Pref_Use = CInt(X_Reader("PREFIX_RTX").ToString())
-            ' The CInt round trip normalises the text, so "07" is stored as "7".
-            X_Pref_Res = CStr(CInt(X_Reader("PREFIX_RES").ToString()))
-            X_Club_Use = X_Reader("CLUB_LOG").ToString()
-            X_Unit_Use = CInt(X_Reader("UNIT_LOG").ToString())
-            X_Gen_Use = X_Reader("LOG_WD_YL_HUN").ToString()
-            X_Country_Res = X_Reader("COUNTRY_RES").ToString()
-            X_Country_use = X_Reader("COUNTRY_RTX").ToString()
-            If X_Reader("LOG_STROKE").ToString() = "Y" Then
-                X_Stroke = True
-            Else
-                X_Stroke = False
-            End If
-            X_Send = X_Reader("SEND_LOG").ToString()
-            X_Send_Volt = X_Reader("NUM_SEND").ToString()
-            X_Check = X_Reader("CHL").ToString()
-            X_Tip_Log_Use = X_Reader("TIPO_LOG").ToString()
-            X_Id_Log_Use = CInt(X_Reader("ID_LOG").ToString())
+        Try
+            ' Every row with LOG_USE = 'Y' overwrites the globals, so with several rows the last one
+            ' read wins. With none, the globals keep their earlier values. CInt of an empty string
+            ' throws, so the numeric columns read here must not be null.
+            Do While (X_Reader.Read())
+                X_N_Log_Use = CInt(X_Reader("LOG_NUM").ToString())
+                X_Call_Use = X_Reader("CALL_LOG").ToString()
+                X_Name_Use = X_Reader("OPER_LOG").ToString()
+                X_Anno_Use = CInt(X_Reader("YEAR_LOG").ToString())
+                X_Email_Use = X_Reader("EMAIL").ToString()
+                X_Log_Prog = CInt(X_Reader("PROG_LOG").ToString())
+                X_Log_Cart = X_Reader("CART_LOG").ToString()
+                X_Log_abb_Key = X_Reader("KEY_LOG").ToString()
+                X_Log_Name_Use = X_Reader("NAME_LOG").ToString()
+                X_Score = X_Reader("SCORE").ToString()
+                X_Prov_Res_Use = X_Reader("PV_RES_SIG").ToString()
+                X_Reg_Rtx_Use = X_Reader("REG_RTX_SIG").ToString()
+                X_Prov_Rtx_Use = X_Reader("PV_RTX_SIG").ToString()
+                X_Pref_Use = CInt(X_Reader("PREFIX_RTX").ToString())
+                ' The CInt round trip normalises the text, so "07" is stored as "7".
+                X_Pref_Res = CStr(CInt(X_Reader("PREFIX_RES").ToString()))
+                X_Club_Use = X_Reader("CLUB_LOG").ToString()
+                X_Unit_Use = CInt(X_Reader("UNIT_LOG").ToString())
+                X_Gen_Use = X_Reader("LOG_WD_YL_HUN").ToString()
+                X_Country_Res = X_Reader("COUNTRY_RES").ToString()
+                X_Country_use = X_Reader("COUNTRY_RTX").ToString()
+                If X_Reader("LOG_STROKE").ToString() = "Y" Then
+                    X_Stroke = True
+                Else
+                    X_Stroke = False
+                End If
+                X_Send = X_Reader("SEND_LOG").ToString()
+                X_Send_Volt = X_Reader("NUM_SEND").ToString()
+                X_Check = X_Reader("CHL").ToString()
+                X_Tip_Log_Use = X_Reader("TIPO_LOG").ToString()
+                X_Id_Log_Use = CInt(X_Reader("ID_LOG").ToString())
 
-        Loop
-        con_W.Close()
+            Loop
+        Finally
+            X_Reader.Close()
+            cmd.Dispose()
+            con_W.Close()
+        End Try
         ' Any CART_LOG value other than "N", including an empty one left when no log is in use, is
         ' rewritten to "Y" and turns X_Log_Cart_Use on.
         If X_Log_Cart = "N" Then
