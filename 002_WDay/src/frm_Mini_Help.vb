@@ -43,9 +43,9 @@ Public Class frm_Mini_Help
     End Sub
 
     Private Sub frm_Mini_Help_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Every close is cancelled unless X_Esci is set, which only btn_Chiudi_Click does (F2 goes
+        ' Every user close is cancelled unless X_Esci is set, which only btn_Chiudi_Click does (F2 goes
         ' through it). The title-bar close and Alt+F4 therefore do nothing.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = System.Windows.Forms.CloseReason.UserClosing Then
             With e
                 .Cancel = True
             End With
@@ -85,6 +85,7 @@ Public Class frm_Mini_Help
         With Me
             ' Set in Load, before the first show, so the window opens at the remembered point.
             .Location = New Point(X_Help_Pos_X, X_Help_Pos_Y)
+            .KeyPreview = True
         End With
         Assegna_Stringhe()
         Show_Data()
