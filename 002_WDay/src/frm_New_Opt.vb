@@ -132,6 +132,7 @@ Public Class frm_New_Opt
 
         ' This runs after Carica_Dati so the captions use the language just read into X_Lang_V.
         Assegna_Stringhe()
+        Me.KeyPreview = True
 
         ' This runs last, so it replaces any image the prefix handler chose while the stored
         ' prefix was being shown.
@@ -156,11 +157,13 @@ Public Class frm_New_Opt
     Private Sub frm_New_Opt_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
         If X_Gradient Then
-            Dim myBackBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.LightBlue, Color.Orange)
+            Dim myBackBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.LightBlue, Color.Orange)
             e.Graphics.FillRectangle(myBackBrush, 0, 0, Me.Width, Me.Height)
+            myBackBrush.Dispose()
         Else
             Dim myBackBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.Transparent, Color.Transparent)
             e.Graphics.FillRectangle(myBackBrush, 0, 0, Me.Width, Me.Height)
+            myBackBrush.Dispose()
         End If
 
     End Sub
@@ -228,6 +231,7 @@ Public Class frm_New_Opt
         cmd.Parameters.AddWithValue("@COLOR_FORM", If(X_Update_S(1), ""))
         cmd.Parameters.AddWithValue("@MULTI_LOG", If(X_Update_S(3), ""))
         cmd.Parameters.AddWithValue("@ABIL_SCORCIATOIE", If(X_Update_S(2), ""))
+        cmd.Parameters.AddWithValue("@UNIT_SSP", If(X_Update_S(4), ""))
         cmd.Parameters.AddWithValue("@PER_BACKUP", If(X_Update_S(5), ""))
         cmd.Parameters.AddWithValue("@PER_EXPORT", If(X_Update_S(6), ""))
         cmd.Parameters.AddWithValue("@PER_LOG", If(X_Update_S(7), ""))
@@ -546,6 +550,7 @@ Public Class frm_New_Opt
     End Sub
     Private Sub btn_C09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_C09.Click
 
+        cmb_Pref_1.Enabled = False
         cmb_Pref_1.BackColor = Color.White
         cmb_Pref_1.Text = X_Old_S(9)
         X_Update_S(9) = X_Old_S(9)
@@ -556,6 +561,7 @@ Public Class frm_New_Opt
     End Sub
     Private Sub btn_C10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_C10.Click
 
+        txt_Cl.ReadOnly = True
         txt_Cl.BackColor = Color.White
         txt_Cl.Text = X_Old_S(10)
         X_Update_S(10) = X_Old_S(10)
@@ -566,6 +572,7 @@ Public Class frm_New_Opt
     End Sub
     Private Sub btn_C11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_C11.Click
 
+        cmb_Mode.Enabled = False
         cmb_Mode.BackColor = Color.White
         cmb_Mode.Text = X_Old_S(13)
         X_Update_S(13) = X_Old_S(13)
@@ -576,6 +583,7 @@ Public Class frm_New_Opt
     End Sub
     Private Sub btn_C12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_C12.Click
 
+        cmb_S.Enabled = False
         cmb_S.BackColor = Color.White
         cmb_S.Text = X_Old_S(12)
         X_Update_S(12) = X_Old_S(12)
@@ -704,7 +712,8 @@ Public Class frm_New_Opt
 
         ' The label joins R and S with a dash; for example, R "5" and S "9+10" give "5-9+10".
         lbl_Rs.Text = cmb_R.Text & "-" & cmb_S.Text
-        X_Pref_R = Trim(lbl_Rs.Text)
+        X_Pref_RS = Trim(lbl_Rs.Text)
+        X_Pref_S = Trim(cmb_S.Text)
 
         X_Update_S(12) = Trim(cmb_S.Text)
 
@@ -712,7 +721,8 @@ Public Class frm_New_Opt
     Private Sub cmb_R_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_R.SelectedIndexChanged
 
         lbl_Rs.Text = cmb_R.Text & "-" & cmb_S.Text
-        X_Pref_S = Trim(lbl_Rs.Text)
+        X_Pref_RS = Trim(lbl_Rs.Text)
+        X_Pref_R = Trim(cmb_R.Text)
         X_Update_S(11) = Trim(cmb_R.Text)
 
     End Sub
@@ -804,6 +814,7 @@ Public Class frm_New_Opt
                 sSQL(5) = sSQL(5) & "COLOR_FORM = @COLOR_FORM,"
                 sSQL(5) = sSQL(5) & "MULTI_LOG = @MULTI_LOG,"
                 sSQL(5) = sSQL(5) & "ABIL_SCORCIATOIE = @ABIL_SCORCIATOIE,"
+                sSQL(5) = sSQL(5) & "UNIT_SSP = @UNIT_SSP,"
                 sSQL(5) = sSQL(5) & "PER_BACKUP = @PER_BACKUP,"
                 sSQL(5) = sSQL(5) & "PER_EXPORT = @PER_EXPORT,"
                 sSQL(5) = sSQL(5) & "PER_LOG = @PER_LOG,"
