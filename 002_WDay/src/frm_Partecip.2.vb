@@ -83,11 +83,11 @@ Partial Public Class frm_Partecip
         Dim X_Gr As LinearGradientBrush
 
         If X_Gradient = True Then
-            ' The end point takes Me.Width as its y value, so the gradient runs yellow to green
-            ' downwards over Width pixels. On a 400 x 300 form, full green would fall at y = 400,
-            ' below the bottom edge.
-            X_Gr = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), jkm, kjm)
+            ' The end point takes Me.Height as its y value, so the gradient runs yellow to green
+            ' downwards over Height pixels and reaches full green at the bottom edge.
+            X_Gr = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), jkm, kjm)
             e.Graphics.FillRectangle(X_Gr, 0, 0, Me.Width, Me.Height)
+            X_Gr.Dispose()
         End If
 
     End Sub
