@@ -124,7 +124,7 @@ Public Class frm_Send_Log
         My.Computer.Clipboard.SetText(X_p)
         If X_Internet = False Then
             X_Mes = X_Mes & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(141 + X_Lang_V))) & _
-                     vbCr & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(248))) & vbCr
+                     vbCr & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(248 + X_Lang_V))) & vbCr
             rtb_Avv_Send.Text = X_Mes
             btn_Send.Enabled = False
             rdb_Web.Enabled = False
@@ -159,6 +159,7 @@ Public Class frm_Send_Log
                 lineColor1, _
                 lineColor2)
             e.Graphics.FillRectangle(linGrBrush, 0, 0, Me.Width, Me.Height)
+            linGrBrush.Dispose()
         End If
     End Sub
 
@@ -209,7 +210,7 @@ Public Class frm_Send_Log
         If X_Mode_Send = 0 Then
             Exit Sub
         End If
-        X_Mes1 = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(131 + X_Lang_V))) & " " & X_Call_Use & "Anno " & X_Anno_Use
+        X_Mes1 = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(131 + X_Lang_V))) & " " & X_Call_Use & " Anno " & X_Anno_Use
         ' %0A is a URL-encoded line feed, which gives line breaks in the body of the mailto link.
         X_Mes2 = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(132 + X_Lang_V))) & "%0A"
         ' Str puts a leading space before a positive number, so Str(5) gives " 5".
@@ -338,6 +339,7 @@ Public Class frm_Send_Log
             X_Form_Pos_X = ((dr("POS_X")).ToString)
             X_Form_Pos_Y = ((dr("POS_Y")).ToString)
         End While
+        dr.Close()
         con_W.Close()
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
         Exit Sub
