@@ -61,13 +61,13 @@ Public Class frm_Situa_Coun
     End Sub
 
     ''' <summary>
-    ''' Closing is refused unless X_Esci is set, so the title-bar close box and Alt+F4 do nothing;
-    ''' only the Exit button or F2 can close this window.
+    ''' A user's close is refused unless X_Esci is set, so the title-bar close box and Alt+F4 do
+    ''' nothing; only the Exit button or F2 can close this window.
     ''' </summary>
     Private Sub frm_Situa_Coun_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'ATTENZIONE!!!!
         'PER VEDERE IL PRINCIPALE COMMENTARE TUTTE LE RIGHE SEGUENTI
-        If Not X_Esci Then
+        If Not X_Esci AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub
@@ -137,8 +137,9 @@ Public Class frm_Situa_Coun
 
     Private Sub frm_Situa_Coun_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         If X_Gradient Then
-            Dim myBrush As LinearGradientBrush = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Aqua, Color.Azure)
-            e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            Using myBrush As LinearGradientBrush = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Aqua, Color.Azure)
+                e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
 
@@ -200,6 +201,7 @@ Public Class frm_Situa_Coun
             X_Form_Pos_X = CInt(X_Rd_Pos("POS_X").ToString)
             X_Form_Pos_Y = CInt(X_Rd_Pos("POS_Y").ToString)
         End While
+        X_Rd_Pos.Close()
         con_W.Close()
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
     End Sub
