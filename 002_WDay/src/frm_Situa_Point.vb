@@ -61,12 +61,12 @@ Public Class frm_Situa_Point
     End Sub
 
     ''' <summary>
-    ''' The close is refused unless X_Esci is set. Only btn_Esc_Click (button or F2) sets it, so the
-    ''' title-bar close and Alt+F4 do nothing.
+    ''' A user's close is refused unless X_Esci is set. Only btn_Esc_Click (button or F2) sets it, so
+    ''' the title-bar close and Alt+F4 do nothing.
     ''' </summary>
     Private Sub frm_Situa_Point_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
 
             e.Cancel = True
 
@@ -174,6 +174,7 @@ Public Class frm_Situa_Point
             Dim FillBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), ColorOne, ColorTwo)
 
             e.Graphics.FillRectangle(FillBrush, 0, 0, Me.Width, Me.Height)
+            FillBrush.Dispose()
 
         End If
 
@@ -287,6 +288,7 @@ Public Class frm_Situa_Point
 
         Loop
 
+        Rd.Close()
         con_W.Close()
 
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
@@ -380,6 +382,7 @@ Public Class frm_Situa_Point
 
         Loop
 
+        Rd.Close()
         con_D.Close()
 
         ' Calcolo_Score reads these label texts back with CInt, so this method must run first.
@@ -397,120 +400,130 @@ Public Class frm_Situa_Point
 
         Dim X_Tot As Integer = 0
 
-        Dim Rd1 As SqlCeDataReader
-        Dim Rd2 As SqlCeDataReader
-        Dim Rd3 As SqlCeDataReader
-        Dim Rd4 As SqlCeDataReader
+        Dim Rd1 As SqlCeDataReader = Nothing
+        Dim Rd2 As SqlCeDataReader = Nothing
+        Dim Rd3 As SqlCeDataReader = Nothing
+        Dim Rd4 As SqlCeDataReader = Nothing
 
-        ' The F count (GEN_OPE = 'F') fills both the Hl and Ll rows, and the M count fills both
-        ' the Hh and Lh rows. Each row multiplies that count by its own point value.
-        Crea_sSQL(2)
+        Try
 
-        cmd = New SqlCeCommand(sSQL(2), con_W)
-        ' A Nothing call sign is sent as an empty string, so the query matches no call instead of
-        ' failing.
-        cmd.Parameters.AddWithValue("@CALL_USER", If(X_Call_Use, ""))
+            ' The F count (GEN_OPE = 'F') fills both the Hl and Ll rows, and the M count fills both
+            ' the Hh and Lh rows. Each row multiplies that count by its own point value.
+            Crea_sSQL(2)
 
-        If con_W.State = ConnectionState.Closed Then
-            con_W.Open()
-        End If
+            cmd = New SqlCeCommand(sSQL(2), con_W)
+            ' A Nothing call sign is sent as an empty string, so the query matches no call instead of
+            ' failing.
+            cmd.Parameters.AddWithValue("@CALL_USER", If(X_Call_Use, ""))
 
-        Rd1 = cmd.ExecuteReader
+            If con_W.State = ConnectionState.Closed Then
+                con_W.Open()
+            End If
 
-        Do While Rd1.Read
+            Rd1 = cmd.ExecuteReader
 
-            X_Tot = CInt(Rd1("X_Tot").ToString)
+            Do While Rd1.Read
 
-        Loop
+                X_Tot = CInt(Rd1("X_Tot").ToString)
 
-        ' The count goes into both panels, so switching panels needs no new query.
-        lbl_N_Qso_Hl.Text = Trim(Str(X_Tot))
-        lbl_N_Qso_Ll.Text = Trim(Str(X_Tot))
+            Loop
 
-        lbl_Tot_Hl.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Hl.Text)))
-        lbl_Tot_Ll.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Ll.Text)))
+            ' The count goes into both panels, so switching panels needs no new query.
+            lbl_N_Qso_Hl.Text = Trim(Str(X_Tot))
+            lbl_N_Qso_Ll.Text = Trim(Str(X_Tot))
 
-        X_Tot = 0
+            lbl_Tot_Hl.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Hl.Text)))
+            lbl_Tot_Ll.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Ll.Text)))
 
-        Crea_sSQL(1)
+            X_Tot = 0
 
-        cmd = New SqlCeCommand(sSQL(1), con_W)
-        cmd.Parameters.AddWithValue("@CALL_USER", If(X_Call_Use, ""))
+            Crea_sSQL(1)
 
-        If con_W.State = ConnectionState.Closed Then
-            con_W.Open()
-        End If
+            cmd = New SqlCeCommand(sSQL(1), con_W)
+            cmd.Parameters.AddWithValue("@CALL_USER", If(X_Call_Use, ""))
 
-        Rd2 = cmd.ExecuteReader
+            If con_W.State = ConnectionState.Closed Then
+                con_W.Open()
+            End If
 
-        Do While Rd2.Read
+            Rd2 = cmd.ExecuteReader
 
-            X_Tot = CInt(Rd2("X_Tot").ToString)
+            Do While Rd2.Read
 
-        Loop
+                X_Tot = CInt(Rd2("X_Tot").ToString)
 
-        con_W.Close()
+            Loop
 
-        lbl_N_Qso_Hh.Text = Trim(Str(X_Tot))
-        lbl_N_Qso_Lh.Text = Trim(Str(X_Tot))
+            con_W.Close()
 
-        lbl_Tot_Hh.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Hh.Text)))
-        lbl_Tot_Lh.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Lh.Text)))
+            lbl_N_Qso_Hh.Text = Trim(Str(X_Tot))
+            lbl_N_Qso_Lh.Text = Trim(Str(X_Tot))
 
-        Dim X_Tot2 As Integer = 0
-        X_Tot = 0
+            lbl_Tot_Hh.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Hh.Text)))
+            lbl_Tot_Lh.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Lh.Text)))
 
-        Crea_sSQL(3)
+            Dim X_Tot2 As Integer = 0
+            X_Tot = 0
 
-        cmd = New SqlCeCommand(sSQL(3), con_W)
-        cmd.Parameters.AddWithValue("@CALL_USER", If(X_Call_Use, ""))
+            Crea_sSQL(3)
 
-        If con_W.State = ConnectionState.Closed Then
-            con_W.Open()
-        End If
+            cmd = New SqlCeCommand(sSQL(3), con_W)
+            cmd.Parameters.AddWithValue("@CALL_USER", If(X_Call_Use, ""))
 
-        ' Annulled contacts are counted by reading every matching row. The count is displayed but
-        ' never enters the score.
-        Rd3 = cmd.ExecuteReader
+            If con_W.State = ConnectionState.Closed Then
+                con_W.Open()
+            End If
 
-        Do While Rd3.Read
+            ' Annulled contacts are counted by reading every matching row. The count is displayed but
+            ' never enters the score.
+            Rd3 = cmd.ExecuteReader
 
-            X_Tot = X_Tot + 1
+            Do While Rd3.Read
 
-        Loop
+                X_Tot = X_Tot + 1
 
-        con_W.Close()
+            Loop
 
-        lbl_Qso_Ann_L.Text = Trim(Str(X_Tot))
-        lbl_Qso_Ann_H.Text = Trim(Str(X_Tot))
+            con_W.Close()
 
-        X_Tot = 0
+            lbl_Qso_Ann_L.Text = Trim(Str(X_Tot))
+            lbl_Qso_Ann_H.Text = Trim(Str(X_Tot))
 
-        ' The country count is the number of distinct PREFIX_COL values among non-annulled rows. A
-        ' NULL prefix also counts as one value.
-        Crea_sSQL(5)
+            X_Tot = 0
 
-        cmd = New SqlCeCommand(sSQL(5), con_W)
-        cmd.Parameters.AddWithValue("@CALL_USER", If(X_Call_Use, ""))
+            ' The country count is the number of distinct PREFIX_COL values among non-annulled rows. A
+            ' NULL prefix also counts as one value.
+            Crea_sSQL(5)
 
-        If con_W.State = ConnectionState.Closed Then
-            con_W.Open()
-        End If
+            cmd = New SqlCeCommand(sSQL(5), con_W)
+            cmd.Parameters.AddWithValue("@CALL_USER", If(X_Call_Use, ""))
 
-        Rd4 = cmd.ExecuteReader
+            If con_W.State = ConnectionState.Closed Then
+                con_W.Open()
+            End If
 
-        Do While Rd4.Read
+            Rd4 = cmd.ExecuteReader
 
-            X_Tot = X_Tot + 1
+            Do While Rd4.Read
 
-        Loop
-        con_W.Close()
+                X_Tot = X_Tot + 1
 
-        lbl_N_Qso_Cl.Text = Trim(Str(X_Tot))
-        lbl_N_Qso_Ch.Text = Trim(Str(X_Tot))
+            Loop
+            con_W.Close()
 
-        lbl_Tot_C_H.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Ch.Text)))
-        lbl_Tot_C_L.Text = Trim(Str(X_Tot * CInt(lbl_P_Coun_L.Text)))
+            lbl_N_Qso_Cl.Text = Trim(Str(X_Tot))
+            lbl_N_Qso_Ch.Text = Trim(Str(X_Tot))
+
+            lbl_Tot_C_H.Text = Trim(Str(X_Tot * CInt(lbl_Punt_Ch.Text)))
+            lbl_Tot_C_L.Text = Trim(Str(X_Tot * CInt(lbl_P_Coun_L.Text)))
+
+        Finally
+            If Rd1 IsNot Nothing Then Rd1.Close()
+            If Rd2 IsNot Nothing Then Rd2.Close()
+            If Rd3 IsNot Nothing Then Rd3.Close()
+            If Rd4 IsNot Nothing Then Rd4.Close()
+            con_W.Close()
+        End Try
 
         X_Tot = 0
 
