@@ -46,7 +46,7 @@ Public Class frm_Situa_Qso
 
         ' Only the Exit button or F2 sets X_Esci, so the close box and Alt+F4 are cancelled here
         ' and the window stays open.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
 
@@ -246,6 +246,9 @@ Public Class frm_Situa_Qso
 
         End While
 
+        Dim_datareader_W.Close()
+        cmd.Dispose()
+
         con_W.Close()
 
         ' Setting Location raises LocationChanged, which fills X_Pos_Form_X/Y, so Salva_Pos has a
@@ -408,6 +411,7 @@ Public Class frm_Situa_Qso
 
             Dim lgBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), clr1, clr2)
             e.Graphics.FillRectangle(lgBrush, 0, 0, Me.Width, Me.Height)
+            lgBrush.Dispose()
 
         End If
 
