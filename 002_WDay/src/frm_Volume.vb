@@ -32,7 +32,6 @@ Public Class frm_Volume
         If X_Esci = False Then
             e.Cancel = True
         End If
-        X_Con_D.Dispose()
     End Sub
 
     Private Sub frm_Volume_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -111,12 +110,12 @@ Public Class frm_Volume
 
 
         If keyCode = (e.Control And e.Shift And Keys.Up) Then
-            Call btn_Aumen_Click(sender, e)
+            If btn_Aumen.Enabled Then Call btn_Aumen_Click(sender, e)
             Exit Sub
         End If
 
         If keyCode = (e.Control And e.Shift And Keys.Down) Then
-            Call btn_Meno_Click(sender, e)
+            If btn_Meno.Enabled Then Call btn_Meno_Click(sender, e)
             Exit Sub
         End If
 
@@ -141,8 +140,9 @@ Public Class frm_Volume
 
     Private Sub frm_Volume_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         If X_Gradient = True Then
-            Dim colors As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.Yellow, Color.Red)
-            e.Graphics.FillRectangle(colors, 0, 0, Me.Width, Me.Height)
+            Using colors As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Red)
+                e.Graphics.FillRectangle(colors, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
 
@@ -270,25 +270,28 @@ Public Class frm_Volume
         If X_Con_D.State = ConnectionState.Closed Then
             X_Con_D.Open()
         End If
-        Dim rdr As SqlServerCe.SqlCeDataReader = cmd.ExecuteReader()
-        ' On an empty table, X_Vol_Old and X_Vol_New keep their previous values and the sound
-        ' preference is set off. A non-numeric VAL_AUDIO makes CInt throw.
-        While rdr.Read()
-            Me.X_Vol_Old = CInt(rdr("VAL_AUDIO").ToString)
-            soundf = rdr("PREF_SOUND").ToString
-        End While
+        Try
+            Using rdr As SqlServerCe.SqlCeDataReader = cmd.ExecuteReader()
+                ' On an empty table, X_Vol_Old and X_Vol_New keep their previous values and the sound
+                ' preference is set off. A non-numeric VAL_AUDIO makes CInt throw.
+                While rdr.Read()
+                    Me.X_Vol_Old = CInt(rdr("VAL_AUDIO").ToString)
+                    soundf = rdr("PREF_SOUND").ToString
+                End While
+            End Using
 
-        ' Only an exact "Y" turns the sound preference on.
-        If soundf = "Y" Then
-            X_Stato_Vol = True
-        Else
-            X_Stato_Vol = False
-        End If
+            ' Only an exact "Y" turns the sound preference on.
+            If soundf = "Y" Then
+                X_Stato_Vol = True
+            Else
+                X_Stato_Vol = False
+            End If
 
-        X_Value_Rif = X_Vol_Old
-        X_Vol_New = X_Vol_Old
-
-        X_Con_D.Close()
+            X_Value_Rif = X_Vol_Old
+            X_Vol_New = X_Vol_Old
+        Finally
+            X_Con_D.Close()
+        End Try
     End Sub
 
     Private Sub tim_Rit_P_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tim_Rit_P.Tick
