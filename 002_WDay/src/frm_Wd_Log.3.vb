@@ -569,7 +569,7 @@ Partial Public Class frm_Wd_Log
         If x_Find Then
             lbl_Avvi.Visible = True
             lbl_Avvi.ForeColor = Color.Red
-            lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(111)))
+            lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(111 + X_Lang_V)))
             tim_Avv_2.Enabled = True
             Exit Sub
         End If
