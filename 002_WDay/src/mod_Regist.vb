@@ -4,7 +4,7 @@ Module mod_Regist
     Private X_New_Ins As String
     Dim X_Log As String = ""
     Public Sub Send_Reg(ByVal X_Sc As String, ByVal X_Ca As String, ByVal X_Em As String, ByVal X_Co As String, ByVal X_Sq As String)
-        Dim X_sw As System.IO.StreamWriter
+        Dim X_sw As System.IO.StreamWriter = Nothing
         Dim X_on_Line As String
         Dim X_St As String
         ' A time of 14:07:09 gives the suffix -140709, so each second yields a different file
@@ -38,6 +38,12 @@ Module mod_Regist
                 X_sw.WriteLine(X_Sq)
                 X_sw.Close()
             Catch ex As Exception
+                If X_sw IsNot Nothing Then
+                    Try
+                        X_sw.Close()
+                    Catch
+                    End Try
+                End If
                 MsgBox("Errore Ins")
                 ' When the file cannot be written, the upload is skipped.
                 Exit Sub
