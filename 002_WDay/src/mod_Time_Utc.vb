@@ -4,11 +4,11 @@ Module mod_Time_Utc
     Private X_St As String
     Public Sub Data_Time_Utc()
         data_Utc = DateTime.UtcNow
-        data1_Utc = DateTime.UtcNow
-        X_Year_Utc = DateTime.UtcNow.Year
-        X_Month_Utc = DateTime.UtcNow.Month
-        X_Day_Utc = DateTime.UtcNow.Day
-        X_Min_Agg = DateTime.UtcNow.Minute
+        data1_Utc = data_Utc
+        X_Year_Utc = data_Utc.Year
+        X_Month_Utc = data_Utc.Month
+        X_Day_Utc = data_Utc.Day
+        X_Min_Agg = data_Utc.Minute
         ' At 14:07:09 UTC, X_Time_Utc becomes 14:07:09, X_Time_Ucod becomes 1407, and X_Dat_Utc
         ' uses the dd/MM/yyyy form.
         X_Dat_Utc = Format$(data_Utc, "dd MM yyyy")
