@@ -6,6 +6,7 @@ Module mod_Zero
     ''' X_Err_Zero is only ever set here.
     ''' </summary>
     Public Sub Contr_Zero(ByVal X_Zero As String)
+        X_Err_Zero = False
         If X_Zero = "0" Then
             X_value_Z = Mid(X_Zero, 2, Len(X_Zero) - 1)
             X_Err_Zero = True
