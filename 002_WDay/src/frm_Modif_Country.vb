@@ -198,6 +198,7 @@ Public Class frm_Modif_Country
             myBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), color1, color2)
 
             e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            myBrush.Dispose()
 
         End If
 
@@ -375,6 +376,8 @@ Public Class frm_Modif_Country
         btn_M05.Visible = True
         btn_C05.Visible = False
 
+        cmb_Cont_S.Text = X_Old_Cou(4)
+
         btn_Sav_M.Focus()
 
     End Sub
@@ -438,8 +441,8 @@ Public Class frm_Modif_Country
         Else
 
             lbl_Dele.Text = X_Old_Cou(3)
-            btn_Del.Visible = False
-            btn_Undel.Visible = True
+            btn_Del.Visible = (X_Old_Cou(3) = "N")
+            btn_Undel.Visible = (X_Old_Cou(3) <> "N")
 
         End If
 
@@ -508,6 +511,7 @@ Public Class frm_Modif_Country
 
         End While
 
+        rea.Close()
         con_D.Close()
 
     End Sub
@@ -611,7 +615,7 @@ Public Class frm_Modif_Country
 
                 sSQL(6) &= "COUNTRY_NAME = '" & Sql_Txt(Trim(X_New_Cou(1))) & "',"
                 sSQL(6) &= "AT_NUM = " & CInt(X_New_Cou(2)) & ","
-                sSQL(6) &= "PREF_DEL = " & CInt(X_New_Cou(3)) & ","
+                sSQL(6) &= "PREF_DEL = '" & Sql_Txt(Trim(X_New_Cou(3))) & "',"
                 sSQL(6) &= "CONT_AT = '" & Sql_Txt(Trim(X_New_Cou(4))) & "',"
                 sSQL(6) &= "DESC_CON = '" & Sql_Txt(Trim(X_New_Cou(5))) & "',"
                 sSQL(6) &= "ZONE_CQ = '" & Sql_Txt(Trim(X_New_Cou(6))) & "',"
@@ -676,6 +680,7 @@ Public Class frm_Modif_Country
 
         End While
 
+        rea1.Close()
         con_W.Close()
 
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
@@ -723,6 +728,7 @@ Public Class frm_Modif_Country
 
         End While
 
+        rea.Close()
         con_D.Close()
 
     End Sub
@@ -770,6 +776,7 @@ Public Class frm_Modif_Country
 
         End While
 
+        rea.Close()
         con_D.Close()
 
     End Sub
@@ -816,6 +823,7 @@ Public Class frm_Modif_Country
 
         End While
 
+        rea.Close()
         con_D.Close()
 
     End Sub

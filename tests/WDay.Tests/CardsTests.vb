@@ -146,6 +146,12 @@ Public Class CardsTests
             Country_From_List(l, 20, "btn_Mod_Click",
                 Sub(c)
                     Assert.Equal("UNITED STATES", c.lbl_Cou_Name.Text)
+                    ' Clear puts back a continent changed after M, and leaves Delete offered.
+                    c.btn_M05.PerformClick()
+                    c.cmb_Cont_S.SelectedItem = "EU"
+                    Run(c, "btn_Clear_Click")
+                    Assert.Equal("NA", c.cmb_Cont_S.Text)
+                    Assert.True(c.btn_Del.Visible)
                     c.btn_M02.PerformClick()
                     c.cmb_Zon_Cer.SelectedItem = "2"
                     c.btn_Add_Zon.PerformClick()
@@ -159,7 +165,7 @@ Public Class CardsTests
             Assert.Equal("3,4,5,2", l.dgv_Coun(3, 6).Value.ToString)
         End Using
         Assert.Equal("N I IK 15", Db("Db_Gen.db", "SELECT PREF_DEL || ' ' || OM_PREFIX || ' ' || ZONE_CQ FROM COUNTRY WHERE PREFIX = 1"))
-        Assert.Equal("3,4,5,2 2 6,7,8 7", Db("Db_Gen.db", "SELECT ZONE_CQ || ' ' || CQ_ZON_DEF || ' ' || ITU_ZONE || ' ' || ITU_DEF FROM COUNTRY WHERE PREFIX = 20"))
+        Assert.Equal("3,4,5,2 2 6,7,8 7 NA", Db("Db_Gen.db", "SELECT ZONE_CQ || ' ' || CQ_ZON_DEF || ' ' || ITU_ZONE || ' ' || ITU_DEF || ' ' || CONT_AT FROM COUNTRY WHERE PREFIX = 20"))
     End Sub
 
     <Fact>
