@@ -29,6 +29,9 @@ Public Class BackupRestoreTests
             Using b As New frm_Backup()
                 b.GetType().GetField("X_Path", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(b, dir)
                 Run(b, "btn_Back_Click", b, EventArgs.Empty)
+                ' F2 while the backup runs leaves the form open, as its Exit button is locked.
+                Run(b, "frm_Backup_KeyDown", b, New KeyEventArgs(Keys.F2))
+                Assert.False(b.IsDisposed)
                 Run(b, "Esegui_Backup")
             End Using
             Dim zip As String = IO.Directory.GetFiles(dir, "WD_Bak_*.zip")(0)
