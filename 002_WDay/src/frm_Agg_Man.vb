@@ -146,6 +146,7 @@ Public Class frm_Agg_Man
             New System.Drawing.Drawing2D.LinearGradientBrush _
             (New Point(0, 0), New Point(0, MyBase.Height), Color1, Color2)
             e.Graphics.FillRectangle(GradientBrush, 0, 0, MyBase.Width, MyBase.Height)
+            GradientBrush.Dispose()
 
         End If
 
