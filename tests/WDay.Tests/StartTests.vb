@@ -98,6 +98,10 @@ Public Class StartTests
         r.txt_Email_2.Text = "m@x.orgx"
         Run(r, "btn_Regis_Click", Nothing, EventArgs.Empty)
         Assert.Equal("The two e-mails do not match.", r.lbl_Avv_R.Text)
+        ' Without a residence province (as for a station abroad) the e-mails are compared all the same.
+        r.txt_Pv_Rr.Text = ""
+        Run(r, "btn_Regis_Click", Nothing, EventArgs.Empty)
+        Assert.False(r.IsDisposed)
         r.txt_Email_2.Text = "m@x.org"
         r.txt_MF_R.Text = ""
         Run(r, "btn_Regis_Click", Nothing, EventArgs.Empty)
