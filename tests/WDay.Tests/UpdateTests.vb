@@ -34,6 +34,16 @@ Public Class UpdateTests
         X_Web_Addr(23) = "Agg_DbG.dat" : X_Web_Addr(24) = "Agg_DbL.dat"
     End Sub
 
+    ' Puts a file on the stand-in, as the organisers publish one.
+    Private Shared Sub Publish(ByVal port As Integer, ByVal path As String, ByVal text As String)
+        Dim X_File As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(X_File, text)
+        Using c As New Net.WebClient
+            c.UploadFile("http://127.0.0.1:" & port & "/" & path, X_File)
+        End Using
+        IO.File.Delete(X_File)
+    End Sub
+
     Private Shared Sub Click(ByVal f As Form, ByVal handler As String)
         f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
     End Sub
@@ -80,11 +90,13 @@ Public Class UpdateTests
         Assert.Equal("AUSTRIA", Db("SELECT COUNTRY_NAME FROM COUNTRY WHERE PREFIX = 70"))
     End Sub
 
-    ' Offline (X_Internet False, as Internet_Test leaves it) or online with no server answering.
+    ' Offline (X_Internet False, as Internet_Test leaves it), online with no server answering, or with a served
+    ' update whose statement fails: then the window still ends with Exit on.
     <Fact>
-    Public Sub Offline_or_without_the_server_the_database_stays_as_it_was()
+    Public Sub Offline_without_the_server_or_with_a_failing_update_the_database_stays_as_it_was()
         X_Per_Dow = TestDb.Fresh()
-        Set_Addresses(Free_Port())
+        Dim port As Integer = Free_Port()
+        Set_Addresses(port)
         X_Internet = False
         Data_Time_Utc()
         Using f As New frm_Agg_Man
@@ -101,12 +113,24 @@ Public Class UpdateTests
             Assert.False(X_Agg_Disp_D Or X_Agg_Disp_L)
             Click(f, "btn_Conf_Click")
         End Using
+        Dim p As Process = Start_Server(port)
+        Try
+            Publish(port, "upd/Agg_DbG_1_2026.dat", "DB_AGG<1<2026" & vbCrLf & "NO_STR<UPDATE NO_SUCH_TABLE SET PREFIX = 70" & vbCrLf & "END_AG" & vbCrLf)
+            Using f As New frm_Aggior_Auto
+                f.Controllo_Aggiorn()
+                Click(f, "btn_Conf_Click")
+                Assert.True(f.btn_End.Enabled)
+            End Using
+        Finally
+            p.Kill()
+        End Try
         Assert.Equal("0|0", Db("SELECT group_concat((AGG_NUM_D + AGG_NUM_L) || FILE_AGG, '|') FROM AGG_STATUS"))
         Assert.Equal("0", Db("SELECT COUNT(*) FROM COUNTRY WHERE PREFIX = 70"))
     End Sub
 
     ' With no server the check ends quietly (as at the program's start, nothing read yet); then it reads the served version
     ' three times in a row (start, and the clock's two ticks at hh:05:00) and a manual download follows at once.
+    ' A release older than the installed one (lower major, higher minor) is not offered.
     <Fact>
     Public Sub Software_check_reads_the_served_version()
         X_Per_Dow = TestDb.Fresh()
@@ -129,6 +153,12 @@ Public Class UpdateTests
                     m.txt_01.Text = "Agg_Man_Dbg_2026.dat"
                     Click(m, "btn_Down_Click")
                 End Using
+                Publish(port, "old/Setup_agg_Wd.dat", "0.99.99.99" & vbCrLf)
+                X_Web_Addr(17) = "http://127.0.0.1:" & port & "/old/"
+                X_Agg_Disp_S = True
+                f.Controllo_Soft_Vers()
+                Assert.Equal("0.99.99.99", X_Ver_New_Soft)
+                Assert.False(X_Agg_Disp_S)
             Finally
                 p.Kill()
             End Try
