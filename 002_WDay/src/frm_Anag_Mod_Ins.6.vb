@@ -79,6 +79,7 @@ Partial Public Class frm_Anag_Mod_Ins
             Dim c2 As Color = Color.Yellow
             Dim LGrad As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), c1, c2)
             e.Graphics.FillRectangle(LGrad, 0, 0, Me.Width, Me.Height)
+            LGrad.Dispose()
         End If
     End Sub
 
