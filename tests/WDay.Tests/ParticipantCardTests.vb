@@ -44,6 +44,16 @@ Public Class ParticipantCardTests
         Return f
     End Function
 
+    ' Types text key by key as the keyboard does: the box's KeyPress handlers see each key, and one
+    ' that they turn into Chr(0) is not typed.
+    Private Shared Sub Type(ByVal box As TextBox, ByVal text As String)
+        For Each c As Char In text
+            Dim k As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {k})
+            If Not k.Handled And k.KeyChar <> Chr(0) Then box.AppendText(k.KeyChar)
+        Next
+    End Sub
+
     Private Shared Function Card(ByVal col As String) As Object
         Return TestDb.Scalar("Db_Gen.db", "SELECT " & col & " FROM DIR_GEN WHERE CALL = '2AT7'")
     End Function
@@ -60,9 +70,13 @@ Public Class ParticipantCardTests
             Assert.False(f.btn_Delet.Enabled)
             f.txt_Oper_I.Text = "ANNA"
             f.txt_Gen_I.Text = "F"
+            ' A dot, dash or underscore is taken as the second character of an address.
+            Type(f.txt_Ema_1_I, "a.b@c.it")
+            Type(f.txt_Ema_2_I, "a.b@c.it")
             Save(f)
         End Using
         Assert.Equal("FRANCE", Card("COUNTRY_RES"))
+        Assert.Equal("a.b@c.it", Card("E_MAIL_1"))
         Assert.Equal("Y", Card("ABIL_WD"))
         Using f As frm_Anag_Mod_Ins = Open("2", "7")
             Assert.True(X_Modif)
