@@ -53,6 +53,9 @@ Public Class FilesTests
     Public Sub Export_then_import_into_a_new_database_gives_back_the_log()
         Log_In_Use(2)
         F.frm_Export.Show()
+        ' F9 before a format is chosen leaves the choices and Exit on.
+        F.frm_Export.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.frm_Export, {New KeyEventArgs(Keys.F9)})
+        Assert.True(F.frm_Export.rdb_Tras.Enabled And F.frm_Export.btn_Exi.Enabled)
         F.frm_Export.rdb_Tras.Checked = True
         F.frm_Export.btn_Exp.PerformClick()
         F.frm_Export.btn_Exi.PerformClick()
