@@ -449,10 +449,14 @@ Partial Public Class frm_Wd_Log
             ' "12/3" splits into "12" and "3". Only the first two parts are tested, so in "1/2/3"
             ' the "3" is never checked.
             wrk_string = ctx.Split(wrk_char)
-            ' A trailing stroke such as "12/" leaves an empty second part. The method then exits
-            ' with no error.
+            ' A trailing stroke such as "12/" leaves an empty second part, which is refused.
             x_Prefix = wrk_string(1) = ""
-            If x_Prefix Then Exit Sub
+            If x_Prefix Then
+                lbl_Avvi.Visible = True
+                lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
+                X_Error = True
+                Exit Sub
+            End If
             ' Both parts equal, as in "5/5", is refused.
             x_Prefix = wrk_string(0) = wrk_string(1)
             If x_Prefix Then
