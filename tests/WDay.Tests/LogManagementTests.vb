@@ -114,17 +114,34 @@ Public Class LogManagementTests
                 Assert.Equal("2AT7_WD_LAD_N_" & X_Year_Utc.Substring(2) & ".log", f.lbl_na_Log.Text)
                 Run(f, "btn_Crea_Click")
             End Using
+            ' With no year chosen yet, the current year's logs are counted all the same.
+            X_Anno_Use = 0
             Using f As New frm_Crea_Log()
                 f.Show()
                 Search(f, "3", "9")
                 f.chb_Cart.Checked = True
                 Run(f, "btn_Crea_Click")
             End Using
+            ' Paper ticked before the search, normal log taken: the search clears the tick and refuses.
+            ' Paper ticked after the search, paper log taken: refused too.
+            Using f As New frm_Crea_Log()
+                f.Show()
+                f.chb_Cart.Checked = True
+                Search(f, "2", "7")
+                Assert.Equal(S(10), f.lbl_Avvi.Text)
+                Assert.False(f.btn_Crea.Enabled)
+                Run(f, "btn_Clear_Click")
+                Search(f, "3", "9")
+                f.chb_Cart.Checked = True
+                Assert.Equal(S(10), f.lbl_Avvi.Text)
+                Assert.False(f.btn_Crea.Enabled)
+            End Using
             Run(mw, "Controllo_Log")
             Assert.True(mw.btn_Apri.Enabled)
         End Using
         Assert.Equal("N", Q("SELECT LOG_USE FROM ELENCO_LOG WHERE CALL_LOG = '2AT7' AND CART_LOG = 'N'"))
         Assert.Equal("3AT9_WD_LAD_C_" & X_Year_Utc.Substring(2) & ".log", Q("SELECT NAME_LOG FROM ELENCO_LOG WHERE LOG_USE = 'Y' AND CART_LOG = 'C'"))
+        Assert.Equal(2L, Q("SELECT LOG_NUM FROM ELENCO_LOG WHERE CALL_LOG = '3AT9'"))
     End Sub
 
     <Fact>
@@ -161,9 +178,12 @@ Public Class LogManagementTests
         Dim a As Integer = NewLog("2AT7", 1, "N", "Y")
         Dim b As Integer = NewLog("2AT7", 2, "C", "N")
         Qso("2AT7", 1)
+        Q("UPDATE ELENCO_LOG SET SEND_LOG = 'Y', NUM_SEND = 1 WHERE ID_LOG = " & b)
         Using g As New frm_Gestio_Log()
             g.Show()
             Pick(g, g.dgv_Log, 17, b)
+            ' A sent log shows orange.
+            Assert.Equal(Drawing.Color.Orange, g.lbl_I.BackColor)
             g.btn_Sel_Click(Nothing, Nothing)
             Assert.Equal("Y", LogField(b, "LOG_USE"))
             Pick(g, g.dgv_Log, 17, a)
@@ -252,6 +272,8 @@ Public Class LogManagementTests
         Fresh()
         X_Multilog = True
         Dim ids() As Integer = {NewLog("2AT7", 1, "N", "Y"), NewLog("2AT7", 2, "C", "N"), NewLog("3AT9", 3, "N", "N")}
+        ' A pairing of another year, which this year's pairings neither count nor clear.
+        Q("UPDATE ELENCO_LOG SET YEAR_LOG = " & (X_Anno_Use - 1) & ", ABBIN_LOG = 'Y' WHERE LOG_NUM = 0")
         Using p As New frm_Gest_Mult_Log()
             p.Show()
             For k As Integer = 0 To 2
@@ -260,7 +282,7 @@ Public Class LogManagementTests
             Next
             Run(p, "btn_Sav_Click")
             Assert.Equal({ids(0), ids(1), ids(2)}, {X_Key_F10, X_Key_F11, X_Key_F12})
-            Assert.Equal("F11", LogField(ids(1), "KEY_LOG"))
+            Assert.Equal("F11|2", LogField(ids(1), "KEY_LOG||'|'||NUM_ABBIN_LOG"))
             Run(p, "btn_Del_A_Click")
             Run(p, "btn_Sav_Click")
             Assert.Equal(0, X_Key_F10)
@@ -270,6 +292,6 @@ Public Class LogManagementTests
             Run(p, "btn_Sav_Click")
             Assert.Equal(S(461), p.lbl_Avv_M.Text)
         End Using
-        Assert.Equal(0L, Q("SELECT COUNT(*) FROM ELENCO_LOG WHERE ABBIN_LOG = 'Y'"))
+        Assert.Equal(1L, Q("SELECT COUNT(*) FROM ELENCO_LOG WHERE ABBIN_LOG = 'Y'"))
     End Sub
 End Class

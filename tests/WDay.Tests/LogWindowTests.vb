@@ -1,5 +1,6 @@
 ' The logging window (frm_Wd_Log) on fresh databases, driven through its own handlers: a QSO typed and saved,
-' the checks of find and save, the change and the cancellation through frm_Modif_Log, the deletion of the last QSO.
+' the checks of find and save, a missing call inserted through frm_Insert_Log, the change and the cancellation
+' through frm_Modif_Log, the deletion of the last QSO.
 Imports System.Reflection
 
 Public Class LogWindowTests
@@ -12,7 +13,7 @@ Public Class LogWindowTests
         TestDb.Fresh()
         ' Default instances connect where the data was when they were made.
         F.frm_Wd_Log = Nothing : F.frm_Modif_Log = Nothing : F.frm_Situa_Point = Nothing
-        F.frm_Situa_Coun = Nothing : F.frm_Situa_Qso = Nothing
+        F.frm_Situa_Coun = Nothing : F.frm_Situa_Qso = Nothing : F.frm_Insert_Log = Nothing : F.frm_Send_Ftp = Nothing
         ' The log in use, as frm_Main.Legge_Log_Uso leaves it: ELENCO_LOG row 2 of 1AT100, next QSO 1.
         TestDb.Scalar("Wd.db", "INSERT INTO ELENCO_LOG (LOG_NUM,CALL_LOG,YEAR_LOG,TIPO_CONTEST,PROG_LOG,LOG_USE) VALUES (1,'1AT100',2026,3,1,'Y')")
         TestDb.Scalar("Db_Gen.db", "INSERT INTO DIR_GEN (CALL,OPER,M_F,AT_NOAT,CQ_ZONE,ITU_ZON,ABIL_WD,ABIL_SOSPESA) VALUES " &
@@ -58,6 +59,30 @@ Public Class LogWindowTests
         Run(W, "dgv_Log_CellClick", W.dgv_Log, New DataGridViewCellEventArgs(0, r))
     End Sub
 
+    ' Insert on a call missing from DIR_GEN opens frm_Insert_Log with ShowDialog: act fills it, then Save.
+    Private Sub Insert(ByVal pre As String, ByVal unit As String, ByVal act As Action(Of frm_Insert_Log))
+        Find(pre, "AT", unit)
+        Dim err As Exception = Nothing
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                Dim d As frm_Insert_Log = F.frm_Insert_Log
+                                ' The click lets events run before the dialog is shown.
+                                If Not d.Visible Then Return
+                                tm.Stop()
+                                Try
+                                    act(d)
+                                    d.btn_Sav_M.PerformClick()
+                                Catch ex As Exception
+                                    err = ex
+                                End Try
+                                If Not d.IsDisposed Then Run(d, "btn_Exi_Click", Nothing, EventArgs.Empty)
+                            End Sub
+        tm.Start()
+        W.btn_Inserim.PerformClick()
+        tm.Dispose()
+        If err IsNot Nothing Then Throw New Exception("In the dialog", err)
+    End Sub
+
     <Fact>
     Public Sub A_QSO_typed_and_saved_lands_in_LOG_WD_the_grid_and_the_score()
         Log_1AT200()
@@ -85,6 +110,9 @@ Public Class LogWindowTests
         Find("3", "AT", "5")
         Assert.Equal(S(586), W.lbl_Avvi.Text)
         Assert.False(W.btn_Sav.Enabled)
+        Find("1/", "AT", "200")
+        Assert.Equal(S(18), W.lbl_Avvi.Text)
+        Assert.False(W.btn_Sav.Enabled)
         Find("1", "AT", "200")
         Run(W, "btn_Sav_Click", Nothing, EventArgs.Empty)
         Assert.Equal(S(104), W.lbl_Avvi.Text)
@@ -93,6 +121,36 @@ Public Class LogWindowTests
         Find("1", "AT", "200")
         Assert.StartsWith(S(245) & " 1-5", W.lbl_Avvi.Text)
         Assert.False(W.btn_Sav.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub A_missing_call_inserted_from_the_log_window_lands_in_DIR_GEN_and_is_found()
+        ' Save sends the new card as Send_Reg does: its file goes to the program's Ins folder and FTP_SITE.
+        Dim dir As String = CStr(AppDomain.CurrentDomain.GetData("DataDirectory"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Ins"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "Ins"))
+        TestDb.Scalar("Wd.db", "UPDATE OPTION_PROG SET FTP_SITE = 'file://" & dir & "/'")
+        Data_Time_Utc()
+        ' Living in Rome, transmitting from Milan; the residence box is left once more afterwards.
+        Insert("1", "999", Sub(d)
+                               d.txt_Oper_I.Text = "LUCA"
+                               d.cmb_Pvre.SelectedItem = "RM"
+                               d.cmb_Pvrt.SelectedItem = "MI"
+                               d.cmb_Pvre.Focus()
+                               d.txt_It_E_I.Focus()
+                               d.txt_It_E_I.Text = "N"
+                           End Sub)
+        Assert.True(W.btn_Sav.Enabled)
+        ' A zone of the country other than its default.
+        Insert("20", "7", Sub(d)
+                              d.txt_Oper_I.Text = "PAOLO"
+                              d.cmb_Zon.SelectedItem = "3"
+                              d.txt_It_E_I.Text = "N"
+                          End Sub)
+        Assert.Equal("LUCA|M|RM|LAZ|MI|LOM|MI|LOM|MI|LOM|15", TestDb.Scalar("Db_Gen.db", "SELECT OPER||'|'||M_F||'|'||PROV_RES_SIG||'|'||" &
+            "REG_RES_SIG||'|'||PROV_RTX_SIG_IT||'|'||REG_RTX_SIG_IT||'|'||PROV_RTX_SIG_NAZ||'|'||REG_RTX_SIG_NAZ||'|'||PROV_RTX_SIG_WD||'|'||" &
+            "REG_RTX_SIG_WD||'|'||CQ_ZONE FROM DIR_GEN WHERE CALL = '1AT999'"))
+        Assert.Equal("PAOLO|3", TestDb.Scalar("Db_Gen.db", "SELECT OPER||'|'||CQ_ZONE FROM DIR_GEN WHERE CALL = '20AT7'"))
     End Sub
 
     <Fact>
