@@ -57,8 +57,8 @@ Public Class frm_Main
 
     Private Sub frm_Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Only btn_Exi_Click and the Esci menu item set X_Esci, so closing from the title bar or
-        ' with Alt+F4 is cancelled here.
-        If X_Esci = False Then e.Cancel = True
+        ' with Alt+F4 is cancelled here; a Windows shutdown is let through.
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
 
     ''' <summary>

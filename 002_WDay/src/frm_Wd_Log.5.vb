@@ -36,8 +36,8 @@ Partial Public Class frm_Wd_Log
     End Sub
 
     Private Sub frm_Wd_Log_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Only btn_Uscit_Click (button, F2 or the File menu) sets X_Esci.
-        If X_Esci = False Then e.Cancel = True
+        ' Only btn_Uscit_Click (button, F2 or the File menu) sets X_Esci; a Windows shutdown is let through.
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
 
     Private Sub frm_Wd_Log_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
