@@ -145,6 +145,7 @@ Public Class frm_Copy_Log
             ' length equal to the form width.
             Dim iGradientBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), iStartColor, iEndColor)
             e.Graphics.FillRectangle(iGradientBrush, 0, 0, Me.Width, Me.Height)
+            iGradientBrush.Dispose()
         End If
     End Sub
     ''' <summary>

@@ -57,6 +57,7 @@ Public Class frm_Elenco_Country
         If X_Gradient = True Then
             Dim myBrush As System.Drawing.Drawing2D.LinearGradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Orange, Color.Yellow)
             e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            myBrush.Dispose()
         End If
     End Sub
 

@@ -120,6 +120,7 @@ Public Class frm_Import_Log
             Dim stopColor As Color = Color.Green
             Dim g = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), startColor, stopColor)
             e.Graphics.FillRectangle(g, 0, 0, Me.Width, Me.Height)
+            g.Dispose()
         End If
     End Sub
     '

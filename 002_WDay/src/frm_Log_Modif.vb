@@ -126,6 +126,7 @@ Public Class frm_Log_Modif
             Dim G2 As Color = Color.Yellow
             Dim blend As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), G1, G2)
             e.Graphics.FillRectangle(blend, 0, 0, Me.Width, Me.Height)
+            blend.Dispose()
         End If
     End Sub
 

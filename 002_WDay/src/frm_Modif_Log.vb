@@ -151,6 +151,7 @@ Public Class frm_Modif_Log
         If X_Gradient Then
             Dim myBrush As LinearGradientBrush = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Red)
             e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            myBrush.Dispose()
         End If
     End Sub
 

@@ -167,6 +167,7 @@ Public Class frm_Print
         If X_Gradient = True Then
             Dim lineGradientBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Red)
             e.Graphics.FillRectangle(lineGradientBrush, 0, 0, Me.Width, Me.Height)
+            lineGradientBrush.Dispose()
         End If
     End Sub
 

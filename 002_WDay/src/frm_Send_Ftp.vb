@@ -91,6 +91,7 @@ Public Class frm_Send_Ftp
         If X_Gradient = True Then
             Dim LGrad As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Cyan)
             e.Graphics.FillRectangle(LGrad, 0, 0, Me.Width, Me.Height)
+            LGrad.Dispose()
         End If
     End Sub
 

@@ -128,7 +128,9 @@ Partial Public Class frm_Wd_Log
 
     Private Sub frm_Wd_Log_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         If X_Gradient = True Then
-            e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Cyan, Color.Azure), 0, 0, Me.Width, Me.Height)
+            Using brush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Cyan, Color.Azure)
+                e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
 
