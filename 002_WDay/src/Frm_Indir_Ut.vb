@@ -98,7 +98,7 @@ Public Class frm_Indir_Ut
         If X_Gradient = True Then
             Dim C2 As Color = System.Drawing.Color.Cyan
             Dim C1 As Color = System.Drawing.Color.DarkBlue
-            Using LGBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), C2, C1)
+            Using LGBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), C2, C1)
                 e.Graphics.FillRectangle(LGBrush, 0, 0, Me.Width, Me.Height)
             End Using
         End If

@@ -216,7 +216,7 @@ Public Class frm_Regist
         'define the form graphics
         MyGrfx = e.Graphics
         'create the background brush for the form
-        BrushBack = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), MyColor1, MyColor2)
+        BrushBack = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), MyColor1, MyColor2)
         'fill the background of the form
         MyGrfx.FillRectangle(BrushBack, 0, 0, Me.Width, Me.Height)
 

@@ -141,9 +141,7 @@ Public Class frm_Copy_Log
         If X_Gradient = True Then
             Dim iStartColor As System.Drawing.Color = Color.Cyan
             Dim iEndColor As System.Drawing.Color = Color.Blue
-            ' The end point uses the width on the Y axis, so the gradient runs downward over a
-            ' length equal to the form width.
-            Dim iGradientBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), iStartColor, iEndColor)
+            Dim iGradientBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), iStartColor, iEndColor)
             e.Graphics.FillRectangle(iGradientBrush, 0, 0, Me.Width, Me.Height)
             iGradientBrush.Dispose()
         End If

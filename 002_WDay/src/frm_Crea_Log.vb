@@ -134,7 +134,7 @@ Public Class frm_Crea_Log
         If X_Gradient = True Then
             Dim c1 As Color = Color.Lime
             Dim c2 As Color = Color.Yellow
-            Using LGrad As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), c1, c2)
+            Using LGrad As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), c1, c2)
                 e.Graphics.FillRectangle(LGrad, 0, 0, Me.Width, Me.Height)
             End Using
         End If

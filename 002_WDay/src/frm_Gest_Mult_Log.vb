@@ -137,7 +137,7 @@ Public Class frm_Gest_Mult_Log
             Dim customBrush As System.Drawing.Drawing2D.LinearGradientBrush = _
             New System.Drawing.Drawing2D.LinearGradientBrush( _
             New Point(0, 0), _
-            New Point(0, Me.Width), _
+            New Point(0, Me.Height), _
             topColor, bottomColor)
             e.Graphics.FillRectangle(customBrush, 0, 0, Me.Width, Me.Height)
             customBrush.Dispose()

@@ -163,7 +163,7 @@ Public Class frm_Gestio_Log
             Dim Col1 As Color = System.Drawing.Color.Yellow
             Dim Col2 As Color = System.Drawing.Color.Red
             ' Create System.Drawing.Drawing2D.LinearGradientBrush object
-            Dim myBrush As System.Drawing.Drawing2D.LinearGradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Width), Col1, Col2)
+            Dim myBrush As System.Drawing.Drawing2D.LinearGradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Height), Col1, Col2)
             ' Overwrite background by using the FillRectangle method of the System.Drawing.Graphics object
             e.Graphics.FillRectangle(myBrush, 0, 0, Width, Height)
             myBrush.Dispose()

@@ -161,7 +161,7 @@ Public Class frm_New_Opt
             e.Graphics.FillRectangle(myBackBrush, 0, 0, Me.Width, Me.Height)
             myBackBrush.Dispose()
         Else
-            Dim myBackBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.Transparent, Color.Transparent)
+            Dim myBackBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Transparent, Color.Transparent)
             e.Graphics.FillRectangle(myBackBrush, 0, 0, Me.Width, Me.Height)
             myBackBrush.Dispose()
         End If

@@ -150,12 +150,10 @@ Public Class frm_Send_Log
         If X_Gradient = True Then
             lineColor1 = System.Drawing.Color.Cyan
             lineColor2 = System.Drawing.Color.Blue
-            ' Both points have x = 0, so the gradient runs top to bottom and repeats after
-            ' Me.Width pixels.
             Dim linGrBrush As System.Drawing.Drawing2D.LinearGradientBrush = _
                 New System.Drawing.Drawing2D.LinearGradientBrush _
                 (New System.Drawing.Point(0, 0), _
-                New System.Drawing.Point(0, Me.Width), _
+                New System.Drawing.Point(0, Me.Height), _
                 lineColor1, _
                 lineColor2)
             e.Graphics.FillRectangle(linGrBrush, 0, 0, Me.Width, Me.Height)
