@@ -523,7 +523,7 @@ Public Class frm_Main
             Case 5
                 sSQL(5) = "SELECT * FROM EMAIL_INDIR "
             Case 6 ' Tipo Contest
-                sSQL(6) = "SELECT * FROM ELENCO_LOG WHERE KEY_LOG = @KeyLog"
+                sSQL(6) = "SELECT * FROM ELENCO_LOG WHERE KEY_LOG = @KeyLog AND YEAR_LOG = @YearLog"
             Case 7 'Link WEB
                 sSQL(7) = "SELECT * FROM ADDRESS_WEB WHERE CONT_TIPE = 3 "
             Case 8
@@ -923,6 +923,7 @@ Public Class frm_Main
                 Crea_sSQL(6)
                 cmd = New SqlCeCommand(sSQL(6), con_W)
                 cmd.Parameters.AddWithValue("@KeyLog", X_Cerc_Key)
+                cmd.Parameters.AddWithValue("@YearLog", X_Anno_Use)
                 If con_W.State = ConnectionState.Closed Then con_W.Open()
                 X_Reader = cmd.ExecuteReader()
                 Do While (X_Reader.Read())

@@ -272,8 +272,8 @@ Public Class LogManagementTests
         Fresh()
         X_Multilog = True
         Dim ids() As Integer = {NewLog("2AT7", 1, "N", "Y"), NewLog("2AT7", 2, "C", "N"), NewLog("3AT9", 3, "N", "N")}
-        ' A pairing of another year, which this year's pairings neither count nor clear.
-        Q("UPDATE ELENCO_LOG SET YEAR_LOG = " & (X_Anno_Use - 1) & ", ABBIN_LOG = 'Y' WHERE LOG_NUM = 0")
+        ' A pairing of another year, which this year's pairings neither count, clear nor load.
+        Q("UPDATE ELENCO_LOG SET YEAR_LOG = " & (X_Anno_Use - 1) & ", ABBIN_LOG = 'Y', KEY_LOG = 'F10' WHERE LOG_NUM = 0")
         Using p As New frm_Gest_Mult_Log()
             p.Show()
             For k As Integer = 0 To 2
