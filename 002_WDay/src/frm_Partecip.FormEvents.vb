@@ -78,14 +78,14 @@ Partial Public Class frm_Partecip
     End Sub
 
     Private Sub frm_Partecip_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim jkm As Color = Color.Yellow
-        Dim kjm As Color = Color.Green
+        Dim X_Col_Top As Color = Color.Yellow
+        Dim X_Col_Bottom As Color = Color.Green
         Dim X_Gr As LinearGradientBrush
 
         If X_Gradient = True Then
             ' The end point takes Me.Height as its y value, so the gradient runs yellow to green
             ' downwards over Height pixels and reaches full green at the bottom edge.
-            X_Gr = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), jkm, kjm)
+            X_Gr = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Col_Top, X_Col_Bottom)
             e.Graphics.FillRectangle(X_Gr, 0, 0, Me.Width, Me.Height)
             X_Gr.Dispose()
         End If
