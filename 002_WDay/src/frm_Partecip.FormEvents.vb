@@ -140,7 +140,6 @@ Partial Public Class frm_Partecip
         Dim G_Agg_N As String = ""
         Dim G_Agg_L As String = ""
         Dim G_Agg_A As String = ""
-        Dim x As String = ""
 
         Crea_sSQL(12)
 
@@ -149,7 +148,6 @@ Partial Public Class frm_Partecip
             con_D.Open()
         End If
         dtrA = cmd.ExecuteReader
-        x = ""
         While dtrA.Read = True
             G_Agg_N = dtrA.Item("AGG_NUM_D").ToString
             G_Agg_L = dtrA.Item("AGG_NUM_L").ToString

@@ -12,10 +12,6 @@ Partial Public Class frm_Partecip
         ' changes nothing. The statement is only built here, not run.
         Dim X_Int_1 As Int32
         Dim X_Str_1 As String
-        Dim x_Form_Id As Integer
-        Dim x_Form_Pos_X As Integer
-        Dim x_Form_Pos_Y As Integer
-        Dim x_Agg As Integer
         '
         Select Case X_Sc
             '
