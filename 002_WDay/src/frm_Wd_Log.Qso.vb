@@ -17,8 +17,6 @@ Partial Public Class frm_Wd_Log
         Dim k As Integer
         Dim i As String
         Dim a As String
-        Dim ctx() As String
-        Dim x_Cmb As Boolean
 
         cmb_Ora.Items.Clear()
         cmb_Time.Items.Clear()
@@ -28,8 +26,7 @@ Partial Public Class frm_Wd_Log
             ' length test. A single digit then gets a leading zero: 7 becomes " 7", then "7", then
             ' "07".
             i = Trim(Str(k))
-            x_Cmb = i.Length = 1
-            If x_Cmb Then i = "0" & i
+            If i.Length = 1 Then i = "0" & i
             cmb_Ora.Items.Add(i)
             k += 1
         Loop Until k > 23
@@ -37,20 +34,15 @@ Partial Public Class frm_Wd_Log
         k = 0
         Do
             a = Trim(Str(k))
-            x_Cmb = a.Length = 1
-            If x_Cmb Then a = "0" & a
+            If a.Length = 1 Then a = "0" & a
             cmb_Time.Items.Add(a)
             k += 1
         Loop Until k > 59
 
         cmb_Date.Items.Clear()
         ' Only entries 1 and 2 of X_Date_Contest are offered; entry 0 is not read.
-        ReDim ctx(1)
-        ctx(0) = X_Date_Contest(1)
-        ctx(1) = X_Date_Contest(2)
-
-        cmb_Date.Items.Add(ctx(0))
-        cmb_Date.Items.Add(ctx(1))
+        cmb_Date.Items.Add(X_Date_Contest(1))
+        cmb_Date.Items.Add(X_Date_Contest(2))
         ' This text is not one of the items. It only shows until a date is picked.
         cmb_Date.Text = "Select Date"
 
@@ -100,7 +92,6 @@ Partial Public Class frm_Wd_Log
         Dim a As String = ""
         Dim ctx2 As String = ""
         Dim ctx As String
-        Dim C As Color
 
         X_Error = False
         Crea_sSQL(8)
@@ -237,7 +228,6 @@ Partial Public Class frm_Wd_Log
     ''' this order, or the indexes throw.
     ''' </summary>
     Private Sub Show_Data()
-        Dim C As Color
 
         Crea_sSQL(0)
         cmd = New SqlCeCommand(sSQL(0), con_W)
@@ -334,7 +324,6 @@ Partial Public Class frm_Wd_Log
 
     Private Sub Colora_Dgv_Log()
         Dim k As Integer
-        Dim C As Color
 
         With dgv_Log
             For k = 0 To dgv_Log.RowCount - 1
@@ -352,7 +341,6 @@ Partial Public Class frm_Wd_Log
     Private Sub Controllo_News()
         Dim N As Integer = 0
         Dim myReader As SqlCeDataReader
-        Dim C As Color
 
 
         Crea_sSQL(13)
@@ -432,34 +420,25 @@ Partial Public Class frm_Wd_Log
     ''' </summary>
     Private Sub Controllo_Prefix()
         Dim x_wrk As String
-        Dim wrk_char As Char
         Dim wrk_string() As String
-        Dim ctx As String
-        Dim x_Prefix As Boolean
 
         If txt_Pre_N.TextLength = 0 Then Exit Sub
         X_Error = False
         x_wrk = Trim(txt_Pre_N.Text)
-        x_Prefix = InStr(x_wrk, "/") <> 0
 
-        If x_Prefix = True Then
-
-            ctx = x_wrk
-            wrk_char = "/"c
+        If InStr(x_wrk, "/") <> 0 Then
             ' "12/3" splits into "12" and "3". Only the first two parts are tested, so in "1/2/3"
             ' the "3" is never checked.
-            wrk_string = ctx.Split(wrk_char)
+            wrk_string = x_wrk.Split("/"c)
             ' A trailing stroke such as "12/" leaves an empty second part, which is refused.
-            x_Prefix = wrk_string(1) = ""
-            If x_Prefix Then
+            If wrk_string(1) = "" Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
                 Exit Sub
             End If
             ' Both parts equal, as in "5/5", is refused.
-            x_Prefix = wrk_string(0) = wrk_string(1)
-            If x_Prefix Then
+            If wrk_string(0) = wrk_string(1) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(509 + X_Lang_V)))
                 X_Error = True
@@ -467,18 +446,14 @@ Partial Public Class frm_Wd_Log
             End If
             ' Each part is compared with X_Impos(0) as a whole number. CInt throws on text that is
             ' not numeric.
-            x_Prefix = CInt(wrk_string(0)) > X_Impos(0)
-            If x_Prefix Then
+            If CInt(wrk_string(0)) > X_Impos(0) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = "Stroke " & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
                 Exit Sub
             End If
 
-            x_Prefix = CInt(wrk_string(1)) > X_Impos(0)
-
-
-            If x_Prefix Then
+            If CInt(wrk_string(1)) > X_Impos(0) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
@@ -486,8 +461,7 @@ Partial Public Class frm_Wd_Log
             End If
         Else
 
-            x_Prefix = CInt(txt_Pre_N.Text) > X_Impos(0)
-            If x_Prefix Then
+            If CInt(txt_Pre_N.Text) > X_Impos(0) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
@@ -502,39 +476,28 @@ Partial Public Class frm_Wd_Log
     ''' say which one failed, and stays 0 when all pass.
     ''' </summary>
     Private Sub Controllo_Errori()
-        Dim x_Err As Boolean
         X_Err_Num = 0
         X_Error = False
 
-        x_Err = txt_Prog_R.TextLength < 1
-
-        If x_Err Then
+        If txt_Prog_R.TextLength < 1 Then
             X_Err_Num = 1
             X_Error = True
             Exit Sub
         End If
         ' Len gives a number that Trim turns into text; the comparison converts it back. The
         ' country name must be at least 3 characters long.
-        x_Err = Trim(Len(lbl_Coun_L.Text)) < 3
-
-        If x_Err Then
+        If Trim(Len(lbl_Coun_L.Text)) < 3 Then
             X_Err_Num = 2
             X_Error = True
             Exit Sub
         End If
-        x_Err = Trim(Len(lbl_Data.Text)) < 3
-
-        If x_Err Then
+        If Trim(Len(lbl_Data.Text)) < 3 Then
             X_Err_Num = 3
             X_Error = True
             Exit Sub
         End If
         ' Only exactly "F" or "M" passes, so an empty or lowercase value sets error 4.
-        x_Err = lbl_Gen.Text = "F" Or lbl_Gen.Text = "M"
-
-
-        If x_Err Then
-        Else
+        If lbl_Gen.Text <> "F" And lbl_Gen.Text <> "M" Then
             X_Err_Num = 4
             X_Error = True
         End If
@@ -544,7 +507,6 @@ Partial Public Class frm_Wd_Log
     Private Sub dgv_Log_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_Log.CellClick
         Dim x_let, x_Let2 As String
         Dim k As Integer
-        Dim x_Find As Boolean
 
 
         Dim x_Log_Del As String
@@ -554,7 +516,6 @@ Partial Public Class frm_Wd_Log
         Dim i As Integer
 
         Dim A As String
-        Dim C As Color
 
         If dgv_Log.RowCount < 1 Then Exit Sub
         lbl_Avvi.Visible = False
@@ -568,9 +529,7 @@ Partial Public Class frm_Wd_Log
 
 
         ' A "Y" in column 8 shows a notice and stops before any field is loaded.
-        x_Find = X_Row(8) = "Y"
-
-        If x_Find Then
+        If X_Row(8) = "Y" Then
             lbl_Avvi.Visible = True
             lbl_Avvi.ForeColor = Color.Red
             lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(111 + X_Lang_V)))
@@ -580,8 +539,7 @@ Partial Public Class frm_Wd_Log
 
         ' X_Row(0) is text compared with an Integer. Delete appears only on the row whose P.i
         ' equals the row count, for example P.i "12" in a grid of 12 rows.
-        x_Find = X_Row(0) = dgv_Log.RowCount
-        If x_Find Then
+        If X_Row(0) = dgv_Log.RowCount Then
             btn_Del.Visible = True
         Else
             btn_Del.Visible = False
@@ -592,8 +550,7 @@ Partial Public Class frm_Wd_Log
 
         stroke_x = ""
         l = 0
-        x_Find = InStr(X_Row(2), "/") <> 0
-        If x_Find Then
+        If InStr(X_Row(2), "/") <> 0 Then
             ' InStr counts from 1, so l is the length of the text before the stroke. "IK/ABC"
             ' gives the image key "_IK".
             l = InStr(X_Row(2), "/", CompareMethod.Text) - 1
@@ -604,8 +561,7 @@ Partial Public Class frm_Wd_Log
             ' starts with a letter gives just "_".
             For i = 0 To Len((X_Row(2))) - 1
                 A = X_Row(2).Substring(i, 1)
-                x_Find = (Asc(A) > 47 And Asc(A) < 58)
-                If x_Find Then
+                If Asc(A) > 47 And Asc(A) < 58 Then
                     x_Log_Del = x_Log_Del & A
                 Else
                     Exit For
@@ -620,9 +576,7 @@ Partial Public Class frm_Wd_Log
 
         ' Rows marked "Y" in column 15 only show a notice. The edit fields are loaded only for
         ' other rows.
-        x_Find = X_Row(15) = "Y"
-
-        If x_Find Then
+        If X_Row(15) = "Y" Then
             lbl_Avvi.Visible = True
             lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(111 + X_Lang_V)))
         Else
@@ -672,7 +626,6 @@ Partial Public Class frm_Wd_Log
         Dim x_Len As Integer
         Dim x_Call As String
         Dim x_Prefix As String
-        Dim x_Find As Boolean
 
         If txt_Pre_N.TextLength < 1 Then Exit Sub
         x_Call = txt_Pre_N.Text
@@ -680,17 +633,14 @@ Partial Public Class frm_Wd_Log
         ' "AB" (the character before the call is dropped) and the call is "CDE".
         x_Len = txt_Pre_N.TextLength - X_Rice_pos
         x_Prefix = ""
-        x_Find = X_Rice_pos > 0
-        If x_Find Then
+        If X_Rice_pos > 0 Then
             x_Prefix = x_Call.Substring(0, X_Rice_pos - 1)
         Else
             ' With X_Rice_pos = 0 the prefix and the call are both the whole text.
             x_Prefix = x_Call
         End If
         x_Call = x_Call.Substring(X_Rice_pos, x_Len)
-        x_Find = X_Stroke
-
-        If x_Find Then
+        If X_Stroke Then
             frm_Insert_Log.lbl_Call_Log.Text = x_Call + txt_Club.Text + txt_Unit.Text
             frm_Insert_Log.lbl_Pre_I.Text = x_Call
             frm_Insert_Log.lbl_Stroke.Text = "Y"
