@@ -15,8 +15,8 @@ Partial Public Class frm_Wd_Log
     ''' </summary>
     Private Sub Carica_Cmb()
         Dim k As Integer
-        Dim i As String
-        Dim a As String
+        Dim X_Ora As String
+        Dim X_Minuti As String
 
         cmb_Ora.Items.Clear()
         cmb_Time.Items.Clear()
@@ -25,17 +25,17 @@ Partial Public Class frm_Wd_Log
             ' Str puts a leading space before a non-negative number, so Trim is needed before the
             ' length test. A single digit then gets a leading zero: 7 becomes " 7", then "7", then
             ' "07".
-            i = Trim(Str(k))
-            If i.Length = 1 Then i = "0" & i
-            cmb_Ora.Items.Add(i)
+            X_Ora = Trim(Str(k))
+            If X_Ora.Length = 1 Then X_Ora = "0" & X_Ora
+            cmb_Ora.Items.Add(X_Ora)
             k += 1
         Loop Until k > 23
 
         k = 0
         Do
-            a = Trim(Str(k))
-            If a.Length = 1 Then a = "0" & a
-            cmb_Time.Items.Add(a)
+            X_Minuti = Trim(Str(k))
+            If X_Minuti.Length = 1 Then X_Minuti = "0" & X_Minuti
+            cmb_Time.Items.Add(X_Minuti)
             k += 1
         Loop Until k > 59
 
@@ -84,14 +84,14 @@ Partial Public Class frm_Wd_Log
 
     ''' <summary>
     ''' X_Error is set here when the query returns at least one row, not when something fails. After
-    ''' the loop, a, ctx2 and X_Row(17) hold the values of the last row read.
+    ''' the loop, X_Prog_Inv, X_Prog_Ric and X_Row(17) hold the values of the last row read.
     ''' </summary>
     Private Sub Legge_Log()
         Dim MyReader As SqlCeDataReader
-        Dim O As String
-        Dim a As String = ""
-        Dim ctx2 As String = ""
-        Dim ctx As String
+        Dim X_Oper As String
+        Dim X_Prog_Inv As String = ""
+        Dim X_Prog_Ric As String = ""
+        Dim X_Msg As String
 
         X_Error = False
         Crea_sSQL(8)
@@ -105,9 +105,9 @@ Partial Public Class frm_Wd_Log
         Do While MyReader.Read
             X_Error = True
 
-            a = MyReader("PROG_INV").ToString
-            ctx2 = MyReader("PROG_RIC").ToString
-            O = MyReader("NOME_OPER").ToString
+            X_Prog_Inv = MyReader("PROG_INV").ToString
+            X_Prog_Ric = MyReader("PROG_RIC").ToString
+            X_Oper = MyReader("NOME_OPER").ToString
             X_Row(17) = MyReader("ID_COL").ToString
 
         Loop
@@ -116,10 +116,10 @@ Partial Public Class frm_Wd_Log
         If X_Error Then
             ' Resource keys are "String" plus a number shifted by X_Lang_V. With X_Lang_V = 0
             ' these are "String245" to "String247".
-            ctx = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(245 + X_Lang_V))) & " " & a & "-" & ctx2 & vbCr
-            ctx = ctx & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(246 + X_Lang_V))) & vbCr
-            ctx = ctx & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(247 + X_Lang_V))) & vbCr
-            lbl_Avvi.Text = ctx
+            X_Msg = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(245 + X_Lang_V))) & " " & X_Prog_Inv & "-" & X_Prog_Ric & vbCr
+            X_Msg = X_Msg & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(246 + X_Lang_V))) & vbCr
+            X_Msg = X_Msg & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(247 + X_Lang_V))) & vbCr
+            lbl_Avvi.Text = X_Msg
             lbl_Avvi.BackColor = Color.Yellow
             lbl_Avvi.ForeColor = Color.Red
         End If
@@ -419,26 +419,26 @@ Partial Public Class frm_Wd_Log
     ''' remains.
     ''' </summary>
     Private Sub Controllo_Prefix()
-        Dim x_wrk As String
-        Dim wrk_string() As String
+        Dim X_Pref_Txt As String
+        Dim X_Parti() As String
 
         If txt_Pre_N.TextLength = 0 Then Exit Sub
         X_Error = False
-        x_wrk = Trim(txt_Pre_N.Text)
+        X_Pref_Txt = Trim(txt_Pre_N.Text)
 
-        If InStr(x_wrk, "/") <> 0 Then
+        If InStr(X_Pref_Txt, "/") <> 0 Then
             ' "12/3" splits into "12" and "3". Only the first two parts are tested, so in "1/2/3"
             ' the "3" is never checked.
-            wrk_string = x_wrk.Split("/"c)
+            X_Parti = X_Pref_Txt.Split("/"c)
             ' A trailing stroke such as "12/" leaves an empty second part, which is refused.
-            If wrk_string(1) = "" Then
+            If X_Parti(1) = "" Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
                 Exit Sub
             End If
             ' Both parts equal, as in "5/5", is refused.
-            If wrk_string(0) = wrk_string(1) Then
+            If X_Parti(0) = X_Parti(1) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(509 + X_Lang_V)))
                 X_Error = True
@@ -446,14 +446,14 @@ Partial Public Class frm_Wd_Log
             End If
             ' Each part is compared with X_Impos(0) as a whole number. CInt throws on text that is
             ' not numeric.
-            If CInt(wrk_string(0)) > X_Impos(0) Then
+            If CInt(X_Parti(0)) > X_Impos(0) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = "Stroke " & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
                 Exit Sub
             End If
 
-            If CInt(wrk_string(1)) > X_Impos(0) Then
+            If CInt(X_Parti(1)) > X_Impos(0) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
@@ -505,24 +505,24 @@ Partial Public Class frm_Wd_Log
     End Sub
 
     Private Sub dgv_Log_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_Log.CellClick
-        Dim x_let, x_Let2 As String
+        Dim X_Rst, X_Rst_R As String
         Dim k As Integer
 
 
-        Dim x_Log_Del As String
-        Dim stroke_x As String
-        Dim x_Point As Integer
-        Dim l As Integer
+        Dim X_Img_Key As String
+        Dim X_Rst_S As String
+        Dim X_Col As Integer
+        Dim X_Len_Pref As Integer
         Dim i As Integer
 
-        Dim A As String
+        Dim X_Chr As String
 
         If dgv_Log.RowCount < 1 Then Exit Sub
         lbl_Avvi.Visible = False
-        For x_Point = 0 To 18
+        For X_Col = 0 To 18
             ' Every cell is turned into text with ToString, so the grid must have at least 19
             ' columns.
-            X_Row(x_Point) = dgv_Log.CurrentRow.Cells(x_Point).Value.ToString
+            X_Row(X_Col) = dgv_Log.CurrentRow.Cells(X_Col).Value.ToString
         Next
 
         Lady(X_Row(4))
@@ -546,31 +546,31 @@ Partial Public Class frm_Wd_Log
         End If
         btn_Mod.Visible = True
         X_Mod_Log = True
-        x_Log_Del = ""
+        X_Img_Key = ""
 
-        stroke_x = ""
-        l = 0
+        X_Rst_S = ""
+        X_Len_Pref = 0
         If InStr(X_Row(2), "/") <> 0 Then
-            ' InStr counts from 1, so l is the length of the text before the stroke. "IK/ABC"
-            ' gives the image key "_IK".
-            l = InStr(X_Row(2), "/", CompareMethod.Text) - 1
-            x_Log_Del = "_" + X_Row(2).Substring(0, l)
-            pic_Coll.Image = My.Resources.Resources.ResourceManager.GetObject(x_Log_Del)
+            ' InStr counts from 1, so X_Len_Pref is the length of the text before the stroke.
+            ' "IK/ABC" gives the image key "_IK".
+            X_Len_Pref = InStr(X_Row(2), "/", CompareMethod.Text) - 1
+            X_Img_Key = "_" + X_Row(2).Substring(0, X_Len_Pref)
+            pic_Coll.Image = My.Resources.Resources.ResourceManager.GetObject(X_Img_Key)
         Else
             ' Without a stroke, the leading digits form the key: "123AB" gives "_123". A call that
             ' starts with a letter gives just "_".
             For i = 0 To Len((X_Row(2))) - 1
-                A = X_Row(2).Substring(i, 1)
-                If Asc(A) > 47 And Asc(A) < 58 Then
-                    x_Log_Del = x_Log_Del & A
+                X_Chr = X_Row(2).Substring(i, 1)
+                If Asc(X_Chr) > 47 And Asc(X_Chr) < 58 Then
+                    X_Img_Key = X_Img_Key & X_Chr
                 Else
                     Exit For
                 End If
 
 
             Next
-            x_Log_Del = "_" & x_Log_Del
-            pic_Coll.Image = My.Resources.Resources.ResourceManager.GetObject(x_Log_Del)
+            X_Img_Key = "_" & X_Img_Key
+            pic_Coll.Image = My.Resources.Resources.ResourceManager.GetObject(X_Img_Key)
         End If
 
 
@@ -605,14 +605,14 @@ Partial Public Class frm_Wd_Log
             frm_Modif_Log.lbl_Id_Col.Text = X_Row(18)
             lbl_Id_Qso.Text = X_Row(18)
             lbl_AT_N.Text = X_Row(17)
-            x_let = Trim(X_Row(8))
+            X_Rst = Trim(X_Row(8))
             ' The report is read as readability, one separator character, then strength: "5 9+10"
             ' gives R "5" and S "9+10". A value shorter than two characters throws.
-            k = Len(Trim(x_let)) - 2
-            x_Let2 = x_let.Substring(0, 1)
-            stroke_x = x_let.Substring(2, k)
-            cmb_R.Text = x_Let2
-            cmb_S.Text = stroke_x
+            k = Len(Trim(X_Rst)) - 2
+            X_Rst_R = X_Rst.Substring(0, 1)
+            X_Rst_S = X_Rst.Substring(2, k)
+            cmb_R.Text = X_Rst_R
+            cmb_S.Text = X_Rst_S
         End If
 
 
