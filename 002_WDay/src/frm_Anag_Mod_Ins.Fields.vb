@@ -286,12 +286,12 @@ Partial Public Class frm_Anag_Mod_Ins
 
         ' Enter is taken only when the box holds exactly two characters. Otherwise it falls
         ' through and is dropped.
-        If X_Key = 13 And Trim(Len(cmb_Pvre.Text)) < 2 Then
+        If X_Key = 13 And Len(cmb_Pvre.Text) < 2 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Pvre.Text)) = 2 Then
+        ElseIf X_Key = 13 And Len(cmb_Pvre.Text) = 2 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             X_Reg_Cer = "" & cmb_Pvre.Text
@@ -355,12 +355,12 @@ Partial Public Class frm_Anag_Mod_Ins
         Dim X_Key As Int16
         X_Key = Asc(e.KeyChar)
 
-        If X_Key = 13 And Trim(Len(cmb_Pvrt.Text)) < 2 Then
+        If X_Key = 13 And Len(cmb_Pvrt.Text) < 2 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Pvrt.Text)) = 2 Then
+        ElseIf X_Key = 13 And Len(cmb_Pvrt.Text) = 2 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             X_Reg_Cer = "" & cmb_Pvrt.Text
@@ -415,12 +415,12 @@ Partial Public Class frm_Anag_Mod_Ins
         X_Key = Asc(e.KeyChar)
 
         ' Only Enter is filtered here. Every other key passes through, upper-cased.
-        If X_Key = 13 And Trim(Len(cmb_Country_I.Text)) = 0 Then
+        If X_Key = 13 And Len(cmb_Country_I.Text) = 0 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Country_I.Text)) > 0 Then
+        ElseIf X_Key = 13 And Len(cmb_Country_I.Text) > 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             ' Enter order continues txt_Ema_2_I, cmb_Country_I, txt_Ita_Est_I, cmb_Zon, cmb_Itu,
@@ -445,12 +445,12 @@ Partial Public Class frm_Anag_Mod_Ins
         Dim X_Key As Int16
         X_Key = Asc(e.KeyChar)
 
-        If X_Key = 13 And Trim(Len(cmb_Zon.Text)) = 0 Then
+        If X_Key = 13 And Len(cmb_Zon.Text) = 0 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Zon.Text)) > 0 Then
+        ElseIf X_Key = 13 And Len(cmb_Zon.Text) > 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             cmb_Itu.Focus()
@@ -464,12 +464,12 @@ Partial Public Class frm_Anag_Mod_Ins
         Dim X_Key As Int16
         X_Key = Asc(e.KeyChar)
 
-        If X_Key = 13 And Trim(Len(cmb_Itu.Text)) = 0 Then
+        If X_Key = 13 And Len(cmb_Itu.Text) = 0 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Itu.Text)) > 0 Then
+        ElseIf X_Key = 13 And Len(cmb_Itu.Text) > 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             btn_Salv_02.Focus()

@@ -484,14 +484,13 @@ Partial Public Class frm_Wd_Log
             X_Error = True
             Exit Sub
         End If
-        ' Len gives a number that Trim turns into text; the comparison converts it back. The
-        ' country name must be at least 3 characters long.
-        If Trim(Len(lbl_Coun_L.Text)) < 3 Then
+        ' The country name must be at least 3 characters long.
+        If Len(lbl_Coun_L.Text) < 3 Then
             X_Err_Num = 2
             X_Error = True
             Exit Sub
         End If
-        If Trim(Len(lbl_Data.Text)) < 3 Then
+        If Len(lbl_Data.Text) < 3 Then
             X_Err_Num = 3
             X_Error = True
             Exit Sub
