@@ -317,7 +317,7 @@ Partial Public Class frm_Anag_Mod_Ins
         X_Prov_Cer = "" & cmb_Pvre.Text
         If X_Prov_Cer = "" Then Exit Sub
 
-        Dim ds As SqlCeDataReader
+        Dim myReader As SqlCeDataReader
 
 
         Dim X_Province As String = ""
@@ -329,15 +329,15 @@ Partial Public Class frm_Anag_Mod_Ins
         ' The connection is opened only when closed and is always closed afterwards, so it ends up
         ' closed after every hover.
         If con_D.State = ConnectionState.Closed Then con_D.Open()
-        ds = Nothing
+        myReader = Nothing
         Try
-            ds = cmd.ExecuteReader()
+            myReader = cmd.ExecuteReader()
             ' If several rows come back, the last PROV_NAM wins. No rows gives an empty tooltip.
-            Do While ds.Read
-                X_Province = "" & ds("PROV_NAM").ToString
+            Do While myReader.Read
+                X_Province = "" & myReader("PROV_NAM").ToString
             Loop
         Finally
-            If ds IsNot Nothing Then ds.Dispose()
+            If myReader IsNot Nothing Then myReader.Dispose()
             cmd.Dispose()
             con_D.Close()
         End Try
@@ -382,7 +382,7 @@ Partial Public Class frm_Anag_Mod_Ins
 
         X_Prov_Cer = "" & cmb_Pvrt.Text
         If X_Prov_Cer = "" Then Exit Sub
-        Dim ds As SqlCeDataReader
+        Dim myReader As SqlCeDataReader
 
         Dim X_Province As String = ""
 
@@ -390,14 +390,14 @@ Partial Public Class frm_Anag_Mod_Ins
         Crea_sSQL(0)
         cmd = New SqlCeCommand(sSQL(0), con_D)
         If con_D.State = ConnectionState.Closed Then con_D.Open()
-        ds = Nothing
+        myReader = Nothing
         Try
-            ds = cmd.ExecuteReader()
-            Do While ds.Read
-                X_Province = "" & ds("PROV_NAM").ToString
+            myReader = cmd.ExecuteReader()
+            Do While myReader.Read
+                X_Province = "" & myReader("PROV_NAM").ToString
             Loop
         Finally
-            If ds IsNot Nothing Then ds.Dispose()
+            If myReader IsNot Nothing Then myReader.Dispose()
             cmd.Dispose()
             con_D.Close()
         End Try
