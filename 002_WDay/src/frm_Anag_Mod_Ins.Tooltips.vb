@@ -130,12 +130,9 @@ Partial Public Class frm_Anag_Mod_Ins
     Private Sub cmb_Anni_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Anni.KeyPress
 
         ' *** Blocca la digitazione sulla combo numero di anni
-        Dim A_Tast As Short
-        A_Tast = Asc(e.KeyChar)
-        A_Tast = 0
         ' Replacing the key with Chr(0) discards every keystroke. The year can then only be picked
         ' from the list, which keeps the text numeric for CInt.
-        e.KeyChar = Chr(A_Tast)
+        e.KeyChar = Chr(0)
 
     End Sub
 

@@ -142,12 +142,9 @@ Partial Public Class frm_Wd_Log
 
 
     Private Sub cmb_Date_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Date.KeyPress
-        Dim X_key As Int16
-        X_key = Asc(e.KeyChar)
-        X_key = 0
         ' Character 0 replaces the typed key, so nothing typed enters the box and values come only
         ' from the list.
-        e.KeyChar = Chr(X_key)
+        e.KeyChar = Chr(0)
     End Sub
 
     Private Sub cmb_Date_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_Date.SelectedIndexChanged
@@ -155,11 +152,8 @@ Partial Public Class frm_Wd_Log
     End Sub
 
     Private Sub cmb_Ora_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Ora.KeyPress
-        Dim X_key As Int16
-        X_key = Asc(e.KeyChar)
-        X_key = 0
         ' Same key blocking as cmb_Date.
-        e.KeyChar = Chr(X_key)
+        e.KeyChar = Chr(0)
 
     End Sub
 
@@ -169,10 +163,7 @@ Partial Public Class frm_Wd_Log
 
     Private Sub cmb_Time_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Time.KeyPress
 
-        Dim X_key As Int16
-        X_key = Asc(e.KeyChar)
-        X_key = 0
         ' Same key blocking as cmb_Date.
-        e.KeyChar = Chr(X_key)
+        e.KeyChar = Chr(0)
     End Sub
 End Class
