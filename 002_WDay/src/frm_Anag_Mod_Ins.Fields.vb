@@ -286,12 +286,12 @@ Partial Public Class frm_Anag_Mod_Ins
 
         ' Enter is taken only when the box holds exactly two characters. Otherwise it falls
         ' through and is dropped.
-        If X_Key = 13 And Trim(Len(cmb_Pvre.Text)) < 2 Then
+        If X_Key = 13 And Len(cmb_Pvre.Text) < 2 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Pvre.Text)) = 2 Then
+        ElseIf X_Key = 13 And Len(cmb_Pvre.Text) = 2 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             X_Reg_Cer = "" & cmb_Pvre.Text
@@ -317,7 +317,7 @@ Partial Public Class frm_Anag_Mod_Ins
         X_Prov_Cer = "" & cmb_Pvre.Text
         If X_Prov_Cer = "" Then Exit Sub
 
-        Dim ds As SqlCeDataReader
+        Dim myReader As SqlCeDataReader
 
 
         Dim X_Province As String = ""
@@ -329,15 +329,15 @@ Partial Public Class frm_Anag_Mod_Ins
         ' The connection is opened only when closed and is always closed afterwards, so it ends up
         ' closed after every hover.
         If con_D.State = ConnectionState.Closed Then con_D.Open()
-        ds = Nothing
+        myReader = Nothing
         Try
-            ds = cmd.ExecuteReader()
+            myReader = cmd.ExecuteReader()
             ' If several rows come back, the last PROV_NAM wins. No rows gives an empty tooltip.
-            Do While ds.Read
-                X_Province = "" & ds("PROV_NAM").ToString
+            Do While myReader.Read
+                X_Province = "" & myReader("PROV_NAM").ToString
             Loop
         Finally
-            If ds IsNot Nothing Then ds.Dispose()
+            If myReader IsNot Nothing Then myReader.Dispose()
             cmd.Dispose()
             con_D.Close()
         End Try
@@ -355,12 +355,12 @@ Partial Public Class frm_Anag_Mod_Ins
         Dim X_Key As Int16
         X_Key = Asc(e.KeyChar)
 
-        If X_Key = 13 And Trim(Len(cmb_Pvrt.Text)) < 2 Then
+        If X_Key = 13 And Len(cmb_Pvrt.Text) < 2 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Pvrt.Text)) = 2 Then
+        ElseIf X_Key = 13 And Len(cmb_Pvrt.Text) = 2 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             X_Reg_Cer = "" & cmb_Pvrt.Text
@@ -382,7 +382,7 @@ Partial Public Class frm_Anag_Mod_Ins
 
         X_Prov_Cer = "" & cmb_Pvrt.Text
         If X_Prov_Cer = "" Then Exit Sub
-        Dim ds As SqlCeDataReader
+        Dim myReader As SqlCeDataReader
 
         Dim X_Province As String = ""
 
@@ -390,14 +390,14 @@ Partial Public Class frm_Anag_Mod_Ins
         Crea_sSQL(0)
         cmd = New SqlCeCommand(sSQL(0), con_D)
         If con_D.State = ConnectionState.Closed Then con_D.Open()
-        ds = Nothing
+        myReader = Nothing
         Try
-            ds = cmd.ExecuteReader()
-            Do While ds.Read
-                X_Province = "" & ds("PROV_NAM").ToString
+            myReader = cmd.ExecuteReader()
+            Do While myReader.Read
+                X_Province = "" & myReader("PROV_NAM").ToString
             Loop
         Finally
-            If ds IsNot Nothing Then ds.Dispose()
+            If myReader IsNot Nothing Then myReader.Dispose()
             cmd.Dispose()
             con_D.Close()
         End Try
@@ -415,12 +415,12 @@ Partial Public Class frm_Anag_Mod_Ins
         X_Key = Asc(e.KeyChar)
 
         ' Only Enter is filtered here. Every other key passes through, upper-cased.
-        If X_Key = 13 And Trim(Len(cmb_Country_I.Text)) = 0 Then
+        If X_Key = 13 And Len(cmb_Country_I.Text) = 0 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Country_I.Text)) > 0 Then
+        ElseIf X_Key = 13 And Len(cmb_Country_I.Text) > 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             ' Enter order continues txt_Ema_2_I, cmb_Country_I, txt_Ita_Est_I, cmb_Zon, cmb_Itu,
@@ -445,12 +445,12 @@ Partial Public Class frm_Anag_Mod_Ins
         Dim X_Key As Int16
         X_Key = Asc(e.KeyChar)
 
-        If X_Key = 13 And Trim(Len(cmb_Zon.Text)) = 0 Then
+        If X_Key = 13 And Len(cmb_Zon.Text) = 0 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Zon.Text)) > 0 Then
+        ElseIf X_Key = 13 And Len(cmb_Zon.Text) > 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             cmb_Itu.Focus()
@@ -464,12 +464,12 @@ Partial Public Class frm_Anag_Mod_Ins
         Dim X_Key As Int16
         X_Key = Asc(e.KeyChar)
 
-        If X_Key = 13 And Trim(Len(cmb_Itu.Text)) = 0 Then
+        If X_Key = 13 And Len(cmb_Itu.Text) = 0 Then
 
             X_Key = 0
             e.KeyChar = Chr(X_Key)
 
-        ElseIf X_Key = 13 And Trim(Len(cmb_Itu.Text)) > 0 Then
+        ElseIf X_Key = 13 And Len(cmb_Itu.Text) > 0 Then
             X_Key = 0
             e.KeyChar = Chr(X_Key)
             btn_Salv_02.Focus()

@@ -15,10 +15,8 @@ Partial Public Class frm_Wd_Log
     ''' </summary>
     Private Sub Carica_Cmb()
         Dim k As Integer
-        Dim i As String
-        Dim a As String
-        Dim ctx() As String
-        Dim x_Cmb As Boolean
+        Dim X_Ora As String
+        Dim X_Minuti As String
 
         cmb_Ora.Items.Clear()
         cmb_Time.Items.Clear()
@@ -27,30 +25,24 @@ Partial Public Class frm_Wd_Log
             ' Str puts a leading space before a non-negative number, so Trim is needed before the
             ' length test. A single digit then gets a leading zero: 7 becomes " 7", then "7", then
             ' "07".
-            i = Trim(Str(k))
-            x_Cmb = i.Length = 1
-            If x_Cmb Then i = "0" & i
-            cmb_Ora.Items.Add(i)
+            X_Ora = Trim(Str(k))
+            If X_Ora.Length = 1 Then X_Ora = "0" & X_Ora
+            cmb_Ora.Items.Add(X_Ora)
             k += 1
         Loop Until k > 23
 
         k = 0
         Do
-            a = Trim(Str(k))
-            x_Cmb = a.Length = 1
-            If x_Cmb Then a = "0" & a
-            cmb_Time.Items.Add(a)
+            X_Minuti = Trim(Str(k))
+            If X_Minuti.Length = 1 Then X_Minuti = "0" & X_Minuti
+            cmb_Time.Items.Add(X_Minuti)
             k += 1
         Loop Until k > 59
 
         cmb_Date.Items.Clear()
         ' Only entries 1 and 2 of X_Date_Contest are offered; entry 0 is not read.
-        ReDim ctx(1)
-        ctx(0) = X_Date_Contest(1)
-        ctx(1) = X_Date_Contest(2)
-
-        cmb_Date.Items.Add(ctx(0))
-        cmb_Date.Items.Add(ctx(1))
+        cmb_Date.Items.Add(X_Date_Contest(1))
+        cmb_Date.Items.Add(X_Date_Contest(2))
         ' This text is not one of the items. It only shows until a date is picked.
         cmb_Date.Text = "Select Date"
 
@@ -92,15 +84,14 @@ Partial Public Class frm_Wd_Log
 
     ''' <summary>
     ''' X_Error is set here when the query returns at least one row, not when something fails. After
-    ''' the loop, a, ctx2 and X_Row(17) hold the values of the last row read.
+    ''' the loop, X_Prog_Inv, X_Prog_Ric and X_Row(17) hold the values of the last row read.
     ''' </summary>
     Private Sub Legge_Log()
         Dim MyReader As SqlCeDataReader
-        Dim O As String
-        Dim a As String = ""
-        Dim ctx2 As String = ""
-        Dim ctx As String
-        Dim C As Color
+        Dim X_Oper As String
+        Dim X_Prog_Inv As String = ""
+        Dim X_Prog_Ric As String = ""
+        Dim X_Msg As String
 
         X_Error = False
         Crea_sSQL(8)
@@ -114,9 +105,9 @@ Partial Public Class frm_Wd_Log
         Do While MyReader.Read
             X_Error = True
 
-            a = MyReader("PROG_INV").ToString
-            ctx2 = MyReader("PROG_RIC").ToString
-            O = MyReader("NOME_OPER").ToString
+            X_Prog_Inv = MyReader("PROG_INV").ToString
+            X_Prog_Ric = MyReader("PROG_RIC").ToString
+            X_Oper = MyReader("NOME_OPER").ToString
             X_Row(17) = MyReader("ID_COL").ToString
 
         Loop
@@ -125,10 +116,10 @@ Partial Public Class frm_Wd_Log
         If X_Error Then
             ' Resource keys are "String" plus a number shifted by X_Lang_V. With X_Lang_V = 0
             ' these are "String245" to "String247".
-            ctx = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(245 + X_Lang_V))) & " " & a & "-" & ctx2 & vbCr
-            ctx = ctx & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(246 + X_Lang_V))) & vbCr
-            ctx = ctx & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(247 + X_Lang_V))) & vbCr
-            lbl_Avvi.Text = ctx
+            X_Msg = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(245 + X_Lang_V))) & " " & X_Prog_Inv & "-" & X_Prog_Ric & vbCr
+            X_Msg = X_Msg & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(246 + X_Lang_V))) & vbCr
+            X_Msg = X_Msg & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(247 + X_Lang_V))) & vbCr
+            lbl_Avvi.Text = X_Msg
             lbl_Avvi.BackColor = Color.Yellow
             lbl_Avvi.ForeColor = Color.Red
         End If
@@ -237,7 +228,6 @@ Partial Public Class frm_Wd_Log
     ''' this order, or the indexes throw.
     ''' </summary>
     Private Sub Show_Data()
-        Dim C As Color
 
         Crea_sSQL(0)
         cmd = New SqlCeCommand(sSQL(0), con_W)
@@ -334,7 +324,6 @@ Partial Public Class frm_Wd_Log
 
     Private Sub Colora_Dgv_Log()
         Dim k As Integer
-        Dim C As Color
 
         With dgv_Log
             For k = 0 To dgv_Log.RowCount - 1
@@ -352,7 +341,6 @@ Partial Public Class frm_Wd_Log
     Private Sub Controllo_News()
         Dim N As Integer = 0
         Dim myReader As SqlCeDataReader
-        Dim C As Color
 
 
         Crea_sSQL(13)
@@ -431,35 +419,26 @@ Partial Public Class frm_Wd_Log
     ''' remains.
     ''' </summary>
     Private Sub Controllo_Prefix()
-        Dim x_wrk As String
-        Dim wrk_char As Char
-        Dim wrk_string() As String
-        Dim ctx As String
-        Dim x_Prefix As Boolean
+        Dim X_Pref_Txt As String
+        Dim X_Parti() As String
 
         If txt_Pre_N.TextLength = 0 Then Exit Sub
         X_Error = False
-        x_wrk = Trim(txt_Pre_N.Text)
-        x_Prefix = InStr(x_wrk, "/") <> 0
+        X_Pref_Txt = Trim(txt_Pre_N.Text)
 
-        If x_Prefix = True Then
-
-            ctx = x_wrk
-            wrk_char = "/"c
+        If InStr(X_Pref_Txt, "/") <> 0 Then
             ' "12/3" splits into "12" and "3". Only the first two parts are tested, so in "1/2/3"
             ' the "3" is never checked.
-            wrk_string = ctx.Split(wrk_char)
+            X_Parti = X_Pref_Txt.Split("/"c)
             ' A trailing stroke such as "12/" leaves an empty second part, which is refused.
-            x_Prefix = wrk_string(1) = ""
-            If x_Prefix Then
+            If X_Parti(1) = "" Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
                 Exit Sub
             End If
             ' Both parts equal, as in "5/5", is refused.
-            x_Prefix = wrk_string(0) = wrk_string(1)
-            If x_Prefix Then
+            If X_Parti(0) = X_Parti(1) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(509 + X_Lang_V)))
                 X_Error = True
@@ -467,18 +446,14 @@ Partial Public Class frm_Wd_Log
             End If
             ' Each part is compared with X_Impos(0) as a whole number. CInt throws on text that is
             ' not numeric.
-            x_Prefix = CInt(wrk_string(0)) > X_Impos(0)
-            If x_Prefix Then
+            If CInt(X_Parti(0)) > X_Impos(0) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = "Stroke " & My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
                 Exit Sub
             End If
 
-            x_Prefix = CInt(wrk_string(1)) > X_Impos(0)
-
-
-            If x_Prefix Then
+            If CInt(X_Parti(1)) > X_Impos(0) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
@@ -486,8 +461,7 @@ Partial Public Class frm_Wd_Log
             End If
         Else
 
-            x_Prefix = CInt(txt_Pre_N.Text) > X_Impos(0)
-            If x_Prefix Then
+            If CInt(txt_Pre_N.Text) > X_Impos(0) Then
                 lbl_Avvi.Visible = True
                 lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
                 X_Error = True
@@ -502,39 +476,27 @@ Partial Public Class frm_Wd_Log
     ''' say which one failed, and stays 0 when all pass.
     ''' </summary>
     Private Sub Controllo_Errori()
-        Dim x_Err As Boolean
         X_Err_Num = 0
         X_Error = False
 
-        x_Err = txt_Prog_R.TextLength < 1
-
-        If x_Err Then
+        If txt_Prog_R.TextLength < 1 Then
             X_Err_Num = 1
             X_Error = True
             Exit Sub
         End If
-        ' Len gives a number that Trim turns into text; the comparison converts it back. The
-        ' country name must be at least 3 characters long.
-        x_Err = Trim(Len(lbl_Coun_L.Text)) < 3
-
-        If x_Err Then
+        ' The country name must be at least 3 characters long.
+        If Len(lbl_Coun_L.Text) < 3 Then
             X_Err_Num = 2
             X_Error = True
             Exit Sub
         End If
-        x_Err = Trim(Len(lbl_Data.Text)) < 3
-
-        If x_Err Then
+        If Len(lbl_Data.Text) < 3 Then
             X_Err_Num = 3
             X_Error = True
             Exit Sub
         End If
         ' Only exactly "F" or "M" passes, so an empty or lowercase value sets error 4.
-        x_Err = lbl_Gen.Text = "F" Or lbl_Gen.Text = "M"
-
-
-        If x_Err Then
-        Else
+        If lbl_Gen.Text <> "F" And lbl_Gen.Text <> "M" Then
             X_Err_Num = 4
             X_Error = True
         End If
@@ -542,35 +504,31 @@ Partial Public Class frm_Wd_Log
     End Sub
 
     Private Sub dgv_Log_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_Log.CellClick
-        Dim x_let, x_Let2 As String
+        Dim X_Rst, X_Rst_R As String
         Dim k As Integer
-        Dim x_Find As Boolean
 
 
-        Dim x_Log_Del As String
-        Dim stroke_x As String
-        Dim x_Point As Integer
-        Dim l As Integer
+        Dim X_Img_Key As String
+        Dim X_Rst_S As String
+        Dim X_Col As Integer
+        Dim X_Len_Pref As Integer
         Dim i As Integer
 
-        Dim A As String
-        Dim C As Color
+        Dim X_Chr As String
 
         If dgv_Log.RowCount < 1 Then Exit Sub
         lbl_Avvi.Visible = False
-        For x_Point = 0 To 18
+        For X_Col = 0 To 18
             ' Every cell is turned into text with ToString, so the grid must have at least 19
             ' columns.
-            X_Row(x_Point) = dgv_Log.CurrentRow.Cells(x_Point).Value.ToString
+            X_Row(X_Col) = dgv_Log.CurrentRow.Cells(X_Col).Value.ToString
         Next
 
         Lady(X_Row(4))
 
 
         ' A "Y" in column 8 shows a notice and stops before any field is loaded.
-        x_Find = X_Row(8) = "Y"
-
-        If x_Find Then
+        If X_Row(8) = "Y" Then
             lbl_Avvi.Visible = True
             lbl_Avvi.ForeColor = Color.Red
             lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(111 + X_Lang_V)))
@@ -580,49 +538,44 @@ Partial Public Class frm_Wd_Log
 
         ' X_Row(0) is text compared with an Integer. Delete appears only on the row whose P.i
         ' equals the row count, for example P.i "12" in a grid of 12 rows.
-        x_Find = X_Row(0) = dgv_Log.RowCount
-        If x_Find Then
+        If X_Row(0) = dgv_Log.RowCount Then
             btn_Del.Visible = True
         Else
             btn_Del.Visible = False
         End If
         btn_Mod.Visible = True
         X_Mod_Log = True
-        x_Log_Del = ""
+        X_Img_Key = ""
 
-        stroke_x = ""
-        l = 0
-        x_Find = InStr(X_Row(2), "/") <> 0
-        If x_Find Then
-            ' InStr counts from 1, so l is the length of the text before the stroke. "IK/ABC"
-            ' gives the image key "_IK".
-            l = InStr(X_Row(2), "/", CompareMethod.Text) - 1
-            x_Log_Del = "_" + X_Row(2).Substring(0, l)
-            pic_Coll.Image = My.Resources.Resources.ResourceManager.GetObject(x_Log_Del)
+        X_Rst_S = ""
+        X_Len_Pref = 0
+        If InStr(X_Row(2), "/") <> 0 Then
+            ' InStr counts from 1, so X_Len_Pref is the length of the text before the stroke.
+            ' "IK/ABC" gives the image key "_IK".
+            X_Len_Pref = InStr(X_Row(2), "/", CompareMethod.Text) - 1
+            X_Img_Key = "_" + X_Row(2).Substring(0, X_Len_Pref)
+            pic_Coll.Image = My.Resources.Resources.ResourceManager.GetObject(X_Img_Key)
         Else
             ' Without a stroke, the leading digits form the key: "123AB" gives "_123". A call that
             ' starts with a letter gives just "_".
             For i = 0 To Len((X_Row(2))) - 1
-                A = X_Row(2).Substring(i, 1)
-                x_Find = (Asc(A) > 47 And Asc(A) < 58)
-                If x_Find Then
-                    x_Log_Del = x_Log_Del & A
+                X_Chr = X_Row(2).Substring(i, 1)
+                If Asc(X_Chr) > 47 And Asc(X_Chr) < 58 Then
+                    X_Img_Key = X_Img_Key & X_Chr
                 Else
                     Exit For
                 End If
 
 
             Next
-            x_Log_Del = "_" & x_Log_Del
-            pic_Coll.Image = My.Resources.Resources.ResourceManager.GetObject(x_Log_Del)
+            X_Img_Key = "_" & X_Img_Key
+            pic_Coll.Image = My.Resources.Resources.ResourceManager.GetObject(X_Img_Key)
         End If
 
 
         ' Rows marked "Y" in column 15 only show a notice. The edit fields are loaded only for
         ' other rows.
-        x_Find = X_Row(15) = "Y"
-
-        If x_Find Then
+        If X_Row(15) = "Y" Then
             lbl_Avvi.Visible = True
             lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(111 + X_Lang_V)))
         Else
@@ -651,14 +604,14 @@ Partial Public Class frm_Wd_Log
             frm_Modif_Log.lbl_Id_Col.Text = X_Row(18)
             lbl_Id_Qso.Text = X_Row(18)
             lbl_AT_N.Text = X_Row(17)
-            x_let = Trim(X_Row(8))
+            X_Rst = Trim(X_Row(8))
             ' The report is read as readability, one separator character, then strength: "5 9+10"
             ' gives R "5" and S "9+10". A value shorter than two characters throws.
-            k = Len(Trim(x_let)) - 2
-            x_Let2 = x_let.Substring(0, 1)
-            stroke_x = x_let.Substring(2, k)
-            cmb_R.Text = x_Let2
-            cmb_S.Text = stroke_x
+            k = Len(Trim(X_Rst)) - 2
+            X_Rst_R = X_Rst.Substring(0, 1)
+            X_Rst_S = X_Rst.Substring(2, k)
+            cmb_R.Text = X_Rst_R
+            cmb_S.Text = X_Rst_S
         End If
 
 
@@ -672,7 +625,6 @@ Partial Public Class frm_Wd_Log
         Dim x_Len As Integer
         Dim x_Call As String
         Dim x_Prefix As String
-        Dim x_Find As Boolean
 
         If txt_Pre_N.TextLength < 1 Then Exit Sub
         x_Call = txt_Pre_N.Text
@@ -680,17 +632,14 @@ Partial Public Class frm_Wd_Log
         ' "AB" (the character before the call is dropped) and the call is "CDE".
         x_Len = txt_Pre_N.TextLength - X_Rice_pos
         x_Prefix = ""
-        x_Find = X_Rice_pos > 0
-        If x_Find Then
+        If X_Rice_pos > 0 Then
             x_Prefix = x_Call.Substring(0, X_Rice_pos - 1)
         Else
             ' With X_Rice_pos = 0 the prefix and the call are both the whole text.
             x_Prefix = x_Call
         End If
         x_Call = x_Call.Substring(X_Rice_pos, x_Len)
-        x_Find = X_Stroke
-
-        If x_Find Then
+        If X_Stroke Then
             frm_Insert_Log.lbl_Call_Log.Text = x_Call + txt_Club.Text + txt_Unit.Text
             frm_Insert_Log.lbl_Pre_I.Text = x_Call
             frm_Insert_Log.lbl_Stroke.Text = "Y"
