@@ -194,9 +194,6 @@ Public Class frm_Export
         rdb_Tras.Enabled = False
 
         Select Case X_Export_Tip
-            Case 0
-                'Nessuna selezione
-                Exit Sub
             Case 1
                 'Esporta in excell
                 Call Exporta_Excel()
