@@ -856,8 +856,7 @@ Public Class frm_Insert_Log
     End Sub 'cmb_Pvre_KeyPress
 
     ''' <summary>
-    ''' This repeats the residence region lookup for the province currently in cmb_Pvre. The
-    ''' selection handlers set X_Reg_Cer.
+    ''' This repeats the residence region lookup for the province currently in cmb_Pvre.
     ''' </summary>
     Private Sub cmb_Pvre_LostFocus(sender As Object, e As System.EventArgs) Handles cmb_Pvre.LostFocus
         X_Reg_Cer = cmb_Pvre.Text
