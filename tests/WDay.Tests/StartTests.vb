@@ -176,7 +176,7 @@ Public Class StartTests
         Assert.Equal(Docs & "\JalvaLix\W_Day\Export", X_Per_Export)
     End Sub
 
-    ' Issue 5: the captions come from the resources in the language chosen; the form reads its own .resx too.
+    ' The captions come from the resources in the language chosen; the form reads its own .resx too.
     <Fact>
     Public Sub Main_window_captions_follow_the_language()
         Using m As New frm_Main()
