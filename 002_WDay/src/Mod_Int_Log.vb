@@ -376,11 +376,8 @@ Module mod_Int_Log
 
     Public Sub Scrive_Comment()
 
-        Dim X As String
         ' The path is the file written by Scrive_Intest_Log.
-        X = X_Percorso
-
-        Using pippo As StreamWriter = File.AppendText(X)
+        Using pippo As StreamWriter = File.AppendText(X_Percorso)
             pippo.WriteLine("COMMENT")
             ' The comment text is trimmed and may span several lines before END.
             pippo.WriteLine(Trim(frm_Send_Ftp.rtb_Comment.Text))
@@ -391,10 +388,7 @@ Module mod_Int_Log
 
     Public Sub Scrive_New_Ema()
 
-        Dim X As String
-        X = X_Percorso
-
-        Using pippo As StreamWriter = File.AppendText(X)
+        Using pippo As StreamWriter = File.AppendText(X_Percorso)
             pippo.WriteLine("NEW_EMA")
             ' NEW_EMA and END are always written. The address line appears only when X_New_Ema is
             ' True; otherwise the section is empty.
