@@ -257,17 +257,17 @@ Module mod_Int_Log
 
 
         ' CreateText overwrites any existing file, so each header starts a new file.
-        Dim pippo As StreamWriter = CreateText(X_Percorso)
+        Dim X_Log_Sw As StreamWriter = CreateText(X_Percorso)
 
-        pippo.WriteLine("INT")
+        X_Log_Sw.WriteLine("INT")
 
         For K = 0 To X_K1
-            pippo.WriteLine(X_Line(K))
+            X_Log_Sw.WriteLine(X_Line(K))
         Next
 
-        pippo.WriteLine("LOG")
+        X_Log_Sw.WriteLine("LOG")
 
-        pippo.Close()
+        X_Log_Sw.Close()
 
     End Sub
 
@@ -354,8 +354,8 @@ Module mod_Int_Log
             Next
 
             ' Appends, so the header written by Scrive_Intest_Log stays at the top of the file.
-            Using pippo As StreamWriter = File.AppendText(X_Percorso)
-                pippo.WriteLine(X_Line_Export)
+            Using X_Log_Sw As StreamWriter = File.AppendText(X_Percorso)
+                X_Log_Sw.WriteLine(X_Line_Export)
             End Using
 
             X_Line_Export = ""
@@ -367,8 +367,8 @@ Module mod_Int_Log
         con_W.Close()
 
         ' END_LOG is written even when no contact rows were found.
-        Using pippo As StreamWriter = File.AppendText(X_Percorso)
-            pippo.WriteLine("END_LOG")
+        Using X_Log_Sw As StreamWriter = File.AppendText(X_Percorso)
+            X_Log_Sw.WriteLine("END_LOG")
         End Using
 
 
@@ -377,26 +377,26 @@ Module mod_Int_Log
     Public Sub Scrive_Comment()
 
         ' The path is the file written by Scrive_Intest_Log.
-        Using pippo As StreamWriter = File.AppendText(X_Percorso)
-            pippo.WriteLine("COMMENT")
+        Using X_Log_Sw As StreamWriter = File.AppendText(X_Percorso)
+            X_Log_Sw.WriteLine("COMMENT")
             ' The comment text is trimmed and may span several lines before END.
-            pippo.WriteLine(Trim(frm_Send_Ftp.rtb_Comment.Text))
-            pippo.WriteLine("END")
+            X_Log_Sw.WriteLine(Trim(frm_Send_Ftp.rtb_Comment.Text))
+            X_Log_Sw.WriteLine("END")
         End Using
 
     End Sub
 
     Public Sub Scrive_New_Ema()
 
-        Using pippo As StreamWriter = File.AppendText(X_Percorso)
-            pippo.WriteLine("NEW_EMA")
+        Using X_Log_Sw As StreamWriter = File.AppendText(X_Percorso)
+            X_Log_Sw.WriteLine("NEW_EMA")
             ' NEW_EMA and END are always written. The address line appears only when X_New_Ema is
             ' True; otherwise the section is empty.
             If X_New_Ema = True Then
-                pippo.WriteLine(Trim(frm_Send_Ftp.txt_Ema.Text))
+                X_Log_Sw.WriteLine(Trim(frm_Send_Ftp.txt_Ema.Text))
             End If
 
-            pippo.WriteLine("END")
+            X_Log_Sw.WriteLine("END")
         End Using
 
     End Sub
