@@ -268,7 +268,7 @@ Partial Public Class frm_Anag
         ' Carica Cmb_Provincia e Cmb_Countryes
         Crea_sSQL(12)
 
-        Dim M_f, Exc_M_f As SqlCeDataReader
+        Dim readerProv, readerCountry As SqlCeDataReader
         Dim Pref As String
         Pref = ""
 
@@ -278,10 +278,10 @@ Partial Public Class frm_Anag
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        M_f = cmd.ExecuteReader
+        readerProv = cmd.ExecuteReader
 
-        While M_f.Read
-            Pref = M_f("PROV_SIG").ToString
+        While readerProv.Read
+            Pref = readerProv("PROV_SIG").ToString
             cmb_Pv_Re.Items.Add(Pref)
             cmb_PV_Rt.Items.Add(Pref)
             cmb_Pvre_I.Items.Add(Pref)
@@ -303,10 +303,10 @@ Partial Public Class frm_Anag
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        Exc_M_f = cmd.ExecuteReader
+        readerCountry = cmd.ExecuteReader
 
-        While Exc_M_f.Read
-            Pref = Exc_M_f("PREFIX").ToString
+        While readerCountry.Read
+            Pref = readerCountry("PREFIX").ToString
             cmb_Country_I.Items.Add(Pref)
             cmb_Country_Ut.Items.Add(Pref)
             cmb_Country_F.Items.Add(Pref)
@@ -319,7 +319,7 @@ Partial Public Class frm_Anag
         cmb_Zon_I.Items.Clear()
         cmb_Zon_U.Items.Clear()
 
-        Dim M_f As SqlCeDataReader
+        Dim readerD As SqlCeDataReader
         Dim Zon, Zon1 As String
         Zon = ""
 
@@ -328,10 +328,10 @@ Partial Public Class frm_Anag
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        M_f = cmd.ExecuteReader
+        readerD = cmd.ExecuteReader
 
-        While M_f.Read
-            Zon = M_f("ZONE_CQ").ToString
+        While readerD.Read
+            Zon = readerD("ZONE_CQ").ToString
         End While
         con_D.Close()
 

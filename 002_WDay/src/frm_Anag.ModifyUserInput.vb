@@ -10,7 +10,7 @@ Partial Public Class frm_Anag
         X_Prov_Cer = cmb_Pv_Re.Text
         If X_Prov_Cer = "" Then Exit Sub
         Dim Rs_Dep As SqlCeDataReader
-        Dim X_Pre As String = ""
+        Dim X_Desc_Prov As String = ""
         Crea_sSQL(0)
         cmd = New SqlCeCommand(sSQL(0), con_D)
         ' The connection is opened only when closed and is left open for later lookups.
@@ -19,11 +19,11 @@ Partial Public Class frm_Anag
         ' Only the last row's PROV_NAM is kept. With no rows the tooltip is set to an empty
         ' string.
         Do While Rs_Dep.Read()
-            X_Pre = Rs_Dep("PROV_NAM").ToString()
+            X_Desc_Prov = Rs_Dep("PROV_NAM").ToString()
         Loop
         Rs_Dep.Close()
         cmd.Dispose()
-        toolTip2.SetToolTip(cmb_Pv_Re, X_Pre)
+        toolTip2.SetToolTip(cmb_Pv_Re, X_Desc_Prov)
     End Sub
     Private Sub cmb_Pv_Re_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Pv_Re.SelectedIndexChanged
         ' Both search fields get the trimmed code before Legge_Region(1) runs.
@@ -76,17 +76,17 @@ Partial Public Class frm_Anag
         X_Prov_Cer = cmb_PV_Rt.Text
         If X_Prov_Cer = "" Then Exit Sub
         Dim Rs_Dep As SqlCeDataReader
-        Dim X_Pre As String = ""
+        Dim X_Desc_Prov As String = ""
         Crea_sSQL(0)
         cmd = New SqlCeCommand(sSQL(0), con_D)
         If con_D.State = ConnectionState.Closed Then con_D.Open()
         Rs_Dep = cmd.ExecuteReader()
         Do While Rs_Dep.Read()
-            X_Pre = Rs_Dep("PROV_NAM").ToString()
+            X_Desc_Prov = Rs_Dep("PROV_NAM").ToString()
         Loop
         Rs_Dep.Close()
         cmd.Dispose()
-        toolTip3.SetToolTip(cmb_PV_Rt, X_Pre)
+        toolTip3.SetToolTip(cmb_PV_Rt, X_Desc_Prov)
     End Sub
     Private Sub cmb_PV_Rt_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_PV_Rt.SelectedIndexChanged
         X_Reg_Cer = Trim(cmb_PV_Rt.Text)

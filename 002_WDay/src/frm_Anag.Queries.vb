@@ -345,27 +345,27 @@ Partial Public Class frm_Anag
     ''' nothing.
     ''' </summary>
     Private Sub Legge_Nome(ByVal X_Sc As Integer)
-        Dim X_Call As String = ""
-        Dim con_Dx As SqlServerCe.SqlCeDataReader
+        Dim X_Code_Name As String = ""
+        Dim readerD As SqlServerCe.SqlCeDataReader
         Crea_sSQL(15)
         cmd = New SqlServerCe.SqlCeCommand(sSQL(15), con_D)
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        con_Dx = cmd.ExecuteReader()
-        ' Each row overwrites X_Call, so with duplicate names only the last row's CODE_NAME is
+        readerD = cmd.ExecuteReader()
+        ' Each row overwrites X_Code_Name, so with duplicate names only the last row's CODE_NAME is
         ' kept.
-        While con_Dx.Read()
-            X_Call = con_Dx("CODE_NAME").ToString
+        While readerD.Read()
+            X_Code_Name = readerD("CODE_NAME").ToString
         End While
         con_D.Close()
         Select Case X_Sc
             Case 1
-                txt_Gen.Text = X_Call
+                txt_Gen.Text = X_Code_Name
             Case 2
-                txt_Gen_I.Text = X_Call
+                txt_Gen_I.Text = X_Code_Name
             Case 3
-                txt_Gen_U.Text = X_Call
+                txt_Gen_U.Text = X_Code_Name
         End Select
     End Sub
 
@@ -379,18 +379,18 @@ Partial Public Class frm_Anag
         Dim X_Zon As String = ""
         Dim X_Cont As String = ""
         Dim X_Des_Cnt As String = ""
-        Dim con_Dx As SqlServerCe.SqlCeDataReader
+        Dim readerD As SqlServerCe.SqlCeDataReader
         Crea_sSQL(13)
         cmd = New SqlServerCe.SqlCeCommand(sSQL(13), con_D)
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        con_Dx = cmd.ExecuteReader()
-        While con_Dx.Read()
-            X_Country = con_Dx("COUNTRY_NAME").ToString
-            X_Zon = con_Dx("CQ_ZON_DEF").ToString
-            X_Cont = con_Dx("CONT_AT").ToString
-            X_Des_Cnt = con_Dx("DESC_CON").ToString
+        readerD = cmd.ExecuteReader()
+        While readerD.Read()
+            X_Country = readerD("COUNTRY_NAME").ToString
+            X_Zon = readerD("CQ_ZON_DEF").ToString
+            X_Cont = readerD("CONT_AT").ToString
+            X_Des_Cnt = readerD("DESC_CON").ToString
         End While
         con_D.Close()
         Select Case X_Sc
@@ -429,29 +429,29 @@ Partial Public Class frm_Anag
     ''' lookups, a missing row leaves the label unchanged rather than clearing it.
     ''' </summary>
     Private Sub Legge_Region(ByVal X_Sc As Integer)
-        Dim con_Dx As SqlServerCe.SqlCeDataReader
+        Dim readerD As SqlServerCe.SqlCeDataReader
 
         Crea_sSQL(3)
         cmd = New SqlServerCe.SqlCeCommand(sSQL(3), con_D)
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        con_Dx = cmd.ExecuteReader()
+        readerD = cmd.ExecuteReader()
         ' With several matching rows, the label ends with the last row's REG_SIG.
-        While con_Dx.Read()
+        While readerD.Read()
             Select Case X_Sc
                 Case 1
-                    lbl_Re_Re.Text = con_Dx("REG_SIG").ToString
+                    lbl_Re_Re.Text = readerD("REG_SIG").ToString
                 Case 2
-                    lbl_Re_Tx.Text = con_Dx("REG_SIG").ToString
+                    lbl_Re_Tx.Text = readerD("REG_SIG").ToString
                 Case 3
-                    lbl_Reg_Re_I.Text = con_Dx("REG_SIG").ToString
+                    lbl_Reg_Re_I.Text = readerD("REG_SIG").ToString
                 Case 4
-                    lbl_Reg_Rt_I.Text = con_Dx("REG_SIG").ToString
+                    lbl_Reg_Rt_I.Text = readerD("REG_SIG").ToString
                 Case 5
-                    lbl_Reg_Re_Us.Text = con_Dx("REG_SIG").ToString
+                    lbl_Reg_Re_Us.Text = readerD("REG_SIG").ToString
                 Case 6
-                    lbl_Reg_Rt_Us.Text = con_Dx("REG_SIG").ToString
+                    lbl_Reg_Rt_Us.Text = readerD("REG_SIG").ToString
             End Select
         End While
         con_D.Close()
