@@ -70,8 +70,8 @@ Public Class frm_Ana_U_L
     End Sub
 
     Private Sub frm_Ana_U_L_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim [cstr] As Integer
-        Dim cend As Integer
+        Dim X_Len_Ric As Integer
+        Dim X_Pos_Slash As Integer
 
         Call Assegna_Stringhe()
         If X_Anag = 1 Then
@@ -81,10 +81,10 @@ Public Class frm_Ana_U_L
             ' Searches on the part after the first slash. For example "XX/AB1CD" has length 8 and
             ' the slash at 3, so Substring(3, 5) gives "AB1CD". "A/B/C" gives "B/C".
             If InStr(X_Call_Use, "/") <> 0 Then
-                cend = InStr(1, X_Call_Use, "/", vbTextCompare)
-                [cstr] = (Trim(Len(X_Call_Use)) - cend)
+                X_Pos_Slash = InStr(1, X_Call_Use, "/", vbTextCompare)
+                X_Len_Ric = (Trim(Len(X_Call_Use)) - X_Pos_Slash)
 
-                X_Ric_Call = X_Call_Use.Substring(cend, [cstr])
+                X_Ric_Call = X_Call_Use.Substring(X_Pos_Slash, X_Len_Ric)
             Else
                 X_Ric_Call = X_Call_Use
             End If

@@ -38,35 +38,35 @@ Partial Public Class frm_Anag
         ' UCase comes first so lowercase letters fall into the 65-90 range tested below. Any
         ' non-letter left after it is dropped.
         e.KeyChar = UCase(e.KeyChar)
-        Dim xx As Int16 = Asc(e.KeyChar)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
         ' These three Ifs run in sequence. Once Enter is turned into Chr(0) it reaches the final
         ' Else and never enters the text. Replacing the key with Chr(0) is how every handler here
         ' discards a keystroke.
-        If xx = 13 And Trim(Len(cmb_PV_Rt.Text)) < 2 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And Trim(Len(cmb_PV_Rt.Text)) < 2 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
         ' Enter only commits a code of exactly two characters. A shorter code swallows the key and
         ' focus stays here.
-        If xx = 13 And Trim(Len(cmb_PV_Rt.Text)) = 2 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And Trim(Len(cmb_PV_Rt.Text)) = 2 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             X_Reg_Cer = cmb_PV_Rt.Text
             Legge_Region(2)
             txt_Cap_Re.Focus()
         End If
-        If xx = 8 And (Trim(Len(cmb_PV_Rt.Text)) <> 0) Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 64 And xx < 91 Then
+        If KeyAscii = 8 And (Trim(Len(cmb_PV_Rt.Text)) <> 0) Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 64 And KeyAscii < 91 Then
             ' A letter typed over a full two-letter code clears the box first, so "MI" followed by
             ' "R" leaves "R" rather than a third letter.
             If Trim(Len(cmb_PV_Rt.Text)) = 2 Then
                 cmb_PV_Rt.Text = ""
             End If
-            e.KeyChar = Chr(xx)
+            e.KeyChar = Chr(KeyAscii)
         Else
-            xx = 0
-            e.KeyChar = Chr(xx)
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
     End Sub
     ''' <summary>
@@ -97,34 +97,34 @@ Partial Public Class frm_Anag
                                 ByVal e As System.Windows.Forms.KeyPressEventArgs _
                                 ) Handles txt_Cap_Re.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim xx As Int16 = Asc(e.KeyChar)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
         ' Enter never enters the postal code. With text it moves on to txt_Cap_Tx; on an empty box
         ' it is swallowed.
-        If xx = 13 And txt_Cap_Re.TextLength > 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And txt_Cap_Re.TextLength > 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             txt_Cap_Tx.Focus()
             Exit Sub
         End If
-        If xx = 13 And txt_Cap_Re.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And txt_Cap_Re.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             Exit Sub
         End If
-        If xx = 8 And txt_Cap_Re.TextLength > 0 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 47 And xx < 58 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 32 And txt_Cap_Re.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 32 And txt_Cap_Re.TextLength > 1 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 64 And xx < 91 Then
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 8 And txt_Cap_Re.TextLength > 0 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 47 And KeyAscii < 58 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 32 And txt_Cap_Re.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 32 And txt_Cap_Re.TextLength > 1 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 64 And KeyAscii < 91 Then
+            e.KeyChar = Chr(KeyAscii)
         Else
-            xx = 0
-            e.KeyChar = Chr(xx)
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
     End Sub
     Private Sub txt_Cap_Re_TextChanged(sender As Object, e As EventArgs) Handles txt_Cap_Re.TextChanged
@@ -146,58 +146,58 @@ Partial Public Class frm_Anag
         Else
             X_Control_Ema = False
         End If
-        Dim xx As Int16 = Asc(e.KeyChar)
-        If xx = 13 And txt_Email_1.TextLength > 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii = 13 And txt_Email_1.TextLength > 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             txt_Email_2.Focus()
             Exit Sub
         End If
-        If xx = 13 And txt_Email_1.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And txt_Email_1.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             Exit Sub
         End If
-        If xx = 8 And txt_Email_1.TextLength > 0 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 95 And txt_Email_1.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 95 And txt_Email_1.TextLength > 0 Then
-            If X_Last_chr = Chr(xx) Then
-                xx = 0
+        If KeyAscii = 8 And txt_Email_1.TextLength > 0 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 95 And txt_Email_1.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 95 And txt_Email_1.TextLength > 0 Then
+            If X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 45 And txt_Email_1.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 45 And txt_Email_1.TextLength > 0 Then
-            If X_Last_chr = Chr(xx) Then
-                xx = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 45 And txt_Email_1.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 45 And txt_Email_1.TextLength > 0 Then
+            If X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 46 And txt_Email_1.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 46 And txt_Email_1.TextLength > 0 Then
-            If X_Last_chr = Chr(xx) Then
-                xx = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 46 And txt_Email_1.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 46 And txt_Email_1.TextLength > 0 Then
+            If X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 64 And txt_Email_1.TextLength > 0 And X_Control_Ema = False Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 64 And txt_Email_1.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 64 And xx < 91 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 96 And xx < 123 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 47 And xx < 58 Then
-            e.KeyChar = Chr(xx)
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 64 And txt_Email_1.TextLength > 0 And X_Control_Ema = False Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 64 And txt_Email_1.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 64 And KeyAscii < 91 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 96 And KeyAscii < 123 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 47 And KeyAscii < 58 Then
+            e.KeyChar = Chr(KeyAscii)
         Else
-            xx = 0
-            e.KeyChar = Chr(xx)
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
     End Sub
     ''' <summary>
@@ -235,58 +235,58 @@ Partial Public Class frm_Anag
         Else
             X_Control_Ema = False
         End If
-        Dim xx As Int16 = Asc(e.KeyChar)
-        If xx = 13 And txt_Email_2.TextLength > 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii = 13 And txt_Email_2.TextLength > 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             cmb_Country_Ut.Focus()
             Exit Sub
         End If
-        If xx = 13 And txt_Email_2.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And txt_Email_2.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             Exit Sub
         End If
-        If xx = 8 And txt_Email_2.TextLength > 0 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 95 And txt_Email_2.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 95 And txt_Email_2.TextLength > 0 Then
-            If X_Last_chr = Chr(xx) Then
-                xx = 0
+        If KeyAscii = 8 And txt_Email_2.TextLength > 0 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 95 And txt_Email_2.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 95 And txt_Email_2.TextLength > 0 Then
+            If X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 45 And txt_Email_2.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 45 And txt_Email_2.TextLength > 0 Then
-            If X_Last_chr = Chr(xx) Then
-                xx = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 45 And txt_Email_2.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 45 And txt_Email_2.TextLength > 0 Then
+            If X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 46 And txt_Email_2.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 46 And txt_Email_2.TextLength > 0 Then
-            If X_Last_chr = Chr(xx) Then
-                xx = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 46 And txt_Email_2.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 46 And txt_Email_2.TextLength > 0 Then
+            If X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 64 And txt_Email_2.TextLength > 0 And X_Control_Ema = False Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 64 And txt_Email_2.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 64 And xx < 91 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 96 And xx < 123 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 47 And xx < 58 Then
-            e.KeyChar = Chr(xx)
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 64 And txt_Email_2.TextLength > 0 And X_Control_Ema = False Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 64 And txt_Email_2.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 64 And KeyAscii < 91 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 96 And KeyAscii < 123 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 47 And KeyAscii < 58 Then
+            e.KeyChar = Chr(KeyAscii)
         Else
-            xx = 0
-            e.KeyChar = Chr(xx)
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
     End Sub
     Private Sub txt_Email_2_LostFocus(sender As Object, e As EventArgs) Handles txt_Email_2.LostFocus
@@ -306,20 +306,20 @@ Partial Public Class frm_Anag
                             ByVal e As System.Windows.Forms.KeyPressEventArgs _
                             ) Handles txt_Ie.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim xx As Int16 = Asc(e.KeyChar)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
         ' Only N (78) and Y (89) are kept. The box is cleared first so it always holds one letter.
         ' Backspace and every other key fall to the end and are dropped.
-        If xx = 78 Or xx = 89 Then 'N o S
+        If KeyAscii = 78 Or KeyAscii = 89 Then 'N o S
             Me.txt_Ie.Text = ""
-            e.KeyChar = Chr(xx)
+            e.KeyChar = Chr(KeyAscii)
             Exit Sub
-        ElseIf xx = 13 And txt_Ie.TextLength = 0 Then
+        ElseIf KeyAscii = 13 And txt_Ie.TextLength = 0 Then
             Exit Sub
-        ElseIf xx = 13 And txt_Ie.TextLength > 0 Then
+        ElseIf KeyAscii = 13 And txt_Ie.TextLength > 0 Then
             Me.btn_Salv_01.Focus()
         End If
-        xx = 0
-        e.KeyChar = Chr(xx)
+        KeyAscii = 0
+        e.KeyChar = Chr(KeyAscii)
     End Sub
     Private Sub txt_Ie_TextChanged(sender As Object, e As EventArgs) Handles txt_Ie.TextChanged
         ' Permissions are recomputed on every change of this box, from the five fields passed.
@@ -329,38 +329,38 @@ Partial Public Class frm_Anag
                             ByVal e As System.Windows.Forms.KeyPressEventArgs _
                             ) Handles txt_Oper_U.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim xx As Int16 = Asc(e.KeyChar)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
         If txt_Oper_U.TextLength > 0 Then Me.X_Last_chr = txt_Oper_U.Text.Substring(txt_Oper_U.TextLength - 1, 1)
-        If xx = 8 And txt_Oper_U.TextLength > 0 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 13 And txt_Oper_U.TextLength > 0 Then
+        If KeyAscii = 8 And txt_Oper_U.TextLength > 0 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 13 And txt_Oper_U.TextLength > 0 Then
             txt_Gen_U.Focus()
-        ElseIf xx = 32 And txt_Oper_U.TextLength > 0 Then
-            If Me.X_Last_chr = Chr(xx) Then
-                xx = 0
+        ElseIf KeyAscii = 32 And txt_Oper_U.TextLength > 0 Then
+            If Me.X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 46 And txt_Oper_U.TextLength > 0 Then
-            If Me.X_Last_chr = Chr(xx) Then
-                xx = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 46 And txt_Oper_U.TextLength > 0 Then
+            If Me.X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 39 And txt_Oper_U.TextLength > 0 Then
-            If Me.X_Last_chr = Chr(xx) Then
-                xx = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 39 And txt_Oper_U.TextLength > 0 Then
+            If Me.X_Last_chr = Chr(KeyAscii) Then
+                KeyAscii = 0
             End If
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 64 And xx < 91 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 200 Or xx = 201 Then '     ES. È É
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 192 Or xx = 204 Then '     ES. À Ì
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 210 Or xx = 217 Then '     ES. Ò Ù
-            e.KeyChar = Chr(xx)
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 64 And KeyAscii < 91 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 200 Or KeyAscii = 201 Then '     ES. È É
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 192 Or KeyAscii = 204 Then '     ES. À Ì
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 210 Or KeyAscii = 217 Then '     ES. Ò Ù
+            e.KeyChar = Chr(KeyAscii)
         Else
-            xx = 0
-            e.KeyChar = Chr(xx)
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             Exit Sub
         End If
     End Sub
@@ -373,19 +373,19 @@ Partial Public Class frm_Anag
                             ByVal e As System.Windows.Forms.KeyPressEventArgs _
                             ) Handles txt_Gen_U.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim xx As Int16 = Asc(e.KeyChar)
-        If xx = 8 And txt_Gen_U.TextLength > 0 Then
-            e.KeyChar = Chr(xx)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii = 8 And txt_Gen_U.TextLength > 0 Then
+            e.KeyChar = Chr(KeyAscii)
             Exit Sub
-        ElseIf xx = 13 And txt_Gen_U.TextLength > 0 Then
+        ElseIf KeyAscii = 13 And txt_Gen_U.TextLength > 0 Then
             Exit Sub
-        ElseIf xx = 70 Or xx = 77 Then '     F o M
+        ElseIf KeyAscii = 70 Or KeyAscii = 77 Then '     F o M
             Me.txt_Gen_U.Text = ""
-            e.KeyChar = Chr(xx)
+            e.KeyChar = Chr(KeyAscii)
             Exit Sub
         End If
-        xx = 0
-        e.KeyChar = Chr(xx)
+        KeyAscii = 0
+        e.KeyChar = Chr(KeyAscii)
     End Sub
     ''' <summary>
     ''' Any non-empty value other than "F" shows "Hunter".
@@ -407,29 +407,29 @@ Partial Public Class frm_Anag
                                     ByVal e As System.Windows.Forms.KeyPressEventArgs _
                                     ) Handles cmb_Pvre_U.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim xx As Int16 = Asc(e.KeyChar)
-        If xx = 13 And Trim(Len(cmb_Pvre_U.Text)) < 2 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii = 13 And Trim(Len(cmb_Pvre_U.Text)) < 2 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
         ' Enter here sets X_Prov_Cer rather than X_Reg_Cer before Legge_Region(5).
-        If xx = 13 And Trim(Len(cmb_Pvre_U.Text)) = 2 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And Trim(Len(cmb_Pvre_U.Text)) = 2 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             X_Prov_Cer = Trim(cmb_Pvre_U.Text)
             Legge_Region(5)
             cmb_Pvrt_U.Focus()
         End If
-        If xx = 8 And (Trim(Len(cmb_Pvre_U.Text)) > 0) Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 64 And xx < 91 Then
+        If KeyAscii = 8 And (Trim(Len(cmb_Pvre_U.Text)) > 0) Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 64 And KeyAscii < 91 Then
             If Trim(Len(cmb_Pvre_U.Text)) = 2 Then
                 cmb_Pvre_U.Text = ""
             End If
-            e.KeyChar = Chr(xx)
+            e.KeyChar = Chr(KeyAscii)
         Else
-            xx = 0
-            e.KeyChar = Chr(xx)
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
     End Sub
     ''' <summary>
@@ -445,28 +445,28 @@ Partial Public Class frm_Anag
                             ByVal e As System.Windows.Forms.KeyPressEventArgs _
                             ) Handles cmb_Pvrt_U.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim xx As Int16 = Asc(e.KeyChar)
-        If xx = 13 And Trim(Len(cmb_Pvrt_U.Text)) < 2 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii = 13 And Trim(Len(cmb_Pvrt_U.Text)) < 2 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
-        If xx = 13 And Trim(Len(cmb_Pvrt_U.Text)) = 2 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And Trim(Len(cmb_Pvrt_U.Text)) = 2 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             X_Prov_Cer = Trim(cmb_Pvrt_U.Text)
             Legge_Region(6)
             txt_Ie_Us.Focus()
         End If
-        If xx = 8 And (Trim(Len(cmb_Pvrt_U.Text)) > 0) Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 64 And xx < 91 Then
+        If KeyAscii = 8 And (Trim(Len(cmb_Pvrt_U.Text)) > 0) Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 64 And KeyAscii < 91 Then
             If Trim(Len(cmb_Pvrt_U.Text)) = 2 Then
                 cmb_Pvrt_U.Text = ""
             End If
-            e.KeyChar = Chr(xx)
+            e.KeyChar = Chr(KeyAscii)
         Else
-            xx = 0
-            e.KeyChar = Chr(xx)
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
     End Sub
     Private Sub cmb_Pvrt_U_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Pvrt_U.SelectedIndexChanged
@@ -479,33 +479,33 @@ Partial Public Class frm_Anag
                         ByVal e As System.Windows.Forms.KeyPressEventArgs _
                         ) Handles txt_Cap_Re_Us.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim xx As Int16 = Asc(e.KeyChar)
-        If xx = 13 And txt_Cap_Re_Us.TextLength > 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        Dim KeyAscii As Int16 = Asc(e.KeyChar)
+        If KeyAscii = 13 And txt_Cap_Re_Us.TextLength > 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             Me.txt_Cap_Rt_Us.Focus()
             Exit Sub
         End If
-        If xx = 13 And txt_Cap_Re_Us.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 13 And txt_Cap_Re_Us.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
             Exit Sub
         End If
         ' Same rules as txt_Cap_Re_KeyPress.
-        If xx = 8 And txt_Cap_Re_Us.TextLength > 0 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 47 And xx < 58 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 32 And txt_Cap_Re_Us.TextLength = 0 Then
-            xx = 0
-            e.KeyChar = Chr(xx)
-        ElseIf xx = 32 And txt_Cap_Re_Us.TextLength > 1 Then
-            e.KeyChar = Chr(xx)
-        ElseIf xx > 64 And xx < 91 Then
-            e.KeyChar = Chr(xx)
+        If KeyAscii = 8 And txt_Cap_Re_Us.TextLength > 0 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 47 And KeyAscii < 58 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 32 And txt_Cap_Re_Us.TextLength = 0 Then
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii = 32 And txt_Cap_Re_Us.TextLength > 1 Then
+            e.KeyChar = Chr(KeyAscii)
+        ElseIf KeyAscii > 64 And KeyAscii < 91 Then
+            e.KeyChar = Chr(KeyAscii)
         Else
-            xx = 0
-            e.KeyChar = Chr(xx)
+            KeyAscii = 0
+            e.KeyChar = Chr(KeyAscii)
         End If
     End Sub
     Private Sub txt_Cap_Re_Us_TextChanged(sender As Object, e As EventArgs) Handles txt_Cap_Re_Us.TextChanged
