@@ -12,7 +12,7 @@ Partial Public Class frm_Anag
         ' Chr(0) drops the key.
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' Enter moves to the first e-mail field only when a postcode is present. On an empty field
         ' Enter is swallowed.
@@ -69,7 +69,7 @@ Partial Public Class frm_Anag
             X_Control_Ema = False
         End If
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 13 And txt_Ema1_Us.TextLength > 0 Then
             KeyAscii = 0
@@ -178,7 +178,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Ie_Us_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Ie_Us.KeyPress
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 78 Or KeyAscii = 89 Then
             txt_Ie_Us.Text = ""
@@ -287,7 +287,7 @@ Partial Public Class frm_Anag
 
     Private Sub txt_Pref_I_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Pref_I.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' A leading zero is refused. Zeros after the first digit are allowed.
         If e.KeyChar = "0" And txt_Pref_I.TextLength = 0 Then
@@ -344,7 +344,7 @@ Partial Public Class frm_Anag
             cmb_Pvrt_I.Enabled = False
         End If
 
-        X_PV_C = CBool(txt_Pref_I.TextLength > 0)
+        X_PV_C = txt_Pref_I.TextLength > 0
 
         If X_PV_C Then
 
@@ -372,7 +372,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Club_I_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Club_I.KeyPress
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 13 And txt_Club_I.TextLength = 0 Then
             KeyAscii = 0
@@ -414,7 +414,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Uni_I_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Uni_I.KeyPress
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' A leading zero is refused. Enter with text starts the search through btn_Find_M_Click.
         If e.KeyChar = "0" And txt_Uni_I.TextLength = 0 Then
@@ -454,7 +454,7 @@ Partial Public Class frm_Anag
 
     Private Sub cmb_Country_I_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Country_I.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' Trim(Len(...)) = 0 holds only for empty text. Every typed key is dropped, so values come
         ' only from the list. Enter moves focus on only while the box is empty.
@@ -481,7 +481,7 @@ Partial Public Class frm_Anag
 
     Private Sub cmb_Country_Ut_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Country_Ut.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 13 And Trim(Len(cmb_Country_Ut.Text)) = 0 Then
             txt_Ie.Focus()
@@ -502,7 +502,7 @@ Partial Public Class frm_Anag
 
     Private Sub cmb_Country_F_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Country_F.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 13 And Trim(Len(cmb_Country_F.Text)) = 0 Then
             txt_Ie_Us.Focus()
@@ -524,7 +524,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Cap_Tx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Cap_Tx.KeyPress
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' Same keystroke rules as txt_Cap_Rt_Us, with Enter moving to txt_Email_1.
         If KeyAscii = 13 And txt_Cap_Tx.TextLength > 0 Then
