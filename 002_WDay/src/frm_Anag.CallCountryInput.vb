@@ -51,9 +51,7 @@ Partial Public Class frm_Anag
     End Sub
 
     Private Sub txt_Ema1_Us_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Ema1_Us.GotFocus
-        Dim X_Inde As String
-        X_Inde = txt_Ema1_Us.Text
-        If InStr(X_Inde, "@") <> 0 Then
+        If InStr(txt_Ema1_Us.Text, "@") <> 0 Then
             X_Control_Ema = True
         End If
     End Sub
@@ -137,10 +135,8 @@ Partial Public Class frm_Anag
     ''' KeyPress. It is left unchanged when the box becomes empty.
     ''' </summary>
     Private Sub txt_Ema1_Us_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Ema1_Us.TextChanged
-        Dim X_deb As String
-        X_deb = txt_Ema1_Us.Text
         If txt_Ema1_Us.TextLength > 0 Then
-            X_Last_chr = X_deb.Substring(txt_Ema1_Us.TextLength - 1, 1)
+            X_Last_chr = txt_Ema1_Us.Text.Substring(txt_Ema1_Us.TextLength - 1, 1)
         End If
         If X_Last_chr = "@" Then
             X_Control_Ema = True
@@ -148,9 +144,7 @@ Partial Public Class frm_Anag
     End Sub
 
     Private Sub txt_Ema2_Us_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Ema2_Us.GotFocus
-        Dim X_Inde As String
-        X_Inde = txt_Ema2_Us.Text
-        If InStr(X_Inde, "@") <> 0 Then
+        If InStr(txt_Ema2_Us.Text, "@") <> 0 Then
             X_Control_Ema = True
         End If
     End Sub
@@ -161,10 +155,8 @@ Partial Public Class frm_Anag
         X_Control_Ema = False
     End Sub
     Private Sub txt_Ema2_Us_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Ema2_Us.TextChanged
-        Dim X_deb As String
-        X_deb = txt_Ema2_Us.Text
         If txt_Ema2_Us.TextLength > 0 Then
-            X_Last_chr = X_deb.Substring(txt_Ema2_Us.TextLength - 1, 1)
+            X_Last_chr = txt_Ema2_Us.Text.Substring(txt_Ema2_Us.TextLength - 1, 1)
         End If
         If X_Last_chr = "@" Then
             X_Control_Ema = True
@@ -332,8 +324,6 @@ Partial Public Class frm_Anag
         End If
     End Sub
     Private Sub txt_Pref_I_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Pref_I.TextChanged
-        Dim X_PV_C As Boolean
-
         ' Only these five prefixes enable the two province combos. Any other value, including
         ' empty, disables them.
         If txt_Pref_I.Text = "1" Or txt_Pref_I.Text = "165" Or txt_Pref_I.Text = "138" Or txt_Pref_I.Text = "36" Or txt_Pref_I.Text = "15" Then
@@ -344,9 +334,7 @@ Partial Public Class frm_Anag
             cmb_Pvrt_I.Enabled = False
         End If
 
-        X_PV_C = txt_Pref_I.TextLength > 0
-
-        If X_PV_C Then
+        If txt_Pref_I.TextLength > 0 Then
 
             ' X_Pref_C must be set before Legge_Country(2) and Carica_Cmb_Zone run. Empty text
             ' skips all three and only clears the country label.

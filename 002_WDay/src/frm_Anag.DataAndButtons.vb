@@ -320,7 +320,7 @@ Partial Public Class frm_Anag
         cmb_Zon_U.Items.Clear()
 
         Dim readerD As SqlCeDataReader
-        Dim Zon, Zon1 As String
+        Dim Zon As String
         Zon = ""
 
         Crea_sSQL(13)
@@ -336,14 +336,10 @@ Partial Public Class frm_Anag
         con_D.Close()
 
         If Zon <> "" Then
-            Dim stringa As String = Zon
-            Dim separatore As Char = ","c
-            Dim elementi As String() = stringa.Split(separatore)
-            For Each elemento As String In elementi
-                Zon1 = elemento
-                cmb_Zon.Items.Add(Zon1)
-                cmb_Zon_I.Items.Add(Zon1)
-                cmb_Zon_U.Items.Add(Zon1)
+            For Each elemento As String In Zon.Split(","c)
+                cmb_Zon.Items.Add(elemento)
+                cmb_Zon_I.Items.Add(elemento)
+                cmb_Zon_U.Items.Add(elemento)
             Next
         End If
 

@@ -400,10 +400,8 @@ Partial Public Class frm_Anag
     Private Sub txt_Ema_1_I_GotFocus(sender As Object, e As System.EventArgs) Handles txt_Ema_1_I.GotFocus
 
         ' CONTROLLO PER IL CARATTERE @
-        Dim X_Txt As String = txt_Ema_1_I.Text
-
         ' CONTROLLO CON @ ESISTENTE
-        If InStr(X_Txt, "@") Then
+        If InStr(txt_Ema_1_I.Text, "@") Then
             X_Control_Ema = True
         End If
 
@@ -512,12 +510,10 @@ Partial Public Class frm_Anag
     End Sub
     Private Sub txt_Ema_1_I_TextChanged(sender As Object, e As System.EventArgs) Handles txt_Ema_1_I.TextChanged
 
-        Dim B As String = txt_Ema_1_I.Text
-
         If txt_Ema_1_I.TextLength > 0 Then
             ' The guard keeps Substring from being called with a start of -1 on an empty box. When
             ' the text is emptied, X_Last_chr keeps its previous value.
-            X_Last_chr = B.Substring(txt_Ema_1_I.TextLength - 1, 1)
+            X_Last_chr = txt_Ema_1_I.Text.Substring(txt_Ema_1_I.TextLength - 1, 1)
         End If
 
         ' A trailing "@" raises the flag at once, so a second "@" is blocked before the next
@@ -531,9 +527,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Ema_2_I_GotFocus(sender As Object, e As System.EventArgs) Handles txt_Ema_2_I.GotFocus
 
         ' CONTROLLO PER IL CARATTERE @
-        Dim X_Txt As String = txt_Ema_2_I.Text
-
-        If InStr(X_Txt, "@") Then
+        If InStr(txt_Ema_2_I.Text, "@") Then
             X_Control_Ema = True
         End If
 
@@ -622,10 +616,8 @@ Partial Public Class frm_Anag
     End Sub
     Private Sub txt_Ema_2_I_TextChanged(sender As Object, e As System.EventArgs) Handles txt_Ema_2_I.TextChanged
 
-        Dim B As String = txt_Ema_2_I.Text
-
         If txt_Ema_2_I.TextLength > 0 Then
-            X_Last_chr = B.Substring(txt_Ema_2_I.TextLength - 1, 1)
+            X_Last_chr = txt_Ema_2_I.Text.Substring(txt_Ema_2_I.TextLength - 1, 1)
         End If
 
         If X_Last_chr = "@" Then

@@ -130,8 +130,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Cap_Re_TextChanged(sender As Object, e As EventArgs) Handles txt_Cap_Re.TextChanged
     End Sub
     Private Sub txt_Email_1_GotFocus(sender As Object, e As EventArgs) Handles txt_Email_1.GotFocus
-        Dim X_Ema_1 As String = txt_Email_1.Text
-        If InStr(X_Ema_1, "@") Then
+        If InStr(txt_Email_1.Text, "@") Then
             X_Control_Ema = True
         End If
     End Sub
@@ -212,20 +211,17 @@ Partial Public Class frm_Anag
     ''' handlers compare against it to refuse a doubled '_', '-' or '.'.
     ''' </summary>
     Private Sub txt_Email_1_TextChanged(sender As Object, e As EventArgs) Handles txt_Email_1.TextChanged
-        Dim X_Em_1 As String = Me.txt_Email_1.Text
-        ' xLen is the index of the last character. It is -1 on empty text, which is why the
-        ' Substring is guarded by the length test.
-        Dim xLen As Integer = txt_Email_1.TextLength - 1
+        ' The index of the last character is -1 on empty text, which is why the Substring is
+        ' guarded by the length test.
         If txt_Email_1.TextLength > 0 Then
-            X_Last_chr = X_Em_1.Substring(xLen, 1)
+            X_Last_chr = txt_Email_1.Text.Substring(txt_Email_1.TextLength - 1, 1)
         End If
         If X_Last_chr = "@" Then
             X_Control_Ema = True
         End If
     End Sub
     Private Sub txt_Email_2_GotFocus(sender As Object, e As EventArgs) Handles txt_Email_2.GotFocus
-        Dim X_Ema_2 As String = txt_Email_2.Text
-        If InStr(X_Ema_2, "@") Then
+        If InStr(txt_Email_2.Text, "@") Then
             X_Control_Ema = True
         End If
     End Sub
@@ -293,10 +289,8 @@ Partial Public Class frm_Anag
         X_Control_Ema = False
     End Sub
     Private Sub txt_Email_2_TextChanged(sender As Object, e As EventArgs) Handles txt_Email_2.TextChanged
-        Dim X_Em_2 As String = Me.txt_Email_2.Text
-        Dim xLen As Integer = txt_Email_2.TextLength - 1
         If txt_Email_2.TextLength > 0 Then
-            X_Last_chr = X_Em_2.Substring(xLen, 1)
+            X_Last_chr = txt_Email_2.Text.Substring(txt_Email_2.TextLength - 1, 1)
         End If
         If X_Last_chr = "@" Then
             X_Control_Ema = True
