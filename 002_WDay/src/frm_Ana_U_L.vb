@@ -112,29 +112,19 @@ Public Class frm_Ana_U_L
 
     Private Sub frm_Ana_U_L_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim L1 As LinearGradientBrush
-        Dim CL_1 As Color
-        Dim CL_2 As Color
 
         Dim L2 As LinearGradientBrush
-        Dim CL_3 As Color
-        Dim CL_4 As Color
 
         If X_Gradient Then
             If X_Anag = 1 Then
-                CL_1 = Color.Yellow
-                CL_2 = Color.Green
-
-                L1 = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), CL_1, CL_2)
+                L1 = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Green)
 
                 e.Graphics.FillRectangle(L1, 0, 0, Me.Width, Me.Height)
                 L1.Dispose()
             Else
-                CL_3 = Color.Yellow
-                CL_4 = Color.Cyan
-
                 ' The gradient is vertical and the colours depend on X_Anag: yellow to green for
                 ' 1, yellow to cyan otherwise.
-                L2 = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), CL_3, CL_4)
+                L2 = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Cyan)
 
                 e.Graphics.FillRectangle(L2, 0, 0, Me.Width, Me.Height)
                 L2.Dispose()
