@@ -268,7 +268,7 @@ Partial Public Class frm_Anag
         ' Carica Cmb_Provincia e Cmb_Countryes
         Crea_sSQL(12)
 
-        Dim M_f, Exc_M_f As SqlCeDataReader
+        Dim readerProv, readerCountry As SqlCeDataReader
         Dim Pref As String
         Pref = ""
 
@@ -278,10 +278,10 @@ Partial Public Class frm_Anag
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        M_f = cmd.ExecuteReader
+        readerProv = cmd.ExecuteReader
 
-        While M_f.Read
-            Pref = M_f("PROV_SIG").ToString
+        While readerProv.Read
+            Pref = readerProv("PROV_SIG").ToString
             cmb_Pv_Re.Items.Add(Pref)
             cmb_PV_Rt.Items.Add(Pref)
             cmb_Pvre_I.Items.Add(Pref)
@@ -303,10 +303,10 @@ Partial Public Class frm_Anag
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        Exc_M_f = cmd.ExecuteReader
+        readerCountry = cmd.ExecuteReader
 
-        While Exc_M_f.Read
-            Pref = Exc_M_f("PREFIX").ToString
+        While readerCountry.Read
+            Pref = readerCountry("PREFIX").ToString
             cmb_Country_I.Items.Add(Pref)
             cmb_Country_Ut.Items.Add(Pref)
             cmb_Country_F.Items.Add(Pref)
@@ -319,8 +319,8 @@ Partial Public Class frm_Anag
         cmb_Zon_I.Items.Clear()
         cmb_Zon_U.Items.Clear()
 
-        Dim M_f As SqlCeDataReader
-        Dim Zon, Zon1 As String
+        Dim readerD As SqlCeDataReader
+        Dim Zon As String
         Zon = ""
 
         Crea_sSQL(13)
@@ -328,22 +328,18 @@ Partial Public Class frm_Anag
         If con_D.State = ConnectionState.Closed Then
             con_D.Open()
         End If
-        M_f = cmd.ExecuteReader
+        readerD = cmd.ExecuteReader
 
-        While M_f.Read
-            Zon = M_f("ZONE_CQ").ToString
+        While readerD.Read
+            Zon = readerD("ZONE_CQ").ToString
         End While
         con_D.Close()
 
         If Zon <> "" Then
-            Dim stringa As String = Zon
-            Dim separatore As Char = ","c
-            Dim elementi As String() = stringa.Split(separatore)
-            For Each elemento As String In elementi
-                Zon1 = elemento
-                cmb_Zon.Items.Add(Zon1)
-                cmb_Zon_I.Items.Add(Zon1)
-                cmb_Zon_U.Items.Add(Zon1)
+            For Each elemento As String In Zon.Split(","c)
+                cmb_Zon.Items.Add(elemento)
+                cmb_Zon_I.Items.Add(elemento)
+                cmb_Zon_U.Items.Add(elemento)
             Next
         End If
 

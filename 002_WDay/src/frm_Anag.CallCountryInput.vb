@@ -12,7 +12,7 @@ Partial Public Class frm_Anag
         ' Chr(0) drops the key.
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' Enter moves to the first e-mail field only when a postcode is present. On an empty field
         ' Enter is swallowed.
@@ -51,9 +51,7 @@ Partial Public Class frm_Anag
     End Sub
 
     Private Sub txt_Ema1_Us_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Ema1_Us.GotFocus
-        Dim X_Inde As String
-        X_Inde = txt_Ema1_Us.Text
-        If InStr(X_Inde, "@") <> 0 Then
+        If InStr(txt_Ema1_Us.Text, "@") <> 0 Then
             X_Control_Ema = True
         End If
     End Sub
@@ -69,7 +67,7 @@ Partial Public Class frm_Anag
             X_Control_Ema = False
         End If
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 13 And txt_Ema1_Us.TextLength > 0 Then
             KeyAscii = 0
@@ -137,10 +135,8 @@ Partial Public Class frm_Anag
     ''' KeyPress. It is left unchanged when the box becomes empty.
     ''' </summary>
     Private Sub txt_Ema1_Us_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Ema1_Us.TextChanged
-        Dim X_deb As String
-        X_deb = txt_Ema1_Us.Text
         If txt_Ema1_Us.TextLength > 0 Then
-            X_Last_chr = X_deb.Substring(txt_Ema1_Us.TextLength - 1, 1)
+            X_Last_chr = txt_Ema1_Us.Text.Substring(txt_Ema1_Us.TextLength - 1, 1)
         End If
         If X_Last_chr = "@" Then
             X_Control_Ema = True
@@ -148,9 +144,7 @@ Partial Public Class frm_Anag
     End Sub
 
     Private Sub txt_Ema2_Us_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Ema2_Us.GotFocus
-        Dim X_Inde As String
-        X_Inde = txt_Ema2_Us.Text
-        If InStr(X_Inde, "@") <> 0 Then
+        If InStr(txt_Ema2_Us.Text, "@") <> 0 Then
             X_Control_Ema = True
         End If
     End Sub
@@ -161,10 +155,8 @@ Partial Public Class frm_Anag
         X_Control_Ema = False
     End Sub
     Private Sub txt_Ema2_Us_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Ema2_Us.TextChanged
-        Dim X_deb As String
-        X_deb = txt_Ema2_Us.Text
         If txt_Ema2_Us.TextLength > 0 Then
-            X_Last_chr = X_deb.Substring(txt_Ema2_Us.TextLength - 1, 1)
+            X_Last_chr = txt_Ema2_Us.Text.Substring(txt_Ema2_Us.TextLength - 1, 1)
         End If
         If X_Last_chr = "@" Then
             X_Control_Ema = True
@@ -178,7 +170,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Ie_Us_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Ie_Us.KeyPress
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 78 Or KeyAscii = 89 Then
             txt_Ie_Us.Text = ""
@@ -287,7 +279,7 @@ Partial Public Class frm_Anag
 
     Private Sub txt_Pref_I_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Pref_I.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' A leading zero is refused. Zeros after the first digit are allowed.
         If e.KeyChar = "0" And txt_Pref_I.TextLength = 0 Then
@@ -332,8 +324,6 @@ Partial Public Class frm_Anag
         End If
     End Sub
     Private Sub txt_Pref_I_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Pref_I.TextChanged
-        Dim X_PV_C As Boolean
-
         ' Only these five prefixes enable the two province combos. Any other value, including
         ' empty, disables them.
         If txt_Pref_I.Text = "1" Or txt_Pref_I.Text = "165" Or txt_Pref_I.Text = "138" Or txt_Pref_I.Text = "36" Or txt_Pref_I.Text = "15" Then
@@ -344,9 +334,7 @@ Partial Public Class frm_Anag
             cmb_Pvrt_I.Enabled = False
         End If
 
-        X_PV_C = CBool(txt_Pref_I.TextLength > 0)
-
-        If X_PV_C Then
+        If txt_Pref_I.TextLength > 0 Then
 
             ' X_Pref_C must be set before Legge_Country(2) and Carica_Cmb_Zone run. Empty text
             ' skips all three and only clears the country label.
@@ -372,7 +360,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Club_I_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Club_I.KeyPress
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 13 And txt_Club_I.TextLength = 0 Then
             KeyAscii = 0
@@ -414,7 +402,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Uni_I_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Uni_I.KeyPress
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' A leading zero is refused. Enter with text starts the search through btn_Find_M_Click.
         If e.KeyChar = "0" And txt_Uni_I.TextLength = 0 Then
@@ -454,7 +442,7 @@ Partial Public Class frm_Anag
 
     Private Sub cmb_Country_I_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Country_I.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' Trim(Len(...)) = 0 holds only for empty text. Every typed key is dropped, so values come
         ' only from the list. Enter moves focus on only while the box is empty.
@@ -481,7 +469,7 @@ Partial Public Class frm_Anag
 
     Private Sub cmb_Country_Ut_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Country_Ut.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 13 And Trim(Len(cmb_Country_Ut.Text)) = 0 Then
             txt_Ie.Focus()
@@ -502,7 +490,7 @@ Partial Public Class frm_Anag
 
     Private Sub cmb_Country_F_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Country_F.KeyPress
         e.KeyChar = UCase(e.KeyChar)
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         If KeyAscii = 13 And Trim(Len(cmb_Country_F.Text)) = 0 Then
             txt_Ie_Us.Focus()
@@ -524,7 +512,7 @@ Partial Public Class frm_Anag
     Private Sub txt_Cap_Tx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Cap_Tx.KeyPress
         e.KeyChar = UCase(e.KeyChar)
 
-        Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
+        Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' Same keystroke rules as txt_Cap_Rt_Us, with Enter moving to txt_Email_1.
         If KeyAscii = 13 And txt_Cap_Tx.TextLength > 0 Then
