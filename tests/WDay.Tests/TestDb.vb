@@ -5,7 +5,7 @@ Public Module TestDb
 
     Private Function FindRepo() As String
         Dim d As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(d, "002_WDay"))
+        Do Until IO.Directory.Exists(IO.Path.Combine(d, "WDay"))
             d = IO.Path.GetDirectoryName(d.TrimEnd(IO.Path.DirectorySeparatorChar))
         Loop
         Return d
@@ -18,7 +18,7 @@ Public Module TestDb
             Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(dir, name & ".sdf"))
                 con.Open()
                 Using cmd = con.CreateCommand()
-                    cmd.CommandText = IO.File.ReadAllText(IO.Path.Combine(RepoDir, "002_WDay", "src", "Db", name & ".sql"))
+                    cmd.CommandText = IO.File.ReadAllText(IO.Path.Combine(RepoDir, "WDay", "src", "Db", name & ".sql"))
                     cmd.ExecuteNonQuery()
                 End Using
             End Using
