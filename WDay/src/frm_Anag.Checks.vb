@@ -213,42 +213,12 @@ Partial Public Class frm_Anag
         Select Case X_Sc
             Case 1                                  ' - L'approccio con X_Lbl_Call serve a segnalare in toto le X_Lbl_Call...
                 X_Lbl_Call = Trim(lbl_Call_M1.Text) ' - Idem per sSQL che contine le righe di codice SQL da scrivere sul DB.
-                Crea_sSQL(17)                       ' Aggiorna Anagrafica -- Va eseguita per l'update dopo avere caricato la griglia
-                cmd = New SqlCeCommand(sSQL(17), con_W)
-                Try
-                    If con_W.State = ConnectionState.Closed Then
-                        con_W.Open()
-                    End If
-                    cmd.ExecuteNonQuery()
-                Finally
-                    cmd.Dispose()
-                    con_W.Close()
-                End Try
+                Esegue_sSQL(17)                     ' Aggiorna Anagrafica -- Va eseguita per l'update dopo avere caricato la griglia
 
                 frm_Main.Legge_First()
                 frm_Main.Assegna_Stringhe()
-                Crea_sSQL(16)
-                cmd = New SqlCeCommand(sSQL(16), con_W)
-                Try
-                    If con_W.State = ConnectionState.Closed Then
-                        con_W.Open()
-                    End If
-                    cmd.ExecuteNonQuery()
-                Finally
-                    cmd.Dispose()
-                    con_W.Close()
-                End Try
-                Crea_sSQL(18)
-                cmd = New SqlCeCommand(sSQL(18), con_W)
-                Try
-                    If con_W.State = ConnectionState.Closed Then
-                        con_W.Open()
-                    End If
-                    cmd.ExecuteNonQuery()
-                Finally
-                    cmd.Dispose()
-                    con_W.Close()
-                End Try
+                Esegue_sSQL(16)
+                Esegue_sSQL(18)
 
                 frm_Main.Legge_Log_Uso()
 
@@ -256,47 +226,31 @@ Partial Public Class frm_Anag
                 X_Lbl_Call = Trim(lbl_Call_M2.Text)
             Case 3
                 X_Lbl_Call = Trim(lbl_Call_M3.Text)
-                Crea_sSQL(17)                       ' Aggiorna Anagrafica -- Va eseguita per l'update dopo avere caricato la griglia
-                cmd = New SqlCeCommand(sSQL(17), con_W)
-                Try
-                    If con_W.State = ConnectionState.Closed Then
-                        con_W.Open()
-                    End If
-                    cmd.ExecuteNonQuery()
-                Finally
-                    cmd.Dispose()
-                    con_W.Close()
-                End Try
+                Esegue_sSQL(17)                     ' Aggiorna Anagrafica -- Va eseguita per l'update dopo avere caricato la griglia
 
                 frm_Main.Legge_First()
                 frm_Main.Assegna_Stringhe()
-                Crea_sSQL(16)
-                cmd = New SqlCeCommand(sSQL(16), con_W)
-                Try
-                    If con_W.State = ConnectionState.Closed Then
-                        con_W.Open()
-                    End If
-                    cmd.ExecuteNonQuery()
-                Finally
-                    cmd.Dispose()
-                    con_W.Close()
-                End Try
-                Crea_sSQL(18)
-                cmd = New SqlCeCommand(sSQL(18), con_W)
-                Try
-                    If con_W.State = ConnectionState.Closed Then
-                        con_W.Open()
-                    End If
-                    cmd.ExecuteNonQuery()
-                Finally
-                    cmd.Dispose()
-                    con_W.Close()
-                End Try
+                Esegue_sSQL(16)
+                Esegue_sSQL(18)
 
                 frm_Main.Legge_First()
                 frm_Main.Legge_Log_Uso()
 
         End Select
+    End Sub
+    ' Runs statement X_Sc of Crea_sSQL on con_W, which is closed again even when the statement fails.
+    Private Sub Esegue_sSQL(ByVal X_Sc As Integer)
+        Crea_sSQL(X_Sc)
+        cmd = New SqlCeCommand(sSQL(X_Sc), con_W)
+        Try
+            If con_W.State = ConnectionState.Closed Then
+                con_W.Open()
+            End If
+            cmd.ExecuteNonQuery()
+        Finally
+            cmd.Dispose()
+            con_W.Close()
+        End Try
     End Sub
     Private Sub Assegna_Modifiche(ByVal X_Sc As Integer)
         Select Case X_Sc
