@@ -48,14 +48,11 @@ Public Class frm_Restore
     Private Sub btn_Confirm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Confirm.Click
         Dim X_p As Process()
         Dim X_proc As String
-        Dim i As Integer
         X_Error = False
-        Dim X_All As Process() = Process.GetProcesses()
-        For i = 0 To X_All.Length - 1
-            If String.Equals(X_All(i).ProcessName, Path.GetFileNameWithoutExtension(X_Ini(5)), StringComparison.OrdinalIgnoreCase) Then
-                X_All(i).Kill()
-                X_All(i).WaitForExit()
-            End If
+        ' WDay is stopped before its databases are overwritten.
+        For Each X_Wd As Process In Process.GetProcessesByName(Path.GetFileNameWithoutExtension(X_Ini(5)))
+            X_Wd.Kill()
+            X_Wd.WaitForExit()
         Next
         Estrae_Zip()
         If X_Error = True Then
