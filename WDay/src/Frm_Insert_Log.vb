@@ -655,18 +655,14 @@ Public Class frm_Insert_Log
         Crea_sSQL(15)
         cmd = New SqlCeCommand(sSQL(15), con_D)  'Ce
         cmd.Parameters.AddWithValue("@NAME", Trim(X_Nome))
-        Dim reader As SqlCeDataReader           'Ce
         Try
             If con_D.State = ConnectionState.Closed Then con_D.Open()    'Ce
-            reader = cmd.ExecuteReader()           'Ce
-            Try
+            Using reader As SqlCeDataReader = cmd.ExecuteReader()           'Ce
                 ' If several rows match, the last one read wins.
                 While reader.Read()
                     X_Find = reader("CODE_NAME").ToString
                 End While
-            Finally
-                reader.Dispose()
-            End Try
+            End Using
         Finally
             con_D.Close()  'Ce
             cmd.Dispose()
