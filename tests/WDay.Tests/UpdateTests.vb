@@ -72,6 +72,29 @@ Public Class UpdateTests
         Assert.Equal("10", Db("SELECT PU_WD_NEW_COUNTRY FROM GEST_PUNTI"))
     End Sub
 
+    ' Two updates pending on each side: each cycle downloads the file of its own number (1, then 2).
+    <Fact>
+    Public Sub Automatic_update_applies_each_pending_file_in_turn()
+        TestDb.Fresh()
+        Dim port As Integer = Free_Port()
+        Dim p As Process = Start_Server(port)
+        Try
+            Publish(port, "upd/Agg_DbG.dat", "2<2026<3<D<Db Gen<Agg_DbG_2_2026.dat<D<Agg_DbG_2_2026.dat" & vbCrLf)
+            Publish(port, "upd/Agg_DbG_2_2026.dat", "DB_AGG<2<2026" & vbCrLf & "NO_STR<UPDATE COUNTRY SET COUNTRY_NAME = 'OSTERREICH' WHERE PREFIX = 70" & vbCrLf & "END_AG" & vbCrLf)
+            Publish(port, "upd/Agg_DbL.dat", "2026<2<3<L<Db Log<Agg_DbL_2_2026.dat<L<Agg_DbL_2_2026.dat" & vbCrLf)
+            Publish(port, "upd/Agg_DbL_2_2026.dat", "DB_AGG<2<2026" & vbCrLf & "NO_STR<UPDATE GEST_PUNTI SET PU_WD_NEW_COUNTRY = PU_WD_NEW_COUNTRY + 1" & vbCrLf & "END_AG" & vbCrLf)
+            X_Internet = True
+            Using f As New frm_Aggior_Auto
+                f.Controllo_Aggiorn()
+                Click(f, "btn_Conf_Click")
+            End Using
+        Finally
+            p.Kill()
+        End Try
+        Assert.Equal("OSTERREICH", Db("SELECT COUNTRY_NAME FROM COUNTRY WHERE PREFIX = 70"))
+        Assert.Equal("11", Db("SELECT PU_WD_NEW_COUNTRY FROM GEST_PUNTI"))
+    End Sub
+
     <Fact>
     Public Sub Manual_update_downloads_the_typed_file_and_applies_it()
         X_Per_Dow = TestDb.Fresh()
