@@ -458,6 +458,7 @@ ByVal X_Sc As String
                             cmd.ExecuteNonQuery()
 
                     End Select
+                    X_Str_Sql = ""
                 End If
 
             End If

@@ -111,10 +111,17 @@ Public Class UpdateTests
         End Try
         Assert.Equal("1|Agg_DbG_1_2026.dat", Db("SELECT AGG_NUM_D || '|' || FILE_AGG FROM AGG_STATUS WHERE TIPO_AGG = 'D'"))
         Assert.Equal("AUSTRIA", Db("SELECT COUNTRY_NAME FROM COUNTRY WHERE PREFIX = 70"))
+        ' A line that sets no statement (here an empty one) runs nothing.
+        IO.File.WriteAllText(IO.Path.Combine(X_Per_Dow, "Agg_Man_Dbg_2025.dat"), "DB_AGG" & vbCrLf & "NO_STR<UPDATE GEST_PUNTI SET PU_WD_NEW_COUNTRY = PU_WD_NEW_COUNTRY + 1" & vbCrLf & vbCrLf)
+        Using f As New frm_Agg_Man
+            f.txt_01.Text = "Agg_Man_Dbg_2025.dat"
+            Click(f, "btn_Eseg_Click")
+        End Using
+        Assert.Equal("6", Db("SELECT PU_WD_NEW_COUNTRY FROM GEST_PUNTI"))
     End Sub
 
     ' Offline (X_Internet False, as Internet_Test leaves it), online with no server answering, or with a served
-    ' update whose statement fails: then the window still ends with Exit on.
+    ' update whose statement fails: then the window still ends with Exit on (and a failed download leaves Execute off).
     <Fact>
     Public Sub Offline_without_the_server_or_with_a_failing_update_the_database_stays_as_it_was()
         X_Per_Dow = TestDb.Fresh()
