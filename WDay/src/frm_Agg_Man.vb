@@ -212,13 +212,16 @@ Public Class frm_Agg_Man
 
                 rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(252 + X_Lang_V))) & Chr(13) & Ex.Message
                 btn_Eseg.Enabled = False
+                X_error = True
 
             Finally
 
-                rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(259 + X_Lang_V))) & Chr(13) & _
-                My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(260 + X_Lang_V)))
-                btn_Eseg.Enabled = True
-                btn_Eseg.Enabled = True
+                If Not X_error Then
+                    rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(259 + X_Lang_V))) & Chr(13) & _
+                    My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(260 + X_Lang_V)))
+                    btn_Eseg.Enabled = True
+                    btn_Eseg.Enabled = True
+                End If
                 btn_End.Enabled = True
                 btn_Find_File.Enabled = False
 

@@ -137,6 +137,11 @@ Public Class UpdateTests
             Click(f, "btn_Eseg_Click")
         End Using
         X_Internet = True
+        Using f As New frm_Agg_Man
+            f.txt_01.Text = "Agg_Man_Dbg_2026.dat"
+            Click(f, "btn_Down_Click")
+            Assert.False(f.btn_Eseg.Enabled)
+        End Using
         X_Agg_Disp_D = False : X_Agg_Disp_L = False
         Using f As New frm_Aggior_Auto
             f.Controllo_Aggiorn()
