@@ -84,7 +84,9 @@ Public Class frm_Log_Modif
             Case Keys.F12
                 Exit Sub
             Case Keys.Escape
-                btn_Clear_Click(sender, e)
+                If btn_Clear.Enabled Then
+                    btn_Clear_Click(sender, e)
+                End If
 
             Case Keys.D And (e.Alt And e.Shift = True)
 
@@ -240,7 +242,7 @@ Public Class frm_Log_Modif
             Elimina_File()
             Clear_Form()
             X_Backup = True
-            btn_Sav.Enabled = True
+            btn_Sav.Enabled = False
         ElseIf X_Ann_Log Then
             Crea_sSQL(7)
             cmd = New SqlCeCommand(sSQL(7), con_W)
@@ -258,7 +260,7 @@ Public Class frm_Log_Modif
             Elimina_File()
             X_Backup = True
             Clear_Form()
-            btn_Sav.Enabled = True
+            btn_Sav.Enabled = False
         ElseIf X_Vuota_Log Then
             ' Emptying keeps the ELENCO_LOG row, resetting PROG_LOG to 1 and SCORE to 0 and
             ' deleting its LOG_WD rows. The form therefore stays open and reloads the record
@@ -346,7 +348,7 @@ Public Class frm_Log_Modif
 
             Case 8
                 sSQL(8) = "UPDATE LOG_WD SET COL_ANN = 'Y' "
-                sSQL(8) = sSQL(8) & "WHERE CALL_USER = '' "
+                sSQL(8) = sSQL(8) & "WHERE CALL_USER = '" & Replace(Trim(lbl_Call_M.Text), "'", "''") & "' "
                 sSQL(8) = sSQL(8) & "AND ANNO_LOG = " & CInt(lbl_Anno.Text) & " "
                 sSQL(8) = sSQL(8) & "AND NUM_LOG = " & CInt(lbl_Num_Log.Text)
 
@@ -376,12 +378,11 @@ Public Class frm_Log_Modif
                 sSQL(12) = sSQL(12) & "CHL = '" & Replace(Trim(lbl_Chl.Text), "'", "''") & "' "
                 sSQL(12) = sSQL(12) & "WHERE ID_LOG = " & CInt(lbl_Id_Log.Text)
             Case 13
-                ' Counts rows not cancelled for the log given by X_Call_Use, X_N_Log_Use and
-                ' X_Anno_Use, not by the labels of this form.
-                sSQL(13) = "SELECT COUNT (*) AS X_Tot FROM LOG_WD WHERE CALL_USER = '" & Replace(X_Call_Use, "'", "''") & "' "
+                ' Counts rows not cancelled for the log shown in the call, number and year labels.
+                sSQL(13) = "SELECT COUNT (*) AS X_Tot FROM LOG_WD WHERE CALL_USER = '" & Replace(Trim(lbl_Call_M.Text), "'", "''") & "' "
                 sSQL(13) = sSQL(13) & "AND COL_ANN = 'N' "
-                sSQL(13) = sSQL(13) & "AND NUM_LOG = " & X_N_Log_Use
-                sSQL(13) = sSQL(13) & "AND ANNO_LOG = " & X_Anno_Use
+                sSQL(13) = sSQL(13) & "AND NUM_LOG = " & CInt(lbl_Num_Log.Text)
+                sSQL(13) = sSQL(13) & "AND ANNO_LOG = " & CInt(lbl_Anno.Text)
 
 
         End Select

@@ -189,10 +189,16 @@ Public Class LogManagementTests
             Pick(g, g.dgv_Log, 17, a)
             WithDialog(Function() WDay.My.MyProject.Forms.frm_Log_Modif,
                        Sub(m)
+                           ' The QSOs counted are those of the log shown, not of the log in use.
+                           Assert.Equal("1", m.lbl_Qso.Text)
                            Run(m, "btn_Ann_Click")
                            Run(m, "btn_Sav_Click")
+                           ' The cleared form only counts down to its close: Save and Esc do nothing.
+                           m.btn_Sav.PerformClick()
+                           m.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {New KeyEventArgs(Keys.Escape)})
                        End Sub, Sub() Run(g, "btn_Mod_Click"))
             Assert.Equal("Y", LogField(a, "LOG_ANNUL"))
+            Assert.Equal("Y", Q("SELECT COL_ANN FROM LOG_WD WHERE CALL_USER = '2AT7'"))
             Pick(g, g.dgv_Log, 17, a)
             WithDialog(Function() WDay.My.MyProject.Forms.frm_Log_Gest,
                        Sub(l)
