@@ -206,6 +206,7 @@ Public Class LogManagementTests
                            Run(l, "btn_Sav_Click")
                        End Sub, Sub() Run(g, "btn_Mod_Click"))
             Assert.Equal("N", LogField(a, "LOG_ANNUL"))
+            Assert.Equal("N", Q("SELECT COL_ANN FROM LOG_WD WHERE CALL_USER = '2AT7'"))
             Assert.Equal("Y", LogField(a, "LOG_USE"))
             Pick(g, g.dgv_Log, 17, a)
             WithDialog(Function() WDay.My.MyProject.Forms.frm_Copy_Log,
