@@ -287,7 +287,13 @@ Partial Public Class frm_Country_Modif
 
     Private Sub btn_Sav_M_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Sav_M.Click
 
+        ' Conta_AT refreshes lbl_AT_n first, because Crea_sSQL(1) converts that label with CInt.
+        Conta_AT()
         Crea_sSQL(1)
+        cmd = New SqlCeCommand(sSQL(1), con_D)
+        If con_D.State = ConnectionState.Closed Then con_D.Open()
+        cmd.ExecuteNonQuery()
+        con_D.Close()
 
     End Sub
 
@@ -383,25 +389,25 @@ Partial Public Class frm_Country_Modif
 
             Case 1
 
-                sSQL(1) = "UPDATE COUNTRY SET COUNTRY_NAME = '"
+                sSQL(1) = "UPDATE COUNTRY SET COUNTRY_NAME = '" & Replace(Trim(lbl_Cou_Name.Text), "'", "''") & "',"
 
-                sSQL(1) = sSQL(1) & "AT_NUM ="
+                sSQL(1) = sSQL(1) & "AT_NUM = " & CInt(lbl_AT_n.Text) & ","
 
-                sSQL(1) = sSQL(1) & "PREF_DEL = '"
+                sSQL(1) = sSQL(1) & "PREF_DEL = '" & Replace(lbl_Dele.Text, "'", "''") & "',"
 
-                sSQL(1) = sSQL(1) & "CONT_AT = '"
+                sSQL(1) = sSQL(1) & "CONT_AT = '" & Replace(cmb_Cont_S.Text, "'", "''") & "',"
 
-                sSQL(1) = sSQL(1) & "DESC_CONT = '"
+                sSQL(1) = sSQL(1) & "DESC_CON = '" & Replace(lbl_Continent.Text, "'", "''") & "',"
 
-                sSQL(1) = sSQL(1) & "ZONE_CQ = '"
+                sSQL(1) = sSQL(1) & "ZONE_CQ = '" & Replace(lbl_Zone.Text, "'", "''") & "',"
 
-                sSQL(1) = sSQL(1) & "OM_PEFIX = '"
+                sSQL(1) = sSQL(1) & "OM_PREFIX = '" & Replace(Trim(txt_OM_Pref.Text), "'", "''") & "',"
 
-                sSQL(1) = sSQL(1) & "CQ_ZON_DEF = '"
+                sSQL(1) = sSQL(1) & "CQ_ZON_DEF = '" & Replace(lbl_Zon_Def.Text, "'", "''") & "',"
 
-                sSQL(1) = sSQL(1) & "ITU_ZON = '"
+                sSQL(1) = sSQL(1) & "ITU_ZONE = '" & Replace(lbl_Itu.Text, "'", "''") & "',"
 
-                sSQL(1) = sSQL(1) & "ITU_DEF = '"
+                sSQL(1) = sSQL(1) & "ITU_DEF = '" & Replace(lbl_Itu_Def.Text, "'", "''") & "' "
 
                 sSQL(1) = sSQL(1) & "WHERE PREFIX = " & CInt(lbl_Prefix_M.Text)
 

@@ -328,8 +328,10 @@ Public Class frm_Modif_Country
         btn_C02.Visible = False
         btn_M02.Visible = True
 
-        ' Index 8 is CQ_ZON_DEF, the value the combo was loaded with.
+        ' Index 8 is CQ_ZON_DEF, the value the combo was loaded with; the labels Save writes go back too.
         cmb_Zon_Cer.Text = X_Old_Cou(8)
+        lbl_Zone.Text = X_Old_Cou(6)
+        lbl_Zon_Def.Text = X_Old_Cou(8)
 
         btn_Sav_M.Focus()
 
@@ -346,8 +348,10 @@ Public Class frm_Modif_Country
         btn_C03.Visible = False
         btn_M03.Visible = True
 
-        ' Index 10 is ITU_DEF, the value the combo was loaded with.
+        ' Index 10 is ITU_DEF, the value the combo was loaded with; the labels Save writes go back too.
         cmb_Itu.Text = X_Old_Cou(10)
+        lbl_Itu.Text = X_Old_Cou(9)
+        lbl_Itu_Def.Text = X_Old_Cou(10)
 
         btn_Sav_M.Focus()
 

@@ -164,11 +164,20 @@ Public Class CardsTests
             Country_From_List(l, 20, "btn_Mod_Click",
                 Sub(c)
                     Assert.Equal("UNITED STATES", c.lbl_Cou_Name.Text)
-                    ' Clear puts back a continent changed after M, and leaves Delete offered.
+                    ' Clear puts back a continent and zones changed after M, and leaves Delete offered.
                     c.btn_M05.PerformClick()
                     c.cmb_Cont_S.SelectedItem = "EU"
+                    c.btn_M02.PerformClick()
+                    c.cmb_Zon_Cer.SelectedItem = "9"
+                    c.btn_Add_Zon.PerformClick()
+                    c.btn_Zon_Def.PerformClick()
+                    c.btn_M03.PerformClick()
+                    c.cmb_Itu.SelectedItem = "9"
+                    c.btn_Itu_Ad.PerformClick()
+                    c.btn_Itu_D.PerformClick()
                     Run(c, "btn_Clear_Click")
-                    Assert.Equal("NA", c.cmb_Cont_S.Text)
+                    Assert.Equal("NA NORTH AMERICA", c.cmb_Cont_S.Text & " " & c.lbl_Continent.Text)
+                    Assert.Equal("3,4,5 5 6,7,8 8", c.lbl_Zone.Text & " " & c.lbl_Zon_Def.Text & " " & c.lbl_Itu.Text & " " & c.lbl_Itu_Def.Text)
                     Assert.True(c.btn_Del.Visible)
                     c.btn_M02.PerformClick()
                     c.cmb_Zon_Cer.SelectedItem = "2"
