@@ -353,7 +353,6 @@ Partial Public Class frm_Anag
                         X_Insert_S(j) = Replace(X_Insert_S(j), " ' ", "'")
                         X_Insert_S(j) = Replace(X_Insert_S(j), "' ", "'")
                         X_Insert_S(j) = Replace(X_Insert_S(j), " '", "'")
-                        X_Insert_S(j) = Replace(X_Insert_S(j), "'", "''")
                         X_Insert_S(j) = Replace(X_Insert_S(j), "  ", " ")
                     Next
                 End If

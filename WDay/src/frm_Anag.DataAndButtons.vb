@@ -144,7 +144,7 @@ Partial Public Class frm_Anag
                 X_Insert_S(20) = Trim(lbl_At_I.Text)
                 X_Insert_S(13) = Trim(txt_Ema_1_I.Text)
                 X_Insert_S(14) = Trim(txt_Ema_2_I.Text)
-                X_Insert_S(21) = Trim(lbl_Onor_I.Text)
+                X_Insert_S(10) = Trim(lbl_Onor_I.Text)
                 X_Insert_S(12) = Trim(txt_Cap_Rt_I.Text)
                 X_Insert_S(7) = Trim(cmb_Pvrt_I.Text)
                 X_Insert_S(8) = Trim(lbl_Reg_Rt_I.Text)

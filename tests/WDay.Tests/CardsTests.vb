@@ -97,7 +97,7 @@ Public Class CardsTests
             Run(a, "btn_Salv_02_Click")
         End Using
         Assert.Equal("MARIELLE F", Db("Db_Gen.db", "SELECT OPER || ' ' || M_F FROM DIR_GEN WHERE CALL = '2AT7'"))
-        ' A station not in DIR_GEN is inserted with its provinces; Save after Clear, before a search, stores nothing.
+        ' A station not in DIR_GEN is inserted with its operator and provinces; Save after Clear, before a search, stores nothing.
         X_Modif = False
         Using a As New frm_Anag()
             a.txt_Pref_I.Text = "1" : a.txt_Club_I.Text = "AT" : a.txt_Uni_I.Text = "77"
@@ -106,14 +106,14 @@ Public Class CardsTests
             Assert.True(X_Insert)
             ' Italy has the single CQ zone 15.
             Assert.Equal(1, a.cmb_Zon.Items.Count)
-            a.txt_Oper_I.Text = "LUCA" : a.txt_Gen_I.Text = "M"
+            a.txt_Oper_I.Text = "D'ANGELO" : a.txt_Gen_I.Text = "M"
             a.cmb_Pvre_I.Text = "RM" : a.cmb_Pvrt_I.Text = "MI"
             Run(a, "btn_Salv_02_Click")
             a.btn_Clear_I.PerformClick()
             a.txt_Oper_I.Text = "PIERO"
             Run(a, "btn_Salv_02_Click")
         End Using
-        Assert.Equal("RM MI MI MI", Db("Db_Gen.db", "SELECT PROV_RES_SIG || ' ' || PROV_RTX_SIG_NAZ || ' ' || PROV_RTX_SIG_IT || ' ' || PROV_RTX_SIG_WD FROM DIR_GEN WHERE CALL = '1AT77'"))
+        Assert.Equal("D'ANGELO RM MI MI MI", Db("Db_Gen.db", "SELECT OPER || ' ' || PROV_RES_SIG || ' ' || PROV_RTX_SIG_NAZ || ' ' || PROV_RTX_SIG_IT || ' ' || PROV_RTX_SIG_WD FROM DIR_GEN WHERE CALL = '1AT77'"))
         Assert.Equal("4", Db("Db_Gen.db", "SELECT COUNT(*) FROM DIR_GEN"))
     End Sub
 
