@@ -97,7 +97,7 @@ Public Class CardsTests
             Run(a, "btn_Salv_02_Click")
         End Using
         Assert.Equal("MARIELLE F", Db("Db_Gen.db", "SELECT OPER || ' ' || M_F FROM DIR_GEN WHERE CALL = '2AT7'"))
-        ' A station not in DIR_GEN is inserted with its provinces; Save after Clear, before a search, stores nothing.
+        ' A station not in DIR_GEN is inserted with its operator and provinces; Save after Clear, before a search, stores nothing.
         X_Modif = False
         Using a As New frm_Anag()
             a.txt_Pref_I.Text = "1" : a.txt_Club_I.Text = "AT" : a.txt_Uni_I.Text = "77"
@@ -106,14 +106,14 @@ Public Class CardsTests
             Assert.True(X_Insert)
             ' Italy has the single CQ zone 15.
             Assert.Equal(1, a.cmb_Zon.Items.Count)
-            a.txt_Oper_I.Text = "LUCA" : a.txt_Gen_I.Text = "M"
+            a.txt_Oper_I.Text = "D'ANGELO" : a.txt_Gen_I.Text = "M"
             a.cmb_Pvre_I.Text = "RM" : a.cmb_Pvrt_I.Text = "MI"
             Run(a, "btn_Salv_02_Click")
             a.btn_Clear_I.PerformClick()
             a.txt_Oper_I.Text = "PIERO"
             Run(a, "btn_Salv_02_Click")
         End Using
-        Assert.Equal("RM MI MI MI", Db("Db_Gen.db", "SELECT PROV_RES_SIG || ' ' || PROV_RTX_SIG_NAZ || ' ' || PROV_RTX_SIG_IT || ' ' || PROV_RTX_SIG_WD FROM DIR_GEN WHERE CALL = '1AT77'"))
+        Assert.Equal("D'ANGELO RM MI MI MI", Db("Db_Gen.db", "SELECT OPER || ' ' || PROV_RES_SIG || ' ' || PROV_RTX_SIG_NAZ || ' ' || PROV_RTX_SIG_IT || ' ' || PROV_RTX_SIG_WD FROM DIR_GEN WHERE CALL = '1AT77'"))
         Assert.Equal("4", Db("Db_Gen.db", "SELECT COUNT(*) FROM DIR_GEN"))
     End Sub
 
@@ -164,11 +164,20 @@ Public Class CardsTests
             Country_From_List(l, 20, "btn_Mod_Click",
                 Sub(c)
                     Assert.Equal("UNITED STATES", c.lbl_Cou_Name.Text)
-                    ' Clear puts back a continent changed after M, and leaves Delete offered.
+                    ' Clear puts back a continent and zones changed after M, and leaves Delete offered.
                     c.btn_M05.PerformClick()
                     c.cmb_Cont_S.SelectedItem = "EU"
+                    c.btn_M02.PerformClick()
+                    c.cmb_Zon_Cer.SelectedItem = "9"
+                    c.btn_Add_Zon.PerformClick()
+                    c.btn_Zon_Def.PerformClick()
+                    c.btn_M03.PerformClick()
+                    c.cmb_Itu.SelectedItem = "9"
+                    c.btn_Itu_Ad.PerformClick()
+                    c.btn_Itu_D.PerformClick()
                     Run(c, "btn_Clear_Click")
-                    Assert.Equal("NA", c.cmb_Cont_S.Text)
+                    Assert.Equal("NA NORTH AMERICA", c.cmb_Cont_S.Text & " " & c.lbl_Continent.Text)
+                    Assert.Equal("3,4,5 5 6,7,8 8", c.lbl_Zone.Text & " " & c.lbl_Zon_Def.Text & " " & c.lbl_Itu.Text & " " & c.lbl_Itu_Def.Text)
                     Assert.True(c.btn_Del.Visible)
                     c.btn_M02.PerformClick()
                     c.cmb_Zon_Cer.SelectedItem = "2"
