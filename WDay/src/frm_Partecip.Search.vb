@@ -128,7 +128,7 @@ Partial Public Class frm_Partecip
     Private Sub Colora_Dgv_Part()
         Dim i As Integer
         For i = 0 To dgv_Part.RowCount - 1
-            If dgv_Part(2, i).Value = "F" Then dgv_Part.Rows(i).DefaultCellStyle.BackColor = Color.Pink
+            If dgv_Part(2, i).Value.ToString = "F" Then dgv_Part.Rows(i).DefaultCellStyle.BackColor = Color.Pink
             If dgv_Part.Item(8, i).Value.ToString = "Y" Then dgv_Part.Rows(i).Cells(8).Style.BackColor = Color.Cyan
         Next
     End Sub
@@ -235,8 +235,16 @@ Partial Public Class frm_Partecip
                 X_Val_Cer = 2 : Crea_sSQL(1) : Cerca_Nomin() : Exit Sub
             End If
 
+            If X_p_C And X_c_C And X_o_C Then
+                X_Val_Cer = 6 : Crea_sSQL(1) : Cerca_Nomin() : Exit Sub
+            End If
+
             If X_p_C And X_c_C Then
                 X_Val_Cer = 3 : Crea_sSQL(1) : Cerca_Nomin() : Exit Sub
+            End If
+
+            If X_p_C And X_u_C And X_o_C Then
+                X_Val_Cer = 5 : Crea_sSQL(1) : Cerca_Nomin() : Exit Sub
             End If
 
             If X_p_C And X_o_C Then
@@ -247,14 +255,6 @@ Partial Public Class frm_Partecip
             If X_p_C And X_u_C Then
                 X_Val_Cer = 15 : Crea_sSQL(1) : Cerca_Nomin()
                 Exit Sub
-            End If
-
-            If X_p_C And X_u_C And X_o_C Then
-                X_Val_Cer = 5 : Crea_sSQL(1) : Cerca_Nomin() : Exit Sub
-            End If
-
-            If X_p_C And X_c_C And X_o_C Then
-                X_Val_Cer = 6 : Crea_sSQL(1) : Cerca_Nomin() : Exit Sub
             End If
 
             If X_c_C And X_u_C And X_o_C Then

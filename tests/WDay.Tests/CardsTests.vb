@@ -77,6 +77,17 @@ Public Class CardsTests
             Assert.Equal("Y", p.lbl_Ie.Text)
             Assert.True(p.btn_Mod.Enabled)
             Assert.Equal("2 AT 7", p.lbl_Pr.Text & " " & p.lbl_Ca.Text & " " & p.lbl_Un.Text)
+            ' Prefix, club and operator together, then prefix, unit and operator: each box filled counts.
+            p.txt_Pref.Text = "1" : p.txt_Club.Text = "A" : p.txt_Ope_P.Text = "PA"
+            p.btn_Find_P_Click(Nothing, EventArgs.Empty)
+            Assert.Equal(1, p.dgv_Part.Rows.Count)
+            p.txt_Club.Text = "" : p.txt_Uni_L.Text = "5"
+            p.btn_Find_P_Click(Nothing, EventArgs.Empty)
+            Assert.Equal(0, p.dgv_Part.Rows.Count)
+            ' A station an update line brings without M_F is listed too.
+            TestDb.Scalar("Db_Gen.db", "INSERT INTO DIR_GEN (CALL,CLUB,PREFIX,UNIT,OPER) VALUES ('3AT4','AT',3,4,'LUIS')")
+            p.btn_Cle.PerformClick()
+            Assert.Equal(4, p.dgv_Part.Rows.Count)
         End Using
     End Sub
 
