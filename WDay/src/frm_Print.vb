@@ -369,6 +369,7 @@ Public Class frm_Print
         Conta_Qso()
         Select Case X_Scelta
             Case 0
+                print_Dc.DefaultPageSettings.Landscape = True
                 prd_Log.Document = print_Dc
                 If prd_Log.ShowDialog() = DialogResult.OK Then
                     prd_Log.Document.Print()

@@ -127,6 +127,16 @@ Public Class FilesTests
         Assert.Equal("3", F.frm_Print.lbl_Page.Text)
         F.frm_Print.rdb_Print00.Checked = True
         Assert.Equal("5", F.frm_Print.lbl_Page.Text)
+        ' Printed without a preview, the full layout is landscape from its first page. With no printer here,
+        ' printing stops as it begins, where the page settings are read (Mono's Landscape wants a printer).
+        Dim X_Land As Object = Nothing
+        AddHandler F.frm_Print.print_Dc.BeginPrint, Sub(s, a)
+                                                        X_Land = GetType(Drawing.Printing.PageSettings).GetField("landscape", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F.frm_Print.print_Dc.DefaultPageSettings)
+                                                        a.Cancel = True
+                                                    End Sub
+        Answer("")
+        F.frm_Print.btn_Print.PerformClick()
+        Assert.True(X_Land)
         F.frm_Print.chb_Ante.Checked = True
         Answer("", "")
         F.frm_Print.btn_Ante_P.PerformClick()
