@@ -211,6 +211,9 @@ Public Class frm_Copy_Log
         btn_CLea_C.Visible = True
         pan_Cambia.Visible = True
         btn_Find.Enabled = True
+        txt_Pref.Enabled = True
+        txt_Club.Enabled = True
+        txt_Uni.Enabled = True
         btn_Copy.Enabled = False
         txt_Pref.Text = ""
         txt_Club.Text = ""
@@ -314,8 +317,17 @@ Public Class frm_Copy_Log
     Private Sub chb_Cart_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chb_Cart.CheckedChanged
         If chb_Cart.Checked = True Then
             chb_Cart.BackColor = Color.Red
+            X_Log_Cart = "C"
         Else
             chb_Cart.BackColor = Color.White
+            X_Log_Cart = "N"
+        End If
+        ' The new name ends with the paper flag, "_", the two-digit year and ".log", so the flag is
+        ' the eighth character from the end.
+        Dim X_Name As String = lbl_Name_New.Text
+        If Len(X_Name) > 9 Then
+            Mid(X_Name, Len(X_Name) - 7, 1) = X_Log_Cart
+            lbl_Name_New.Text = X_Name
         End If
     End Sub
     ''' <summary>

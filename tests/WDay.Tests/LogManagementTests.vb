@@ -219,6 +219,7 @@ Public Class LogManagementTests
     <Fact>
     Public Sub Copy_log_refuses_a_second_live_log_and_copies_onto_paper_with_the_qsos()
         Fresh()
+        Card(12, 5, "MARIA", "ITALY")
         Dim a As Integer = NewLog("2AT7", 1, "N", "Y")
         Qso("2AT7", 1)
         Using c As New frm_Copy_Log()
@@ -226,10 +227,19 @@ Public Class LogManagementTests
             c.Show()
             Run(c, "btn_Copy_Click")
             Assert.Equal(S(408), c.lbl_Avvi.Text)
+            ' After a call is found, its clear and Modify open the boxes again for another call.
+            c.btn_Mod_C.PerformClick()
+            c.txt_Pref.Text = "12" : c.txt_Club.Text = "AT" : c.txt_Uni.Text = "5"
+            c.btn_Find.PerformClick()
+            c.btn_CLea_C.PerformClick()
+            c.btn_Mod_C.PerformClick()
+            Assert.True(c.txt_Pref.Enabled And c.txt_Club.Enabled And c.txt_Uni.Enabled)
+            c.btn_Clear.PerformClick()
             c.chb_Cart.Checked = True
             Run(c, "btn_Copy_Click")
         End Using
         Assert.Equal(2L, Q("SELECT LOG_NUM FROM ELENCO_LOG WHERE CALL_LOG = '2AT7' AND CART_LOG = 'C'"))
+        Assert.Equal("2AT7_C_WD_LAD_C_" & Right(X_Year_Utc, 2) & ".log", Q("SELECT NAME_LOG FROM ELENCO_LOG WHERE CART_LOG = 'C'"))
         Assert.Equal(1L, Q("SELECT COUNT(*) FROM LOG_WD WHERE CALL_USER = '2AT7' AND NUM_LOG = 2"))
     End Sub
 
