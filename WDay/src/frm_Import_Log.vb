@@ -153,7 +153,14 @@ Public Class frm_Import_Log
         '
         Crea_Log()
         '
+        ' Legge_Dati_Log_Imp pumps events as it reads: until it ends, the buttons that would import
+        ' again, clear the window or close it stay off.
+        btn_Imp.Enabled = False
+        btn_Clear.Enabled = False
+        btn_Exi.Enabled = False
         Legge_Dati_Log_Imp()
+        btn_Clear.Enabled = True
+        btn_Exi.Enabled = True
         '
         frm_Main.Legge_Log_Uso()
         '

@@ -66,6 +66,13 @@ Public Class FilesTests
         F.frm_Import_Log.Show()
         Answer(X_File)
         F.frm_Import_Log.btn_Find.PerformClick()
+        ' Import pumps events as it goes: a second click on it meanwhile is no second import.
+        Dim X_Again As New Timer With {.Interval = 100}
+        AddHandler X_Again.Tick, Sub()
+                                     X_Again.Dispose()
+                                     F.frm_Import_Log.btn_Imp.PerformClick()
+                                 End Sub
+        X_Again.Start()
         F.frm_Import_Log.btn_Imp.PerformClick()
         F.frm_Import_Log.btn_Exi.PerformClick()
         Assert.Equal("IZ0ABC MARIA 2026 3 N Y IZ0ABC_WD_LAD_N_26.log Y m@x.org", TestDb.Scalar("Wd.db",
