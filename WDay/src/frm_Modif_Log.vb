@@ -180,9 +180,9 @@ Public Class frm_Modif_Log
                 sSQL(2) = sSQL(2) & "DATA_ANN = @DATA_ANN,"
                 X_Par.Add("@DATA_ANN", X_Dat_Utc)
                 sSQL(2) = sSQL(2) & "COD_MOD = 'ANU',"
-                ' Cancellation stores the loaded NU_MOD unchanged, since Controllo_Modifiche has
-                ' not run yet on that path.
-                sSQL(2) = sSQL(2) & "NU_MOD = " & X_Num_Mod & " "
+                ' Cancellation stores the loaded NU_MOD unchanged, even after a save that
+                ' Controllo_Errori refused.
+                sSQL(2) = sSQL(2) & "NU_MOD = " & CInt(lbl_Num_Mod.Text) & " "
                 sSQL(2) = sSQL(2) & "WHERE ID_COL = " & CInt(lbl_Id_Col.Text)
             Case 3  ' Legge Dir_Gen
                 sSQL(3) = "SELECT * FROM DIR_GEN WHERE CALL = @CALL "
@@ -233,7 +233,7 @@ Public Class frm_Modif_Log
                 sSQL(5) = sSQL(5) & "UNIT_COL = " & CInt(txt_Unit_M.Text) & ","
                 sSQL(5) = sSQL(5) & "STROKE = @STROKE,"
                 X_Par.Add("@STROKE", Trim(lbl_Str_M.Text))
-                ' X_Pref_Str is set only by btn_Find_M_Click and holds 0 until it runs.
+                ' X_Pref_Str holds the stored PREFIX_STROKE until btn_Find_M_Click sets it anew.
                 sSQL(5) = sSQL(5) & "PREFIX_STROKE = " & X_Pref_Str & ","
                 sSQL(5) = sSQL(5) & "QSO_RST = @QSO_RST,"
                 X_Par.Add("@QSO_RST", Trim(cmb_Rm.Text) & "-" & Trim(cmb_Sm.Text))
@@ -286,6 +286,8 @@ Public Class frm_Modif_Log
     Private Sub Controllo_Modifiche()
         X_Sav = False
         Dim X_Cod(20) As String
+        ' Starts again from the stored trail, so a save refused by Controllo_Errori adds nothing.
+        X_Mod_Cod = X_Old_Mod(20)
         Assegna_New()
         For i = 0 To 20
             If X_Old_Mod(i) <> X_New_Mod(i) Then
@@ -315,9 +317,12 @@ Public Class frm_Modif_Log
                 X_Sav = True
             End If
         Next
-        ' Drops the "N" marker so the trail does not start with it.
+        ' Drops the "N" marker so the trail does not start with it; a stored trail gets the dash
+        ' that joins it to the codes of this pass.
         If X_Mod_Cod = "N" Then
             X_Mod_Cod = ""
+        ElseIf X_Mod_Cod <> "" Then
+            X_Mod_Cod = X_Mod_Cod & "-"
         End If
         If X_Cod(0) <> "" Then
             X_Mod_Cod = X_Mod_Cod & X_Cod(0) & "-"
@@ -340,14 +345,15 @@ Public Class frm_Modif_Log
         If X_Cod(16) <> "" Then
             X_Mod_Cod = X_Mod_Cod & X_Cod(16) & "-"
         End If
-        ' A callsign change rebuilds the trail from the stored COD_MOD plus its own code, so codes
-        ' appended above in this pass are not kept.
         If X_Cod(9) <> "" Then
-            X_Mod_Cod = X_Old_Mod(20) & X_Cod(9) & "-"
+            X_Mod_Cod = X_Mod_Cod & X_Cod(9) & "-"
         End If
-        ' Removes the trailing dash: codes "A" and "B" give "A-B-" and then "A-B".
+        ' Removes the trailing dash: codes "A" and "B" give "A-B-" and then "A-B". With no code at
+        ' all the "N" marker stays.
         If Len(X_Mod_Cod) > 0 Then
             X_Mod_Cod = X_Mod_Cod.Substring(0, Len(X_Mod_Cod) - 1)
+        Else
+            X_Mod_Cod = "N"
         End If
         ' Keeps only the last 50 characters and drops the oldest codes from the front. A length of
         ' 62 gives s = 12 and Substring(12, 50).
@@ -355,9 +361,10 @@ Public Class frm_Modif_Log
             Dim s As Integer = Len(X_Mod_Cod) - 50
             X_Mod_Cod = X_Mod_Cod.Substring(s, Len(X_Mod_Cod) - s)
         End If
-        ' One increment per save, however many fields changed.
+        ' One increment over the stored count per save, however many fields changed and however
+        ' often Save is pressed.
         If X_Sav = True Then
-            X_Num_Mod = X_Num_Mod + 1
+            X_Num_Mod = CInt(lbl_Num_Mod.Text) + 1
         End If
     End Sub
 
@@ -547,6 +554,7 @@ Public Class frm_Modif_Log
             X_Old_Mod(8) = reader("CQ_ZONE").ToString
             cmb_Zon.Text = reader("CQ_ZONE").ToString
             lbl_Str_M.Text = reader("STROKE").ToString
+            X_Pref_Str = CInt(reader("PREFIX_STROKE").ToString)
             ' For a stroke record the prefix box shows PREFIX_COL/PREFIX_STROKE. lbl_Pref_M gets
             ' the stroke prefix, which the country lookup below then uses.
             If reader("STROKE").ToString = "Y" Then
@@ -1211,6 +1219,15 @@ Public Class frm_Modif_Log
             ' With a stroke, the directory key is the part after "/" plus club and unit. For
             ' "12/3", X_Rice_pos = 3 and Ln2 = 1, so "3" is used and X_Pref_Str = 3.
             Ln2 = txt_Pre_M.TextLength - X_Rice_pos
+            ' A trailing stroke such as "12/" leaves no prefix after it and is refused, as in the
+            ' log window.
+            If Ln2 = 0 Then
+                frm_Wd_Log.lbl_Avvi.Visible = True
+                frm_Wd_Log.lbl_Avvi.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(18 + X_Lang_V)))
+                btn_Sav_M.Enabled = False
+                txt_Pre_M.Focus()
+                Exit Sub
+            End If
             X_Rice_New = Call_St.Substring(X_Rice_pos, Ln2) & Trim(txt_Club_M.Text) & Trim(txt_Unit_M.Text)
             X_Pref_Str = CInt(Call_St.Substring(X_Rice_pos, Ln2))
         Else

@@ -159,21 +159,50 @@ Public Class LogWindowTests
         Pick_Row(0)
         Assert.True(W.btn_Mod.Visible)
         F.frm_Modif_Log.Show()
-        F.frm_Modif_Log.txt_Prog_Rm.Text = "7"
+        ' A name missing from NOMI_OPER clears the gender: Save refuses, and once the gender is given
+        ' the change counts and codes once.
+        F.frm_Modif_Log.txt_Prog_Rm.Text = "7" : F.frm_Modif_Log.txt_Ope_M.Text = "LUCIA"
         Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
-        Assert.Equal("7|PRG|LSB", TestDb.Scalar("Wd.db", "SELECT PROG_RIC||'|'||COD_MOD||'|'||QSO_MODE FROM LOG_WD"))
+        F.frm_Modif_Log.txt_Gen_M.Text = "F"
+        Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("7|PRG|LSB|1|LUCIA", TestDb.Scalar("Wd.db", "SELECT PROG_RIC||'|'||COD_MOD||'|'||QSO_MODE||'|'||NU_MOD||'|'||NOME_OPER FROM LOG_WD"))
         ' A real change of the mode adds its code.
         Pick_Row(0)
         F.frm_Modif_Log.Show()
         F.frm_Modif_Log.cmb_Mode_M.Text = "USB"
         Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
-        Assert.Equal("MOD|USB", TestDb.Scalar("Wd.db", "SELECT SUBSTR(COD_MOD,-3)||'|'||QSO_MODE FROM LOG_WD"))
+        Assert.Equal("PRG-MOD|USB|2", TestDb.Scalar("Wd.db", "SELECT COD_MOD||'|'||QSO_MODE||'|'||NU_MOD FROM LOG_WD"))
         Pick_Row(0)
         F.frm_Modif_Log.Show()
+        F.frm_Modif_Log.txt_Prog_Rm.Text = "9" : F.frm_Modif_Log.txt_Gen_M.Text = ""
+        Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
+        F.frm_Modif_Log.txt_Gen_M.Text = "F"
         Run(F.frm_Modif_Log, "btn_Del_M_Click", Nothing, EventArgs.Empty)
         Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
-        ' Cancelled, with its data kept.
-        Assert.Equal("ANU|Y|1|15|28", TestDb.Scalar("Wd.db", "SELECT COD_MOD||'|'||COL_ANN||'|'||(DATA_COL<>'')||'|'||CQ_ZONE||'|'||ITU_ZON FROM LOG_WD"))
+        ' Cancelled, with its data kept; the edit made before Delete, refused once, is neither saved
+        ' nor counted.
+        Assert.Equal("ANU|Y|1|15|28|7|2", TestDb.Scalar("Wd.db", "SELECT COD_MOD||'|'||COL_ANN||'|'||(DATA_COL<>'')||'|'||CQ_ZONE||'|'||ITU_ZON||'|'||PROG_RIC||'|'||NU_MOD FROM LOG_WD"))
+        ' A stroke QSO: a change with no code keeps the "N" marker; a new call keeps the other codes
+        ' of its pass; a mode changed alone keeps the stroke prefix.
+        Find("2/1", "AT", "200") : W.txt_Prog_R.Text = "6"
+        Run(W, "btn_Sav_Click", Nothing, EventArgs.Empty)
+        Pick_Row(1) : F.frm_Modif_Log.Show()
+        F.frm_Modif_Log.txt_Ope_M.Text = "MARIA"
+        Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("N|1", TestDb.Scalar("Wd.db", "SELECT COD_MOD||'|'||NU_MOD FROM LOG_WD WHERE PROG_INV = 2"))
+        Pick_Row(1) : F.frm_Modif_Log.Show()
+        ' A trailing stroke is refused, then the call typed in full is found.
+        F.frm_Modif_Log.txt_Pre_M.Text = "3/"
+        Run(F.frm_Modif_Log, "btn_Find_M_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(S(18), W.lbl_Avvi.Text)
+        F.frm_Modif_Log.txt_Prog_Rm.Text = "8" : F.frm_Modif_Log.txt_Pre_M.Text = "3/1"
+        Run(F.frm_Modif_Log, "btn_Find_M_Click", Nothing, EventArgs.Empty)
+        Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
+        Pick_Row(1) : F.frm_Modif_Log.Show()
+        F.frm_Modif_Log.cmb_Mode_M.Text = "LSB"
+        Run(F.frm_Modif_Log, "btn_Sav_M_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("3/1AT200|3|1|PRG-CAL-MOD|3", TestDb.Scalar("Wd.db", "SELECT CALL_COL||'|'||PREFIX_COL||'|'||PREFIX_STROKE||'|'||" &
+            "COD_MOD||'|'||NU_MOD FROM LOG_WD WHERE PROG_INV = 2"))
     End Sub
 
     <Fact>
