@@ -1469,11 +1469,11 @@ Public Class frm_Modif_Log
         'Inserim di un nuovo Call Collegato allo stroke
         If X_Stroke Then
             frm_Insert_Log.lbl_Stroke.Text = "Y"
-            frm_Insert_Log.lbl_Pre_S.Text = Trim(Str(X_Pref_Str))
+            frm_Insert_Log.lbl_Pre_I.Text = Trim(Str(X_Pref_Str))
             frm_Insert_Log.lbl_Pre_S.Text = X_Rice_Cou
             frm_Insert_Log.lbl_CLub_I.Text = Trim(txt_Club_M.Text)
             frm_Insert_Log.lbl_Uni_I.Text = Trim(txt_Unit_M.Text)
-            frm_Insert_Log.lbl_Call_Log.Text = Trim(Str(X_Pref_Str)) & "/" & Trim(txt_Pre_M.Text) & Trim(txt_Club_M.Text) & Trim(txt_Unit_M.Text)
+            frm_Insert_Log.lbl_Call_Log.Text = Trim(Str(X_Pref_Str)) & Trim(txt_Club_M.Text) & Trim(txt_Unit_M.Text)
         Else
             frm_Insert_Log.lbl_Stroke.Text = "N"
             frm_Insert_Log.lbl_Pre_S.Text = txt_Pre_M.Text
@@ -1482,6 +1482,9 @@ Public Class frm_Modif_Log
             frm_Insert_Log.lbl_Uni_I.Text = txt_Unit_M.Text
             frm_Insert_Log.lbl_Call_Log.Text = Trim(txt_Pre_M.Text) & Trim(txt_Club_M.Text) & Trim(txt_Unit_M.Text)
         End If
+        ' The club gives the contest enablings and the AT flag goes into DIR_GEN.AT_NOAT.
+        frm_Insert_Log.lbl_C_i.Text = txt_Club_M.Text
+        frm_Insert_Log.lbl_AT_N_M.Text = lbl_AT_N_M.Text
         X_Mod_New = True
         Me.Visible = False
         frm_Insert_Log.ShowDialog()

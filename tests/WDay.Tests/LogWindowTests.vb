@@ -151,6 +151,26 @@ Public Class LogWindowTests
             "REG_RES_SIG||'|'||PROV_RTX_SIG_IT||'|'||REG_RTX_SIG_IT||'|'||PROV_RTX_SIG_NAZ||'|'||REG_RTX_SIG_NAZ||'|'||PROV_RTX_SIG_WD||'|'||" &
             "REG_RTX_SIG_WD||'|'||CQ_ZONE FROM DIR_GEN WHERE CALL = '1AT999'"))
         Assert.Equal("PAOLO|3", TestDb.Scalar("Db_Gen.db", "SELECT OPER||'|'||CQ_ZONE FROM DIR_GEN WHERE CALL = '20AT7'"))
+        ' From the change window, a stroke call missing from DIR_GEN goes in under the part after "/".
+        W.txt_Prog_R.Text = "5"
+        Run(W, "btn_Sav_Click", Nothing, EventArgs.Empty)
+        Pick_Row(0) : F.frm_Modif_Log.Show()
+        F.frm_Modif_Log.txt_Pre_M.Text = "1/3" : F.frm_Modif_Log.txt_Unit_M.Text = "8"
+        Run(F.frm_Modif_Log, "btn_Find_M_Click", Nothing, EventArgs.Empty)
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                If Not F.frm_Insert_Log.Visible Then Return
+                                tm.Stop()
+                                F.frm_Insert_Log.txt_Oper_I.Text = "HANS" : F.frm_Insert_Log.txt_Gen_M.Text = "M" : F.frm_Insert_Log.txt_It_E_I.Text = "N"
+                                F.frm_Insert_Log.btn_Sav_M.PerformClick()
+                                If Not F.frm_Insert_Log.IsDisposed Then Run(F.frm_Insert_Log, "btn_Exi_Click", Nothing, EventArgs.Empty)
+                            End Sub
+        tm.Start()
+        F.frm_Modif_Log.btn_Inserim.PerformClick()
+        tm.Dispose()
+        Assert.Equal("3|AT|8|HANS|A|Y", TestDb.Scalar("Db_Gen.db", "SELECT PREFIX||'|'||CLUB||'|'||UNIT||'|'||OPER||'|'||AT_NOAT||'|'||ABIL_WD FROM DIR_GEN WHERE CALL = '3AT8'"))
+        Assert.Equal("1/3", F.frm_Modif_Log.txt_Pre_M.Text)
+        Assert.True(F.frm_Modif_Log.btn_Sav_M.Enabled)
     End Sub
 
     <Fact>
