@@ -103,13 +103,15 @@ Public Class frm_Log_Gest
         ' Delete removes the cancelled log with its QSOs and file; Recover makes it valid again and,
         ' through queries 1 and 2, the log in use.
         Dim X_Sql As New List(Of String)
+        ' The LOG_WD rows of the log chosen.
+        Dim X_Qso_Log As String = "EXISTS (SELECT ID_LOG FROM ELENCO_LOG WHERE ID_LOG = @ID AND CALL_LOG = LOG_WD.CALL_USER AND YEAR_LOG = LOG_WD.ANNO_LOG AND LOG_NUM = LOG_WD.NUM_LOG)"
         If X_Conf_Del Then
-            X_Sql.Add("DELETE LOG_WD WHERE EXISTS (SELECT ID_LOG FROM ELENCO_LOG WHERE ID_LOG = @ID AND CALL_LOG = LOG_WD.CALL_USER AND YEAR_LOG = LOG_WD.ANNO_LOG AND LOG_NUM = LOG_WD.NUM_LOG)")
+            X_Sql.Add("DELETE LOG_WD WHERE " & X_Qso_Log)
             X_Sql.Add("DELETE ELENCO_LOG WHERE ID_LOG = @ID")
         ElseIf X_Conf_Un_Ann Then
             X_Sql.Add("UPDATE ELENCO_LOG SET LOG_ANNUL = 'N' WHERE ID_LOG = @ID")
             ' Gives back the QSOs that cancelling the log flagged, not those cancelled one by one (ANU, DCA).
-            X_Sql.Add("UPDATE LOG_WD SET COL_ANN = 'N' WHERE (COD_MOD IS NULL OR COD_MOD NOT IN ('ANU','DCA')) AND EXISTS (SELECT ID_LOG FROM ELENCO_LOG WHERE ID_LOG = @ID AND CALL_LOG = LOG_WD.CALL_USER AND YEAR_LOG = LOG_WD.ANNO_LOG AND LOG_NUM = LOG_WD.NUM_LOG)")
+            X_Sql.Add("UPDATE LOG_WD SET COL_ANN = 'N' WHERE (COD_MOD IS NULL OR COD_MOD NOT IN ('ANU','DCA')) AND " & X_Qso_Log)
             Crea_sSQL(1) : X_Sql.Add(sSQL(1))
             Crea_sSQL(2) : X_Sql.Add(sSQL(2))
         End If
