@@ -446,27 +446,14 @@ Public Class frm_Aggior_Auto
             Select Case X_Sc
                 Case 0      ' Primario D.B. GENERALE
                     X_Ciclo_ = X_Num
-                    If X_Ciclo_ < 10 Then
-                        X_Tipe = Replace(X_File_Agg_D, "_" & X_Agg_Value_D(0) & "_", "_" & Trim(Str(X_Ciclo_)) & "_")
-                        X_Agg_Es = X_Tipe
-                    End If
-                    If X_Ciclo_ > 9 Then
-                        X_Tipe = Replace(X_File_Agg_D, "_" & X_Agg_Value_D(0) & "_", "_" & Trim(Str(X_Ciclo_)) & "_")
-                        X_Agg_Es = X_Tipe
-                    End If
+                    X_Tipe = Replace(X_File_Agg_D, "_" & X_Agg_Value_D(0) & "_", "_" & Trim(Str(X_Ciclo_)) & "_")
+                    X_Agg_Es = X_Tipe
                     Aggiorna_Tabelle(0, X_Tipe)
                     X_Tipe = ""
                 Case 1      'Secondario D.B. LOG
                     X_End_Ciclo_ = X_Num
-                    X_Tipe = X_Web_Addr(22) & X_File_Agg_L
-                    If X_End_Ciclo_ < 10 Then
-                        X_Tipe = Replace(X_File_Agg_L, "_" & X_Agg_Value_L(1) & "_", "_" & Trim(Str(X_End_Ciclo_)) & "_")
-                        X_Agg_Es = X_Tipe
-                    End If
-                    If X_End_Ciclo_ > 9 Then
-                        X_Tipe = Replace(X_File_Agg_L, "_" & X_Agg_Value_L(1) & "_", "_" & Trim(Str(X_End_Ciclo_)) & "_")
-                        X_Agg_Es = X_Tipe
-                    End If
+                    X_Tipe = Replace(X_File_Agg_L, "_" & X_Agg_Value_L(1) & "_", "_" & Trim(Str(X_End_Ciclo_)) & "_")
+                    X_Agg_Es = X_Tipe
                     Aggiorna_Tabelle(1, X_Tipe)      'Legge il file, legge le inserzioni, aggiorna il D.D. 
                     '-----Prepara il tutto per un successivo utilizzo.
                     X_Tipe = ""
